@@ -1,0 +1,85 @@
+' Stand-in for DevExpress: DevExpress.Utils and DevExpress.Data, the appearance and format types the screens set.
+Namespace DevExpress.Utils
+
+    Public Enum DefaultBoolean
+        [True]
+        [False]
+        [Default]
+    End Enum
+
+    Public Enum HorzAlignment
+        [Default]
+        Near
+        Center
+        Far
+    End Enum
+
+    Public Enum VertAlignment
+        [Default]
+        Top
+        Center
+        Bottom
+    End Enum
+
+    Public Enum WordWrap
+        [Default]
+        Wrap
+        NoWrap
+    End Enum
+
+    Public Enum FormatType
+        None
+        Numeric
+        DateTime
+        Custom
+    End Enum
+
+    Public Class FormatInfo
+        Public Property FormatString As String = ""
+        Public Property FormatType As FormatType = FormatType.None
+    End Class
+
+    Public Class AppearanceOptions
+        Public Property UseFont As Boolean
+        Public Property UseForeColor As Boolean
+        Public Property UseBackColor As Boolean
+        Public Property UseBorderColor As Boolean
+        Public Property UseTextOptions As Boolean
+        Public Property UseImage As Boolean
+    End Class
+
+    Public Class TextOptions
+        Public Property HAlignment As HorzAlignment
+        Public Property VAlignment As VertAlignment
+        Public Property WordWrap As WordWrap
+    End Class
+
+    Public Class AppearanceObject
+        Public Property Font As Font
+        Public Property ForeColor As Color = Color.Empty
+        Public Property BackColor As Color = Color.Empty
+        Public Property BackColor2 As Color = Color.Empty
+        Public Property BorderColor As Color = Color.Empty
+        Public ReadOnly Property Options As New AppearanceOptions
+        Public ReadOnly Property TextOptions As New TextOptions
+    End Class
+
+    Public Class SerializableAppearanceObject
+        Inherits AppearanceObject
+    End Class
+
+End Namespace
+
+Namespace DevExpress.Data
+
+    Public Enum SummaryItemType
+        Sum
+        Min
+        Max
+        Count
+        Average
+        Custom
+        None
+    End Enum
+
+End Namespace

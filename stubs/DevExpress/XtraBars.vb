@@ -1,0 +1,272 @@
+' Stand-in for DevExpress: DevExpress.XtraBars bar manager, bars and items. Bars show their linked items as
+' tool strip buttons in the dock controls; item shortcuts are taken from the form's key strokes.
+Namespace DevExpress.XtraBars
+
+    Public Enum BarDockStyle
+        None
+        Left
+        Top
+        Right
+        Bottom
+        Standalone
+    End Enum
+
+    Public Enum BarCanDockStyle
+        All
+        Left
+        Top
+        Right
+        Bottom
+        Floating
+        Standalone
+    End Enum
+
+    Public Enum BarItemPaintStyle
+        [Standard]
+        Caption
+        CaptionInMenu
+        CaptionGlyph
+    End Enum
+
+    Public Enum BarLinkUserDefines
+        None
+        Caption
+        Glyph
+        PaintStyle
+        Width
+    End Enum
+
+    Public Enum BarItemVisibility
+        Always
+        Never
+        OnlyInCustomizing
+        OnlyInRuntime
+    End Enum
+
+    Public Class BarShortcut
+        Public ReadOnly Property Key As Keys
+
+        Public Sub New(key As Keys)
+            Me.Key = key
+        End Sub
+    End Class
+
+    Public Class ItemClickEventArgs
+        Inherits EventArgs
+
+        Public ReadOnly Property Item As BarItem
+        Public ReadOnly Property Link As Object
+
+        Public Sub New(item As BarItem, link As Object)
+            Me.Item = item
+            Me.Link = link
+        End Sub
+    End Class
+
+    Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)
+
+    Public Class BarItemImageOptions
+        Public Property Image As Image
+        Public Property LargeImage As Image
+    End Class
+
+    Public Class BarItem
+        Inherits Component
+
+        Private enabledValue As Boolean = True
+        Private visibilityValue As BarItemVisibility = BarItemVisibility.Always
+        Private captionValue As String = ""
+        Friend ReadOnly Buttons As New List(Of ToolStripItem)
+
+        Public Property Manager As BarManager
+        Public Property Id As Integer
+        Public Property Name As String
+        Public ReadOnly Property ImageOptions As New BarItemImageOptions
+        Public Property ItemShortcut As BarShortcut
+        Public Event ItemClick As ItemClickEventHandler
+
+        Public Property Caption As String
+            Get
+                Return captionValue
+            End Get
+            Set(value As String)
+                captionValue = value
+                For Each b In Buttons
+                    b.Text = value
+                Next
+            End Set
+        End Property
+
+        Public Property Enabled As Boolean
+            Get
+                Return enabledValue
+            End Get
+            Set(value As Boolean)
+                enabledValue = value
+                For Each b In Buttons
+                    b.Enabled = value
+                Next
+            End Set
+        End Property
+
+        Public Property Visibility As BarItemVisibility
+            Get
+                Return visibilityValue
+            End Get
+            Set(value As BarItemVisibility)
+                visibilityValue = value
+                For Each b In Buttons
+                    b.Visible = (value <> BarItemVisibility.Never)
+                Next
+            End Set
+        End Property
+
+        ''' <summary>Raises ItemClick as a click on one of the item's links does.</summary>
+        Public Sub PerformClick()
+            RaiseEvent ItemClick(If(CObj(Manager), Me), New ItemClickEventArgs(Me, Nothing))
+        End Sub
+
+        Friend Overridable Function CreateButton() As ToolStripItem
+            Dim b As New ToolStripButton(Caption, ImageOptions.Image) With {
+                .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText,
+                .Enabled = Enabled, .Visible = Visibility <> BarItemVisibility.Never, .Name = Name}
+            AddHandler b.Click, Sub() PerformClick()
+            Buttons.Add(b)
+            Return b
+        End Function
+    End Class
+
+    Public Class BarButtonItem
+        Inherits BarItem
+    End Class
+
+    Public Class LinkPersistInfo
+        Public ReadOnly Property Item As BarItem
+        Public ReadOnly Property BeginGroup As Boolean
+
+        Public Sub New(item As BarItem)
+            Me.Item = item
+        End Sub
+
+        Public Sub New(item As BarItem, beginGroup As Boolean)
+            Me.Item = item
+            Me.BeginGroup = beginGroup
+        End Sub
+
+        Public Sub New(userDefines As BarLinkUserDefines, item As BarItem, paintStyle As BarItemPaintStyle)
+            Me.Item = item
+        End Sub
+    End Class
+
+    Public Class LinksInfo
+        Inherits List(Of LinkPersistInfo)
+    End Class
+
+    Public Class BarOptions
+        Public Property AllowQuickCustomization As Boolean = True
+        Public Property DrawDragBorder As Boolean = True
+        Public Property MultiLine As Boolean
+        Public Property UseWholeRow As Boolean
+    End Class
+
+    Public Class Bar
+        Public Property BarName As String
+        Public Property Text As String
+        Public Property DockCol As Integer
+        Public Property DockRow As Integer
+        Public Property DockStyle As BarDockStyle = BarDockStyle.Top
+        Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
+        Public ReadOnly Property OptionsBar As New BarOptions
+        Public ReadOnly Property LinksPersistInfo As New LinksInfo
+        Public Property Manager As BarManager
+
+        Friend Function CreateStrip() As ToolStrip
+            Dim strip As New ToolStrip With {.Dock = System.Windows.Forms.DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .Text = Text}
+            For Each link In LinksPersistInfo
+                If link.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator)
+                strip.Items.Add(link.Item.CreateButton())
+            Next
+            Return strip
+        End Function
+    End Class
+
+    Public Class BarDockControl
+        Inherits Panel
+
+        Public Property Manager As BarManager
+    End Class
+
+    Public Class BarManager
+        Inherits Component
+        Implements ISupportInitialize
+
+        Private formValue As Control
+
+        Public ReadOnly Property Bars As New List(Of Bar)
+        Public ReadOnly Property Items As New List(Of BarItem)
+        Public ReadOnly Property DockControls As New List(Of BarDockControl)
+        Public Property MainMenu As Bar
+        Public Property StatusBar As Bar
+        Public Property MaxItemId As Integer
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property Form As Control
+            Get
+                Return formValue
+            End Get
+            Set(value As Control)
+                formValue = value
+                Dim f = TryCast(value, System.Windows.Forms.Form)
+                If f IsNot Nothing Then
+                    f.KeyPreview = True
+                    AddHandler f.KeyDown, AddressOf FormKeyDown
+                End If
+            End Set
+        End Property
+
+        Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
+            For Each item In Items
+                If item.ItemShortcut IsNot Nothing AndAlso item.ItemShortcut.Key = e.KeyData AndAlso item.Enabled AndAlso item.Visibility <> BarItemVisibility.Never Then
+                    e.Handled = True
+                    item.PerformClick()
+                    Exit For
+                End If
+            Next
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        ''' <summary>Puts each bar's buttons into the dock control on its side.</summary>
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each item In Items
+                item.Manager = Me
+            Next
+            For Each b In Bars
+                b.Manager = Me
+                Dim side = DockSideOf(b.DockStyle)
+                Dim host = DockControls.FirstOrDefault(Function(d) d.Dock = side)
+                If host Is Nothing Then Continue For
+                Dim strip = b.CreateStrip()
+                host.Controls.Add(strip)
+                If side = DockStyle.Top OrElse side = DockStyle.Bottom Then host.Height = Math.Max(host.Height, strip.PreferredSize.Height)
+            Next
+        End Sub
+
+        Private Shared Function DockSideOf(style As BarDockStyle) As DockStyle
+            Select Case style
+                Case BarDockStyle.Bottom : Return DockStyle.Bottom
+                Case BarDockStyle.Left : Return DockStyle.Left
+                Case BarDockStyle.Right : Return DockStyle.Right
+                Case Else : Return DockStyle.Top
+            End Select
+        End Function
+    End Class
+
+End Namespace

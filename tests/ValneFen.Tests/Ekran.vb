@@ -1,0 +1,64 @@
+''' <summary>What the tests share: the session as the start fills it, the database, and the answers to modal dialogs.</summary>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Ekran
+
+    ''' <summary>Fills the session from the settings as the start does.</summary>
+    Public Sub Baslat()
+        ValneFen.Program.AyarlariYukle()
+    End Sub
+
+    ''' <summary>Lets the form's pending events run.</summary>
+    Public Sub Bekle(Optional ms As Integer = 50)
+        Dim Son = Date.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Date.Now < Son
+    End Sub
+
+    Public Function AcikForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).LastOrDefault()
+    End Function
+
+    Public Sub HepsiniKapat()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Answers the next modal dialog with the given result; the returned list gets the dialog's
+    ''' title and visible texts, so a test can see what it said.</summary>
+    Public Function DialogYanitla(sonuc As DialogResult) As List(Of String)
+        Dim Gorulen As New List(Of String)
+        Dim Zamanlayici As New Timer With {.Interval = 100}
+        AddHandler Zamanlayici.Tick,
+            Sub()
+                Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
+                If Dialog Is Nothing Then Return
+                Zamanlayici.Stop()
+                Gorulen.Add(Dialog.Text)
+                Gorulen.AddRange(MetinleriTopla(Dialog))
+                Dialog.DialogResult = sonuc
+            End Sub
+        Zamanlayici.Start()
+        Return Gorulen
+    End Function
+
+    Private Function MetinleriTopla(c As Control) As IEnumerable(Of String)
+        Dim Metinler As New List(Of String)
+        Dim Alan = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Alan IsNot Nothing Then Metinler.Add(CStr(Alan.GetValue(c)))
+        For Each Alt As Control In c.Controls
+            If Not String.IsNullOrEmpty(Alt.Text) Then Metinler.Add(Alt.Text)
+            Metinler.AddRange(MetinleriTopla(Alt))
+        Next
+        Return Metinler
+    End Function
+
+    ''' <summary>The DataGridView that a grid control shows its view in.</summary>
+    Public Function Tablo(grid As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView).Single()
+    End Function
+
+End Module
