@@ -18,7 +18,7 @@ Public Class FrmListFinFatura
 
         End Try
     End Sub
-    Sub Liste()
+    Sub Liste() Handles BarButtonItem1.ItemClick
         Try
 
             ' State 1 is ConnectionState.Open, so a connection left open by an earlier run is

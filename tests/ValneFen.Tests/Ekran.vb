@@ -56,6 +56,26 @@ Public Module Ekran
         Return Metinler
     End Function
 
+    ''' <summary>Runs SQL on the company database with the values as parameters @p0, @p1, ...</summary>
+    Public Function Calistir(sql As String, ParamArray degerler As Object()) As Object
+        Using Baglanti As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+            Baglanti.Open()
+            Using Komut As New SqlCommand(sql, Baglanti)
+                For i = 0 To degerler.Length - 1
+                    Komut.Parameters.AddWithValue("@p" & i, If(degerler(i), DBNull.Value))
+                Next
+                Return Komut.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Presses a key on the form as the keyboard does.</summary>
+    Public Sub Tus(form As Form, tus As Keys)
+        Dim Metot = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Metot.Invoke(form, {New KeyEventArgs(tus)})
+        Bekle()
+    End Sub
+
     ''' <summary>The DataGridView that a grid control shows its view in.</summary>
     Public Function Tablo(grid As DevExpress.XtraGrid.GridControl) As DataGridView
         Return grid.Controls.OfType(Of DataGridView).Single()

@@ -1,0 +1,34 @@
+Public Class FaturaFinansTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HepsiniKapat()
+    End Sub
+
+    Private Shared Sub FaturaEkle(refNo As Integer, aciklama As String)
+        Calistir("INSERT INTO FATFIS (FATFISREFNO, FATFISTAR, FATFISCARKOD, FATFISEVRAKNO1, FATFISGENTOPLAM) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                 refNo, New Date(2026, 12, 1), "C" & refNo, "F-" & refNo, 1180.5D)
+        Calistir("INSERT INTO TFINFAT (FINFATREFNO, FINFATVADETAR, FINFATACIKLAMA) VALUES (@p0, @p1, @p2)",
+                 refNo, New Date(2026, 12, 31), aciklama)
+    End Sub
+
+    <Fact>
+    Public Sub FinansFaturaListesiSatirlariGosterirVeF5Yeniler()
+        Baslat()
+        Calistir("DELETE FROM TFINFAT; DELETE FROM FATFIS")
+        FaturaEkle(701, "Ödenecek")
+        Dim Ana As New ValneFen.FrmAnaMenu
+        Ana.Show()
+        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Fatura Finans Kayıtları").PerformClick()
+        Bekle()
+        Dim Liste = AcikForm(Of ValneFen.FrmListFinFatura)()
+        Assert.Equal(1, Liste.GridView1.DataRowCount)
+        Assert.Equal("F-701", Liste.GridView1.GetRowCellValue(0, "FATFISEVRAKNO1"))
+        Assert.Equal("Ödenecek", Liste.GridView1.GetRowCellValue(0, "FINFATACIKLAMA"))
+
+        FaturaEkle(702, "Not")
+        Tus(Liste, Keys.F5)
+        Assert.Equal(2, Liste.GridView1.DataRowCount)
+    End Sub
+
+End Class
