@@ -244,7 +244,7 @@ Namespace Global.ValneFen.SqlServer
             For Each b In branches
                 Using cmd As New NpgsqlCommand(TSql.Render(b), _pg, _tx)
                     Using rd = cmd.ExecuteReader(CommandBehavior.SchemaOnly)
-                        types.Add(Enumerable.Range(0, rd.FieldCount).Select(Function(i) rd.GetDataTypeName(i)).ToArray())
+                        types.Add(Enumerable.Range(0, rd.FieldCount).Select(Function(i) BaseName(rd.GetDataTypeName(i))).ToArray())
                     End Using
                 End Using
             Next
@@ -276,6 +276,11 @@ Namespace Global.ValneFen.SqlServer
             Next
             sb.AddRange(orderBy)
             Return TSql.Render(sb)
+        End Function
+
+        ''' <summary>A PostgreSQL type name without its modifiers: numeric(18,2) is numeric.</summary>
+        Private Shared Function BaseName(pgType As String) As String
+            Return Text.RegularExpressions.Regex.Replace(pgType, "\(.*?\)", "")
         End Function
 
         ''' <summary>SQL Server's data type precedence, low to high, for PostgreSQL type names.</summary>
@@ -332,7 +337,7 @@ Namespace Global.ValneFen.SqlServer
                 Dim c As New ColumnInfo With {.Name = If(name = "?column?", "", name.ToUpperInvariant())}
                 Dim schemaType As String = Nothing
                 Schema.Columns.TryGetValue(name, schemaType)
-                Select Case rd.GetDataTypeName(i)
+                Select Case BaseName(rd.GetDataTypeName(i))
                     Case "integer" : c.Kind = ColKind.Int
                     Case "smallint" : c.Kind = If(schemaType = "bit", ColKind.Bit, ColKind.Int)
                     Case "bigint" : c.Kind = ColKind.BigInt
