@@ -8,34 +8,41 @@ set -euo pipefail
 
 root="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 data="$root/.pgdata"
-cluster="$data/cluster"
-run="$data/run"
+# The server runs as user postgres; when that user cannot reach the checkout (a private home
+# folder), its files go to a folder under /tmp named after the checkout instead.
+pgdir="$data"
+if [ "$(id -u)" = 0 ] && ! runuser -u postgres -- test -x "$root"; then
+    pgdir="/tmp/valnefen-pg-$(printf %s "$root" | md5sum | cut -c1-12)"
+fi
+cluster="$pgdir/cluster"
+run="$pgdir/run"
 pgbin=/usr/lib/postgresql/15/bin
 pgport=5433
 sqlport=1433
 export VALNEFEN_PG="Host=$run;Port=$pgport;Username=postgres"
 
 as_postgres() {
-    if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi
+    if [ "$(id -u)" = 0 ]; then (cd / && runuser -u postgres -- "$@"); else "$@"; fi
 }
 
 stop_standin() {
     if [ -f "$data/sqlserver.pid" ]; then
-        kill "$(cat "$data/sqlserver.pid")" 2>/dev/null || true
+        local pid
+        pid="$(cat "$data/sqlserver.pid")"
+        kill "$pid" 2>/dev/null || true
+        while kill -0 "$pid" 2>/dev/null; do sleep 0.1; done
         rm -f "$data/sqlserver.pid"
     fi
 }
 
 start() {
-    mkdir -p "$data" "$run"
+    mkdir -p "$data" "$pgdir" "$run" "$cluster"
+    if [ "$(id -u)" = 0 ]; then chown -R postgres: "$pgdir"; fi
     if [ ! -f "$cluster/PG_VERSION" ]; then
-        mkdir -p "$cluster"
-        [ "$(id -u)" = 0 ] && chown -R postgres: "$data"
-        as_postgres "$pgbin/initdb" -D "$cluster" -U postgres --auth=trust -E UTF8 --locale=C.UTF-8 >"$data/initdb.log"
+        as_postgres "$pgbin/initdb" -D "$cluster" -U postgres --auth=trust -E UTF8 --locale=C.UTF-8 >"$pgdir/initdb.log"
     fi
-    [ "$(id -u)" = 0 ] && chown -R postgres: "$data"
     if ! as_postgres "$pgbin/pg_ctl" -D "$cluster" status >/dev/null 2>&1; then
-        as_postgres "$pgbin/pg_ctl" -D "$cluster" -l "$data/postgres.log" -w -s \
+        as_postgres "$pgbin/pg_ctl" -D "$cluster" -l "$pgdir/postgres.log" -w -s \
             -o "-c listen_addresses='' -c port=$pgport -c unix_socket_directories='$run'" start
     fi
     head -1 "$cluster/postmaster.pid" >"$data/postgres.pid"

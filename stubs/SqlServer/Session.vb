@@ -381,6 +381,7 @@ Namespace Global.ValneFen.SqlServer
             End While
             For i = 0 To cols.Count - 1
                 Dim c = cols(i)
+                Dim ci = i
                 If c.Kind = ColKind.Numeric AndAlso c.Scale < 0 Then
                     ' No declared scale (sums, products): the largest scale among the values, at most 12.
                     Dim sc = 0
@@ -389,7 +390,7 @@ Namespace Global.ValneFen.SqlServer
                     Next
                     c.Scale = Math.Min(sc, 12)
                 End If
-                If c.Kind = ColKind.BigInt AndAlso rows.All(Function(row) TypeOf row(i) Is DBNull OrElse (CLng(row(i)) >= Integer.MinValue AndAlso CLng(row(i)) <= Integer.MaxValue)) Then c.Kind = ColKind.Int
+                If c.Kind = ColKind.BigInt AndAlso rows.All(Function(row) TypeOf row(ci) Is DBNull OrElse (CLng(row(ci)) >= Integer.MinValue AndAlso CLng(row(ci)) <= Integer.MaxValue)) Then c.Kind = ColKind.Int
             Next
             w.ColMetadata(cols)
             For Each row In rows
