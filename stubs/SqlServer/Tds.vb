@@ -232,6 +232,14 @@ Namespace Global.ValneFen.SqlServer
                     If coll Is Nothing Then Return raw
                     If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(raw)
                     Return CollationEncoding(coll).GetString(raw)
+                Case &H63, &H23 ' NTEXT, TEXT (long strings): 4-byte lengths
+                    I32()
+                    Dim coll = Bytes(5)
+                    Dim n = I32()
+                    tsqlType = "nvarchar"
+                    If n = -1 Then Return DBNull.Value
+                    Dim raw = Bytes(n)
+                    Return If(t = &H63, Encoding.Unicode.GetString(raw), CollationEncoding(coll).GetString(raw))
                 Case Else
                     Throw New NotSupportedException("Parameter type 0x" & t.ToString("X2") & " is not supported.")
             End Select
