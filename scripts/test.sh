@@ -3,9 +3,10 @@
 # runs the tests under Xvfb in the Turkish culture, and stops what it started.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+root=$(pwd)
 dotnet build tests/ValneFen.Tests/ValneFen.Tests.vbproj -c Release -nologo -v q
 bash scripts/services.sh start --fresh
-trap 'bash scripts/services.sh stop' EXIT
+trap 'bash "$root/scripts/services.sh" stop' EXIT
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 cd tests/ValneFen.Tests/bin/Release/net48
 set +e
