@@ -48,6 +48,13 @@ Namespace My
             End Get
         End Property
 
+        <Global.System.Configuration.ApplicationScopedSetting(), Global.System.Configuration.DefaultSettingValue("Kurlar/today.xml")>
+        Public ReadOnly Property DovizKurAdresi As String
+            Get
+                Return CType(Me("DovizKurAdresi"), String)
+            End Get
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleName()>
