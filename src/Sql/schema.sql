@@ -198,3 +198,35 @@ CREATE TABLE SIPFIS (
     SIPFISKAYNAK int NULL,
     SIPFISEVRAKNO1 nvarchar(30) NULL
 );
+
+-- Special-code titles per module (OZBASMODUL: Obredex.Enums.Moduller) and kind (OZBASTIP: Titles.Type, 0 GetData, 1 Titles, 2 H_Fin).
+CREATE TABLE OZKODBASLIK (
+    OZBASID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OZBASMODUL int NULL,
+    OZBASTIP int NULL,
+    OZBASSAHA1 nvarchar(40) NULL,
+    OZBASSAHA2 nvarchar(40) NULL,
+    OZBASSAHA3 nvarchar(40) NULL
+);
+
+-- Customer account movements (CARHARBATIPI 1 = debit, otherwise credit).
+CREATE TABLE CARHAR (
+    CARHARID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    CARHARCARKOD nvarchar(40) NULL,
+    CARHARTAR datetime NULL,
+    CARHARBATIPI int NULL,
+    CARHARTUTAR numeric(18,2) NULL,
+    CARHARACIKLAMA nvarchar(250) NULL
+);
+
+-- Activities noted against a card (AKTTIPI: the type the opening screen gives).
+CREATE TABLE AKTIVITE (
+    AKTID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    AKTKARTKODU nvarchar(40) NULL,
+    AKTTIPI int NULL,
+    AKTTAR datetime NULL,
+    AKTKONU nvarchar(100) NULL,
+    AKTNOT nvarchar(1000) NULL,
+    AKTKULKOD nvarchar(50) NULL,
+    AKTILKTAR datetime NULL
+);
