@@ -4,11 +4,10 @@ Imports ObredexCommon
 Namespace Global.ObredexCrmForms
 
     ''' <summary>The activities of a card: its earlier ones listed (AKTIVITE), and one entered with date,
-    ''' subject and note and saved. Id 0 enters a new one; another id opens that one for changing.</summary>
+    ''' subject and note and saved as a new one.</summary>
     Public Class FrmAktivite
         Inherits Form
 
-        Private AktId As Integer
         Private ReadOnly KartKod As String
         Private ReadOnly Tip As Integer
         Friend ReadOnly Liste As New DataGridView
@@ -20,7 +19,6 @@ Namespace Global.ObredexCrmForms
         Private ReadOnly Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
 
         Public Sub New(id As Integer, cardCode As String, type As Integer)
-            AktId = id
             KartKod = cardCode
             Tip = type
             Text = "Aktiviteler - " & cardCode
@@ -77,18 +75,6 @@ Namespace Global.ObredexCrmForms
 
         Private Sub FrmAktivite_Load(sender As Object, e As EventArgs) Handles Me.Load
             Listele()
-            If AktId <> 0 Then
-                ' The activity given is put in the fields for changing.
-                Dim aktiviteler = TryCast(Liste.DataSource, DataTable)
-                Dim satir = If(aktiviteler Is Nothing, Nothing, aktiviteler.Select("AKTID=" & AktId).FirstOrDefault)
-                If satir Is Nothing Then
-                    AktId = 0
-                Else
-                    If Not IsDBNull(satir("AKTTAR")) Then txtTarih.Value = CDate(satir("AKTTAR"))
-                    txtKonu.Text = satir("AKTKONU").ToString
-                    txtNot.Text = satir("AKTNOT").ToString
-                End If
-            End If
         End Sub
 
         ''' <summary>Lists the card's activities of this type, newest first.</summary>
@@ -108,7 +94,7 @@ Namespace Global.ObredexCrmForms
             End Try
         End Sub
 
-        ''' <summary>Saves the activity in the fields (a new one, or changes to the one opened), then lists again
+        ''' <summary>Saves the activity in the fields as a new one, then lists again
         ''' with empty fields for the next one.</summary>
         Private Sub btnKaydet_Click(sender As Object, e As EventArgs) Handles btnKaydet.Click
             Try
@@ -118,24 +104,17 @@ Namespace Global.ObredexCrmForms
                     Exit Sub
                 End If
                 Using baglanti As New SqlConnection(Islemler.Command.Connection.ConnectionString),
-                      komut As New SqlCommand("", baglanti)
-                    If AktId = 0 Then
-                        komut.CommandText = "INSERT INTO " & Islemler.SirketName & "..AKTIVITE (AKTKARTKODU, AKTTIPI, AKTTAR, AKTKONU, AKTNOT, AKTKULKOD, AKTILKTAR) VALUES (@KartKod, @Tip, @Tarih, @Konu, @Not, @KulKod, @IlkTar)"
-                        komut.Parameters.AddWithValue("@KartKod", KartKod)
-                        komut.Parameters.AddWithValue("@Tip", Tip)
-                        komut.Parameters.AddWithValue("@KulKod", Islemler.KulKod)
-                        komut.Parameters.Add("@IlkTar", SqlDbType.DateTime).Value = Now
-                    Else
-                        komut.CommandText = "UPDATE " & Islemler.SirketName & "..AKTIVITE SET AKTTAR=@Tarih, AKTKONU=@Konu, AKTNOT=@Not WHERE AKTID=@Id"
-                        komut.Parameters.AddWithValue("@Id", AktId)
-                    End If
+                      komut As New SqlCommand("INSERT INTO " & Islemler.SirketName & "..AKTIVITE (AKTKARTKODU, AKTTIPI, AKTTAR, AKTKONU, AKTNOT, AKTKULKOD, AKTILKTAR) VALUES (@KartKod, @Tip, @Tarih, @Konu, @Not, @KulKod, @IlkTar)", baglanti)
+                    komut.Parameters.AddWithValue("@KartKod", KartKod)
+                    komut.Parameters.AddWithValue("@Tip", Tip)
+                    komut.Parameters.AddWithValue("@KulKod", Islemler.KulKod)
+                    komut.Parameters.Add("@IlkTar", SqlDbType.DateTime).Value = Now
                     komut.Parameters.Add("@Tarih", SqlDbType.DateTime).Value = txtTarih.Value.Date
                     komut.Parameters.AddWithValue("@Konu", txtKonu.Text.Trim)
                     komut.Parameters.AddWithValue("@Not", txtNot.Text.Trim)
                     baglanti.Open()
                     komut.ExecuteNonQuery()
                 End Using
-                AktId = 0
                 txtKonu.Text = ""
                 txtNot.Text = ""
                 Listele()
