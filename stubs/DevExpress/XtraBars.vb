@@ -1,5 +1,7 @@
 ' Stand-in for DevExpress: DevExpress.XtraBars bar manager, bars and items. Bars show their linked items as
 ' tool strip buttons in the dock controls; item shortcuts are taken from the form's key strokes.
+Imports DevExpress.Utils
+
 Namespace DevExpress.XtraBars
 
     Public Enum BarDockStyle
@@ -76,14 +78,32 @@ Namespace DevExpress.XtraBars
         Private enabledValue As Boolean = True
         Private visibilityValue As BarItemVisibility = BarItemVisibility.Always
         Private captionValue As String = ""
+        Private hintValue As String = ""
         Friend ReadOnly Buttons As New List(Of ToolStripItem)
 
         Public Property Manager As BarManager
+        Friend Property Ribbon As Ribbon.RibbonControl
         Public Property Id As Integer
         Public Property Name As String
+        Public Property Tag As Object
+        Public Property PaintStyle As BarItemPaintStyle
+        Public Property ShowItemShortcut As DefaultBoolean = DefaultBoolean.Default
+        Public Property ShortcutKeyDisplayString As String = ""
         Public ReadOnly Property ImageOptions As New BarItemImageOptions
         Public Property ItemShortcut As BarShortcut
         Public Event ItemClick As ItemClickEventHandler
+
+        Public Property Hint As String
+            Get
+                Return hintValue
+            End Get
+            Set(value As String)
+                hintValue = value
+                For Each b In Buttons
+                    b.ToolTipText = value
+                Next
+            End Set
+        End Property
 
         Public Property Caption As String
             Get
@@ -121,16 +141,31 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        ''' <summary>Raises ItemClick as a click on one of the item's links does.</summary>
+        ''' <summary>Raises ItemClick as a click on one of the item's links does, with the ribbon or manager as sender.</summary>
         Public Sub PerformClick()
-            RaiseEvent ItemClick(If(CObj(Manager), Me), New ItemClickEventArgs(Me, Nothing))
+            RaiseEvent ItemClick(If(CObj(Ribbon), If(CObj(Manager), Me)), New ItemClickEventArgs(Me, Nothing))
         End Sub
 
-        Friend Overridable Function CreateButton() As ToolStripItem
-            Dim b As New ToolStripButton(Caption, ImageOptions.Image) With {
-                .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText,
-                .Enabled = Enabled, .Visible = Visibility <> BarItemVisibility.Never, .Name = Name}
-            AddHandler b.Click, Sub() PerformClick()
+        ''' <summary>A tool strip button for one link; large links (ribbon) show the large image above the caption.</summary>
+        Friend Overridable Function CreateButton(Optional large As Boolean = False) As ToolStripItem
+            Return Track(New ToolStripButton, large)
+        End Function
+
+        ''' <summary>A menu entry for one link in a popup menu or a sub item's drop-down.</summary>
+        Friend Overridable Function CreateMenuItem() As ToolStripItem
+            Return Track(New ToolStripMenuItem, False)
+        End Function
+
+        Friend Function Track(b As ToolStripItem, large As Boolean) As ToolStripItem
+            b.Text = Caption
+            b.Image = If(large, If(ImageOptions.LargeImage, ImageOptions.Image), ImageOptions.Image)
+            b.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+            If large Then b.TextImageRelation = TextImageRelation.ImageAboveText
+            b.ToolTipText = Hint
+            b.Enabled = Enabled
+            b.Visible = Visibility <> BarItemVisibility.Never
+            b.Name = Name
+            If Not TypeOf b Is ToolStripDropDownButton Then AddHandler b.Click, Sub() PerformClick()
             Buttons.Add(b)
             Return b
         End Function
@@ -156,6 +191,11 @@ Namespace DevExpress.XtraBars
         Public Sub New(userDefines As BarLinkUserDefines, item As BarItem, paintStyle As BarItemPaintStyle)
             Me.Item = item
         End Sub
+
+        Public Sub New(userDefines As BarLinkUserDefines, item As BarItem, caption As String, beginGroup As Boolean,
+                       visible As Boolean, recent As Boolean, width As Integer, tag As Object, paintStyle As BarItemPaintStyle)
+            Me.Item = item
+        End Sub
     End Class
 
     Public Class LinksInfo
@@ -166,6 +206,7 @@ Namespace DevExpress.XtraBars
         Public Property AllowQuickCustomization As Boolean = True
         Public Property DrawDragBorder As Boolean = True
         Public Property MultiLine As Boolean
+        Public Property DrawBorder As Boolean = True
         Public Property UseWholeRow As Boolean
     End Class
 
@@ -176,6 +217,7 @@ Namespace DevExpress.XtraBars
         Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle = BarDockStyle.Top
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
+        Public Property StandaloneBarDockControl As StandaloneBarDockControl
         Public ReadOnly Property OptionsBar As New BarOptions
         Public ReadOnly Property LinksPersistInfo As New LinksInfo
         Public Property Manager As BarManager
@@ -198,7 +240,7 @@ Namespace DevExpress.XtraBars
 
     Public Class BarManager
         Inherits Component
-        Implements ISupportInitialize
+        Implements ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
 
         Private formValue As Control
 
@@ -208,6 +250,7 @@ Namespace DevExpress.XtraBars
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar
         Public Property MaxItemId As Integer
+        Public Property DockManager As Docking.DockManager
 
         Public Sub New()
         End Sub
@@ -231,7 +274,12 @@ Namespace DevExpress.XtraBars
         End Property
 
         Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
-            For Each item In Items
+            ClickShortcut(Items, e)
+        End Sub
+
+        ''' <summary>Clicks the first enabled, shown item whose shortcut is the pressed key.</summary>
+        Friend Shared Sub ClickShortcut(items As IEnumerable(Of BarItem), e As KeyEventArgs)
+            For Each item In items
                 If item.ItemShortcut IsNot Nothing AndAlso item.ItemShortcut.Key = e.KeyData AndAlso item.Enabled AndAlso item.Visibility <> BarItemVisibility.Never Then
                     e.Handled = True
                     item.PerformClick()
@@ -243,7 +291,7 @@ Namespace DevExpress.XtraBars
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        ''' <summary>Puts each bar's buttons into the dock control on its side.</summary>
+        ''' <summary>Puts each bar's buttons into the dock control on its side, or into its standalone dock control.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             For Each item In Items
                 item.Manager = Me
@@ -251,7 +299,12 @@ Namespace DevExpress.XtraBars
             For Each b In Bars
                 b.Manager = Me
                 Dim side = DockSideOf(b.DockStyle)
-                Dim host = DockControls.FirstOrDefault(Function(d) d.Dock = side)
+                Dim host As BarDockControl
+                If b.DockStyle = BarDockStyle.Standalone Then
+                    host = If(b.StandaloneBarDockControl, DockControls.OfType(Of StandaloneBarDockControl).FirstOrDefault())
+                Else
+                    host = DockControls.FirstOrDefault(Function(d) d.Dock = side AndAlso Not TypeOf d Is StandaloneBarDockControl)
+                End If
                 If host Is Nothing Then Continue For
                 Dim strip = b.CreateStrip()
                 host.Controls.Add(strip)
