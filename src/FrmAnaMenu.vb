@@ -6,7 +6,15 @@ Public Class FrmAnaMenu
 
     Private ReadOnly Ekranlar As New List(Of KeyValuePair(Of String, Func(Of Form))) From {
         New KeyValuePair(Of String, Func(Of Form))("Ödeme Planı Girişi", Function() New FrmOdemePlanGiris),
-        New KeyValuePair(Of String, Func(Of Form))("Fatura Finans Kayıtları", Function() New FrmListFinFatura)
+        New KeyValuePair(Of String, Func(Of Form))("Fatura Finans Kayıtları", Function() New FrmListFinFatura),
+        New KeyValuePair(Of String, Func(Of Form))("Faturalar", Function() New FrmFaturaList(Islemler.KulKod)),
+        New KeyValuePair(Of String, Func(Of Form))("Nakit Akış", Function() New FrmNakitAkis),
+        New KeyValuePair(Of String, Func(Of Form))("Bütçe Planı", Function() New frm_PlanButce),
+        New KeyValuePair(Of String, Func(Of Form))("Finans Planı", Function() New frm_odeme_giris),
+        New KeyValuePair(Of String, Func(Of Form))("Finans Planı Listesi", Function() New frm_odeme_liste),
+        New KeyValuePair(Of String, Func(Of Form))("Ödeme Kategorileri", Function() New frm_odeme_kategori),
+        New KeyValuePair(Of String, Func(Of Form))("Toplu Finans Planı", Function() New FrmOdemeTopluGiris(0)),
+        New KeyValuePair(Of String, Func(Of Form))("Bütçe", Function() New FrmButce)
     }
 
     Public Sub New()

@@ -143,8 +143,8 @@ INNER JOIN " & Islemler.SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BA
             txttopdevir.EditValue = CDec(txtdevirtl.EditValue) + (CDec(txtdevireuro.EditValue) * CDec(txteuro.EditValue)) + (CDec(txtdevirusd.EditValue) * CDec(txtusd.EditValue))
             Dim top, topa As Decimal
             For i As Integer = 0 To dt.Rows.Count - 1
-                Dim topladegeri As Decimal = CDec(dt(i)("TOPLAMODEME"))
-                Dim eklenentutar As Decimal = CDec(dt(i)("TOPLAMTAHSILAT"))
+                Dim topladegeri As Decimal = CDec(dt.Rows(i)("TOPLAMODEME"))
+                Dim eklenentutar As Decimal = CDec(dt.Rows(i)("TOPLAMTAHSILAT"))
                 top = top + topladegeri
                 topa = topa + eklenentutar
                 ' Row 0 is the 'Banka Devri' row from the first SELECT. Its FINPLNVADETAR2 of 0
@@ -152,14 +152,14 @@ INNER JOIN " & Islemler.SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BA
                 ' unchanged. It opens the running balance with the converted carry-over and shows
                 ' the per-currency carry-over in the collection columns.
                 If i = 0 Then
-                    dt(i)("BAKIYE") = CDec(txttopdevir.EditValue)
-                    dt(i)("TAHSILATTL") = CDec(txtdevirtl.EditValue)
-                    dt(i)("TAHSILATEUR") = CDec(txtdevireuro.EditValue)
-                    dt(i)("TAHSILATUSD") = CDec(txtdevirusd.EditValue)
+                    dt.Rows(i)("BAKIYE") = CDec(txttopdevir.EditValue)
+                    dt.Rows(i)("TAHSILATTL") = CDec(txtdevirtl.EditValue)
+                    dt.Rows(i)("TAHSILATEUR") = CDec(txtdevireuro.EditValue)
+                    dt.Rows(i)("TAHSILATUSD") = CDec(txtdevirusd.EditValue)
                 Else
                     ' Running balance: previous balance minus the day's net outflow. For example,
                     ' 1,000 - (300 - 100) = 800. The last row's balance always equals txtfark.
-                    dt(i)("BAKIYE") = CDec(dt(i - 1)("BAKIYE")) - (topladegeri - eklenentutar)
+                    dt.Rows(i)("BAKIYE") = CDec(dt.Rows(i - 1)("BAKIYE")) - (topladegeri - eklenentutar)
                 End If
 
             Next

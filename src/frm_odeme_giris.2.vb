@@ -3,7 +3,7 @@ Imports ObredexForms
 Partial Public Class frm_odeme_giris
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private bekle As Boolean = False
+    Friend bekle As Boolean = False
     Private ReadOnly Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     Private ReadOnly Baglanti As New SqlClient.SqlConnection
     Public Sub New()

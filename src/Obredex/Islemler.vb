@@ -13,6 +13,13 @@ Namespace Global.ObredexCommon
         ''' <summary>A command on the program's connection; the screens open their own connections from its connection string.</summary>
         Public Property Command As New SqlCommand
 
+        ''' <summary>The program's connection, that of Command.</summary>
+        Public ReadOnly Property Connection As SqlConnection
+            Get
+                Return Command.Connection
+            End Get
+        End Property
+
     End Module
 
 End Namespace

@@ -27,6 +27,8 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private ribbonValue As RibbonControl
 
+        Public Property AllowFormGlass As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
+
         Public Property Ribbon As RibbonControl
             Get
                 Return ribbonValue

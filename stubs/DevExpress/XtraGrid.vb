@@ -753,6 +753,29 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Grid IsNot Nothing Then XlsxFile.Write(filePath, XlsxFile.GridRows(Grid))
         End Sub
 
+        ''' <summary>Writes each column's place and width as the user left them.</summary>
+        Public Sub SaveLayoutToXml(filePath As String)
+            Dim shown = If(Grid Is Nothing, New List(Of DataGridViewColumn), Grid.Columns.Cast(Of DataGridViewColumn).ToList())
+            Dim root As New Xml.Linq.XElement("Layout")
+            For Each c In Columns
+                Dim col = shown.FirstOrDefault(Function(x) x.Tag Is c)
+                root.Add(New Xml.Linq.XElement("Column",
+                    New Xml.Linq.XAttribute("Name", If(c.Name, c.FieldName)),
+                    New Xml.Linq.XAttribute("VisibleIndex", If(col Is Nothing, c.VisibleIndex, col.DisplayIndex)),
+                    New Xml.Linq.XAttribute("Width", If(col Is Nothing, c.Width, col.Width))))
+            Next
+            root.Save(filePath)
+        End Sub
+
+        Public Sub RestoreLayoutFromXml(filePath As String)
+            For Each e In Xml.Linq.XElement.Load(filePath).Elements("Column")
+                Dim c = Columns.FirstOrDefault(Function(x) If(x.Name, x.FieldName) = e.Attribute("Name").Value)
+                If c Is Nothing Then Continue For
+                c.Width = CInt(e.Attribute("Width").Value)
+                c.VisibleIndex = CInt(e.Attribute("VisibleIndex").Value)
+            Next
+        End Sub
+
         Public ReadOnly Property DataRowCount As Integer
             Get
                 Return If(Grid Is Nothing, 0, Grid.Rows.Count)
