@@ -946,7 +946,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim flags = TextFormatFlags.VerticalCenter Or
                 If(args.Appearance.TextOptions.HAlignment = HorzAlignment.Near, TextFormatFlags.Left, TextFormatFlags.HorizontalCenter)
             Dim bounds As New Rectangle(e.RowBounds.Left + 2, e.RowBounds.Top, Grid.RowHeadersWidth - 4, e.RowBounds.Height)
-            TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, e.InheritedRowStyle.Font, bounds, Grid.RowHeadersDefaultCellStyle.ForeColor, flags)
+            TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, If(args.Appearance.Font, Grid.Font), bounds, Grid.RowHeadersDefaultCellStyle.ForeColor, flags)
         End Sub
     End Class
 

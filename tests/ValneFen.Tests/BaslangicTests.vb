@@ -16,7 +16,15 @@ Public Class BaslangicTests
         Ana.Show()
         Dim Beklenen As New Dictionary(Of String, Type) From {
             {"Ödeme Planı Girişi", GetType(ValneFen.FrmOdemePlanGiris)},
-            {"Fatura Finans Kayıtları", GetType(ValneFen.FrmListFinFatura)}}
+            {"Fatura Finans Kayıtları", GetType(ValneFen.FrmListFinFatura)},
+            {"Faturalar", GetType(ValneFen.FrmFaturaList)},
+            {"Nakit Akış", GetType(ValneFen.FrmNakitAkis)},
+            {"Bütçe Planı", GetType(ValneFen.frm_PlanButce)},
+            {"Finans Planı", GetType(ValneFen.frm_odeme_giris)},
+            {"Finans Planı Listesi", GetType(ValneFen.frm_odeme_liste)},
+            {"Ödeme Kategorileri", GetType(ValneFen.frm_odeme_kategori)},
+            {"Toplu Finans Planı", GetType(ValneFen.FrmOdemeTopluGiris)},
+            {"Bütçe", GetType(ValneFen.FrmButce)}}
         Dim Dugmeler = Ana.Controls(0).Controls.OfType(Of Button).ToList()
         Assert.Equal(Beklenen.Keys.ToList(), Dugmeler.Select(Function(d) d.Text).ToList())
         For Each Dugme In Dugmeler
