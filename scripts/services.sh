@@ -17,8 +17,8 @@ fi
 cluster="$pgdir/cluster"
 run="$pgdir/run"
 pgbin=/usr/lib/postgresql/15/bin
-pgport=5433
-sqlport=1433
+pgport=${VALNEFEN_PGPORT:-5433}
+sqlport=${VALNEFEN_SQLPORT:-1433}
 export VALNEFEN_PG="Host=$run;Port=$pgport;Username=postgres"
 
 as_postgres() {

@@ -6,6 +6,12 @@ Public Module Ekran
     ''' <summary>Fills the session from the settings as the start does.</summary>
     Public Sub Baslat()
         ValneFen.Program.AyarlariYukle()
+        ' scripts/services.sh may run the SQL Server stand-in on another port (VALNEFEN_SQLPORT).
+        Dim Port = Environment.GetEnvironmentVariable("VALNEFEN_SQLPORT")
+        If Not String.IsNullOrEmpty(Port) Then
+            Dim Baglanti = ObredexCommon.Islemler.Command.Connection
+            Baglanti.ConnectionString = Baglanti.ConnectionString.Replace("127.0.0.1,1433", "127.0.0.1," & Port)
+        End If
     End Sub
 
     ''' <summary>Lets the form's pending events run.</summary>
