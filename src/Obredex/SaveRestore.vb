@@ -7,7 +7,8 @@ Namespace Global.ObredexCommon.Obredex.Editors
         Private ReadOnly Klasor As String
 
         Public Sub New(layoutPath As String, userCode As String)
-            Klasor = IO.Path.Combine(layoutPath, userCode)
+            ' A relative layout folder is taken from the program's folder, wherever the program was started from.
+            Klasor = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, layoutPath, userCode)
         End Sub
 
         Public Sub EventObject(view As DevExpress.XtraGrid.Views.Base.ColumnView, formName As String)

@@ -180,7 +180,7 @@ Namespace DevExpress.XtraGrid.Columns
         Private captionValue As String = ""
         Private visibleValue As Boolean
         Private visibleIndexValue As Integer = -1
-        Private widthValue As Integer = 75
+        Friend widthValue As Integer = 75
 
         Public Property View As ColumnView
         Public Property Name As String
@@ -457,13 +457,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler g.RowsRemoved, Sub(sender, e) DataChanged()
             AddHandler g.CellValueChanged, Sub(sender, e) GridControl.Footer.Invalidate()
             AddHandler g.Scroll, Sub(sender, e) GridControl.Footer.Invalidate()
-            AddHandler g.ColumnWidthChanged, Sub(sender, e) GridControl.Footer.Invalidate()
+            AddHandler g.ColumnWidthChanged, AddressOf GridColumnWidthChanged
             AddHandler g.CellFormatting, AddressOf GridCellFormatting
             AddHandler g.CellBeginEdit, AddressOf GridCellBeginEdit
             OnAttach(g)
         End Sub
 
         Friend Overridable Sub OnAttach(g As DataGridView)
+        End Sub
+
+        ''' <summary>A width the user drags stays the column's width when the columns are shown again.</summary>
+        Private Sub GridColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
+            Dim c = TryCast(e.Column.Tag, GridColumn)
+            If c IsNot Nothing Then c.widthValue = e.Column.Width
+            GridControl.Footer.Invalidate()
         End Sub
 
         Friend Overridable Function CanEdit() As Boolean
