@@ -431,8 +431,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim field = SourceField(c.FieldName)
                 Dim p = If(field Is Nothing, Nothing, props.Find(field, False))
                 Dim col As DataGridViewColumn
+                Dim buttons = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                 If p IsNot Nothing AndAlso p.PropertyType Is GetType(Boolean) Then
                     col = New DataGridViewCheckBoxColumn
+                ElseIf buttons IsNot Nothing AndAlso buttons.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor Then
+                    ' A cell that shows only the editor's button.
+                    Dim first = buttons.Buttons.FirstOrDefault(Function(b) b.Visible)
+                    col = New DataGridViewButtonColumn With {.UseColumnTextForButtonValue = True, .Text = If(first Is Nothing, "", first.DisplayText)}
                 Else
                     col = New DataGridViewTextBoxColumn
                 End If
@@ -460,6 +465,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler g.ColumnWidthChanged, Sub(sender, e) GridControl.Footer.Invalidate()
             AddHandler g.CellFormatting, AddressOf GridCellFormatting
             AddHandler g.CellBeginEdit, AddressOf GridCellBeginEdit
+            AddHandler g.CellContentClick, AddressOf GridCellContentClick
             OnAttach(g)
         End Sub
 
@@ -473,6 +479,19 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub GridCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
             If Not CanEdit() OrElse (c IsNot Nothing AndAlso Not c.OptionsColumn.AllowEdit) Then e.Cancel = True
+        End Sub
+
+        ''' <summary>A click on a button cell focuses its row and clicks the button of an editor made from the column's
+        ''' item, so the item raises ButtonClick as for an in-place editor.</summary>
+        Private Sub GridCellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then Return
+            Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim item = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit))
+            If item Is Nothing Then Return
+            FocusedRowHandle = e.RowIndex
+            Using editor = DirectCast(item.CreateEditor(), DevExpress.XtraEditors.ButtonEdit)
+                editor.PerformClick(item.Buttons.FirstOrDefault(Function(b) b.Visible))
+            End Using
         End Sub
 
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
@@ -508,7 +527,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim col = Grid.Columns(e.ColumnIndex)
             Dim c = TryCast(col.Tag, GridColumn)
             OnRowCellStyle(e.RowIndex, e.CellStyle)
-            If c Is Nothing OrElse TypeOf col Is DataGridViewCheckBoxColumn Then Return
+            If c Is Nothing OrElse TypeOf col Is DataGridViewCheckBoxColumn OrElse TypeOf col Is DataGridViewButtonColumn Then Return
             e.Value = DisplayText(c, e.RowIndex, e.Value)
             e.FormattingApplied = True
         End Sub
