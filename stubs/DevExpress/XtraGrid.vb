@@ -131,12 +131,13 @@ Namespace DevExpress.XtraGrid
             End Using
         End Sub
 
-        ''' <summary>The header texts and the displayed cell texts of a DataGridView's visible columns, in display order.</summary>
+        ''' <summary>The header texts and the displayed cell texts of a DataGridView's visible columns, in display order;
+        ''' a button cell has no value to write.</summary>
         Public Shared Function GridRows(grid As DataGridView) As List(Of String())
             Dim cols = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim rows As New List(Of String()) From {cols.Select(Function(c) c.HeaderText).ToArray()}
             For Each r As DataGridViewRow In grid.Rows
-                rows.Add(cols.Select(Function(c) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray())
+                rows.Add(cols.Select(Function(c) If(TypeOf c Is DataGridViewButtonColumn, "", Convert.ToString(r.Cells(c.Index).FormattedValue))).ToArray())
             Next
             Return rows
         End Function
