@@ -746,7 +746,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub BestFitColumns()
-            If Grid IsNot Nothing Then Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            If Grid Is Nothing Then Return
+            Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            ' The column's footer summaries fit too.
+            For Each col As DataGridViewColumn In Grid.Columns
+                Dim c = TryCast(col.Tag, GridColumn)
+                If c Is Nothing OrElse c.Summary.Count = 0 Then Continue For
+                Dim text = String.Join("  ", c.Summary.Select(Function(s) SummaryText(c, s)))
+                col.Width = Math.Max(col.Width, TextRenderer.MeasureText(text, GridControl.Footer.Font).Width + 8)
+            Next
         End Sub
 
         Public Sub ExportToXlsx(filePath As String)
