@@ -425,6 +425,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub LayoutChanged()
             Dim g = Grid
             If Not bound OrElse g Is Nothing OrElse initializing Then Return
+            ' An open cell editor is closed first, so it does not stay behind over the new columns.
+            If g.IsCurrentCellInEditMode Then g.EndEdit()
             g.Columns.Clear()
             Dim props = ListBindingHelper.GetListItemProperties(GridControl.ListSource)
             For Each c In DisplayColumns()
