@@ -247,8 +247,11 @@ Namespace DevExpress.XtraLayout
                         controlBounds = New Rectangle(inner.X, inner.Y + measured.Height + TextToControlDistance, inner.Width, Math.Max(0, inner.Height - measured.Height - TextToControlDistance))
                         top = True
                     Case "Right"
-                        captionLabel.Bounds = New Rectangle(inner.Right - width, inner.Y, width, inner.Height)
-                        controlBounds = New Rectangle(inner.X, inner.Y, Math.Max(0, inner.Width - width - TextToControlDistance), inner.Height)
+                        ' The caption follows the control, which may stop short at its MaximumSize.
+                        Dim controlWidth = Math.Max(0, inner.Width - width - TextToControlDistance)
+                        If controlValue IsNot Nothing AndAlso controlValue.MaximumSize.Width > 0 Then controlWidth = Math.Min(controlWidth, controlValue.MaximumSize.Width)
+                        captionLabel.Bounds = New Rectangle(inner.X + controlWidth + TextToControlDistance, inner.Y, width, inner.Height)
+                        controlBounds = New Rectangle(inner.X, inner.Y, controlWidth, inner.Height)
                     Case Else
                         captionLabel.Bounds = New Rectangle(inner.X, inner.Y, width, inner.Height)
                         controlBounds = New Rectangle(inner.X + width + TextToControlDistance, inner.Y, Math.Max(0, inner.Width - width - TextToControlDistance), inner.Height)
