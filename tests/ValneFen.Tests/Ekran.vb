@@ -41,7 +41,9 @@ Public Module Ekran
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
-                If Dialog Is Nothing Then Return
+                ' A dialog already answered by an earlier call is left to close, so calls made one after another
+                ' answer dialogs that come one after another.
+                If Dialog Is Nothing OrElse Dialog.DialogResult <> DialogResult.None Then Return
                 Zamanlayici.Stop()
                 Gorulen.Add(Dialog.Text)
                 Gorulen.AddRange(MetinleriTopla(Dialog))
