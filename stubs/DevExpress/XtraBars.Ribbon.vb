@@ -43,7 +43,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Private Sub RibbonShortcut(sender As Object, e As KeyEventArgs)
-            If ribbonValue IsNot Nothing Then BarManager.ClickShortcut(ribbonValue.Items, e)
+            If ribbonValue IsNot Nothing Then BarManager.ClickShortcut(sender, ribbonValue.Items, e)
         End Sub
     End Class
 

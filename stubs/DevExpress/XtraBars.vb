@@ -274,11 +274,17 @@ Namespace DevExpress.XtraBars
         End Property
 
         Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
-            ClickShortcut(Items, e)
+            ClickShortcut(sender, Items, e)
         End Sub
 
         ''' <summary>Clicks the first enabled, shown item whose shortcut is the pressed key.</summary>
-        Friend Shared Sub ClickShortcut(items As IEnumerable(Of BarItem), e As KeyEventArgs)
+        Friend Shared Sub ClickShortcut(form As Object, items As IEnumerable(Of BarItem), e As KeyEventArgs)
+            ' Escape in an open drop-down closes the drop-down, not the screen.
+            Dim active = TryCast(form, ContainerControl)?.ActiveControl
+            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            End While
+            If e.KeyData = Keys.Escape AndAlso TypeOf active Is ComboBox AndAlso DirectCast(active, ComboBox).DroppedDown Then Return
             For Each item In items
                 If item.ItemShortcut IsNot Nothing AndAlso item.ItemShortcut.Key = e.KeyData AndAlso item.Enabled AndAlso item.Visibility <> BarItemVisibility.Never Then
                     e.Handled = True
