@@ -133,7 +133,7 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>The header texts and the displayed cell texts of a DataGridView's visible columns, in display order.</summary>
         Public Shared Function GridRows(grid As DataGridView) As List(Of String())
-            Dim cols = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim cols = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible AndAlso Not TypeOf c Is DevExpress.XtraGrid.Views.Grid.RowCheckColumn).OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim rows As New List(Of String()) From {cols.Select(Function(c) c.HeaderText).ToArray()}
             For Each r As DataGridViewRow In grid.Rows
                 rows.Add(cols.Select(Function(c) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray())
@@ -426,6 +426,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim g = Grid
             If Not bound OrElse g Is Nothing OrElse initializing Then Return
             g.Columns.Clear()
+            AddLeadColumns(g)
             Dim props = ListBindingHelper.GetListItemProperties(GridControl.ListSource)
             For Each c In DisplayColumns()
                 Dim field = SourceField(c.FieldName)
@@ -465,6 +466,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overridable Sub OnAttach(g As DataGridView)
         End Sub
+
+        ''' <summary>Columns shown before the view's own columns (the check column of check-box selection).</summary>
+        Friend Overridable Sub AddLeadColumns(g As DataGridView)
+        End Sub
+
+        ''' <summary>The handles of the rows ticked in a check column; Nothing when the view selects without one.</summary>
+        Friend Overridable Function CheckedRows() As Integer()
+            Return Nothing
+        End Function
 
         Friend Overridable Function CanEdit() As Boolean
             Return True
@@ -521,6 +531,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim text As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then
                 text = ""
+            ElseIf TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
+                text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
             Else
@@ -564,7 +576,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return FormatValue(result, If(String.IsNullOrEmpty(item.DisplayFormat), "{0}", item.DisplayFormat))
         End Function
 
-        Private Function RowItem(rowHandle As Integer) As Object
+        Friend Function RowItem(rowHandle As Integer) As Object
             Dim g = Grid
             If g Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= g.Rows.Count Then Return Nothing
             Return g.Rows(rowHandle).DataBoundItem
@@ -687,10 +699,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(FocusedRowHandle, column.FieldName)
         End Function
 
-        ''' <summary>The selected rows' handles in order; the focused row when none is selected.</summary>
+        ''' <summary>The selected rows' handles in order; the focused row when none is selected. With check-box
+        ''' selection, the ticked rows only.</summary>
         Public Function GetSelectedRows() As Integer()
             Dim g = Grid
             If g Is Nothing Then Return New Integer() {}
+            Dim ticked = CheckedRows()
+            If ticked IsNot Nothing Then Return ticked
             Dim rows = g.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index).
                 Concat(g.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.RowIndex)).Distinct().OrderBy(Function(i) i).ToArray()
             If rows.Length = 0 AndAlso FocusedRowHandle >= 0 Then rows = {FocusedRowHandle}
@@ -886,8 +901,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Delegate Sub RowIndicatorCustomDrawEventHandler(sender As Object, e As RowIndicatorCustomDrawEventArgs)
 
+    ''' <summary>The check column of check-box row selection; a tick selects the row.</summary>
+    Friend Class RowCheckColumn
+        Inherits DataGridViewCheckBoxColumn
+    End Class
+
     Public Class GridView
         Inherits ColumnView
+
+        ''' <summary>The ticked rows' data items, so the ticks outlive re-sorting and rebuilt columns.</summary>
+        Private ReadOnly ticks As New HashSet(Of Object)
 
         Public ReadOnly Property OptionsView As New GridOptionsView
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
@@ -929,7 +952,63 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Overrides Sub OnAttach(g As DataGridView)
             AddHandler g.RowPostPaint, AddressOf GridRowPostPaint
+            AddHandler g.DataBindingComplete, Sub(sender, e) ShowTicks()
+            AddHandler g.CellMouseClick, AddressOf GridCellMouseClick
+            AddHandler g.ColumnHeaderMouseClick, AddressOf GridColumnHeaderMouseClick
         End Sub
+
+        Private ReadOnly Property CheckBoxSelect As Boolean
+            Get
+                Return OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
+            End Get
+        End Property
+
+        Friend Overrides Sub AddLeadColumns(g As DataGridView)
+            If Not CheckBoxSelect Then Return
+            g.Columns.Add(New RowCheckColumn With {.Name = "", .HeaderText = "", .Width = 30, .ReadOnly = True, .SortMode = DataGridViewColumnSortMode.NotSortable, .Frozen = True})
+            ShowTicks()
+        End Sub
+
+        Private Function TickKey(rowHandle As Integer) As Object
+            Dim item = RowItem(rowHandle)
+            Return If(TypeOf item Is DataRowView, DirectCast(item, DataRowView).Row, item)
+        End Function
+
+        Private Function TickColumn() As DataGridViewColumn
+            Return If(Grid Is Nothing, Nothing, Grid.Columns.OfType(Of RowCheckColumn).FirstOrDefault())
+        End Function
+
+        Private Sub ShowTicks()
+            Dim col = TickColumn()
+            If col Is Nothing Then Return
+            For Each r As DataGridViewRow In Grid.Rows
+                r.Cells(col.Index).Value = ticks.Contains(TickKey(r.Index))
+            Next
+        End Sub
+
+        ''' <summary>A click on a row's check box ticks or clears that row.</summary>
+        Private Sub GridCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim col = TickColumn()
+            If col Is Nothing OrElse e.ColumnIndex <> col.Index OrElse e.RowIndex < 0 Then Return
+            Dim key = TickKey(e.RowIndex)
+            If key Is Nothing Then Return
+            If Not ticks.Remove(key) Then ticks.Add(key)
+            Grid.Rows(e.RowIndex).Cells(col.Index).Value = ticks.Contains(key)
+        End Sub
+
+        ''' <summary>A click on the check column's header ticks every row, or clears them all when all are ticked.</summary>
+        Private Sub GridColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim col = TickColumn()
+            If col Is Nothing OrElse e.ColumnIndex <> col.Index Then Return
+            Dim all = Enumerable.Range(0, DataRowCount).Select(Function(i) TickKey(i)).ToList()
+            If all.All(Function(k) ticks.Contains(k)) Then ticks.Clear() Else ticks.UnionWith(all)
+            ShowTicks()
+        End Sub
+
+        Friend Overrides Function CheckedRows() As Integer()
+            If Not CheckBoxSelect Then Return Nothing
+            Return Enumerable.Range(0, DataRowCount).Where(Function(i) ticks.Contains(TickKey(i))).ToArray()
+        End Function
 
         Friend Overrides Sub OnRowCellStyle(rowHandle As Integer, style As DataGridViewCellStyle)
             Dim args As New RowStyleEventArgs(rowHandle, New AppearanceObject)
