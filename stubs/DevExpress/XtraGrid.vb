@@ -27,7 +27,8 @@ Namespace DevExpress.XtraGrid
             Footer = New GridFooter(Me) With {.Dock = DockStyle.Bottom, .Visible = False}
             Controls.Add(Grid)
             Controls.Add(Footer)
-            AddHandler Grid.DoubleClick, Sub(sender, e) OnDoubleClick(e)
+            ' Raised once the DataGridView has finished its own double-click work, so a handler may close the form.
+            AddHandler Grid.DoubleClick, Sub(sender, e) BeginInvoke(New Action(Sub() OnDoubleClick(e)))
             AddHandler Grid.KeyDown, Sub(sender, e) OnKeyDown(e)
         End Sub
 

@@ -144,8 +144,8 @@ Public Class OdemeListesiTests
         Assert.NotEqual(A.ToString, Giris.txtid.Text)
 
         DialogYanitla(DialogResult.OK)
-        Liste.BarButtonItem5.PerformClick()
-        Bekle()
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tablo(Liste.GridControl1), {EventArgs.Empty})
+        Bekle(300)
         Assert.Equal(A.ToString, Giris.txtid.Text)
         Assert.False(Liste.Visible)
     End Sub
