@@ -15,7 +15,7 @@ Namespace Global.ObredexForms
         Friend WithEvents btnOnizle As New Button With {.Text = "Önizle", .Dock = DockStyle.Bottom, .Height = 30}
         ''' <summary>The lines the chosen design prints.</summary>
         Friend Satirlar As DataTable
-        Friend Onizleme As PrintPreviewDialog
+        Friend Onizleme As Form
         Private ReadOnly Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
         Private Yazilan As Integer
 
@@ -44,12 +44,37 @@ Namespace Global.ObredexForms
                 Dim Belge As New PrintDocument With {.DocumentName = CStr(lstDizayn.SelectedItem)}
                 AddHandler Belge.BeginPrint, Sub() Yazilan = 0
                 AddHandler Belge.PrintPage, AddressOf SayfaYaz
-                Onizleme = New PrintPreviewDialog With {.Document = Belge, .Width = 900, .Height = 700}
+                If PrinterSettings.InstalledPrinters.Count > 0 Then
+                    Onizleme = New PrintPreviewDialog With {.Document = Belge, .Width = 900, .Height = 700}
+                Else
+                    Onizleme = SayfaOnizleme(Belge)
+                End If
                 Onizleme.Show(Me)
             Catch ex As Exception
                 Msg.Hata(ex)
             End Try
         End Sub
+
+        ''' <summary>The pages drawn on A4 sheets and shown one under another, for a machine without a printer (whose
+        ''' print preview cannot lay out pages).</summary>
+        Private Function SayfaOnizleme(belge As PrintDocument) As Form
+            Dim Pencere As New Form With {.Text = "Baskı Önizleme - " & belge.DocumentName, .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterScreen}
+            Dim Sayfalar As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+            Dim Kagit As New Rectangle(0, 0, 827, 1169)
+            Dim Sayfa As PrintPageEventArgs
+            Yazilan = 0
+            Do
+                Dim Resim As New Bitmap(Kagit.Width, Kagit.Height)
+                Using g = Graphics.FromImage(Resim)
+                    g.Clear(Color.White)
+                    Sayfa = New PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), Kagit, Nothing)
+                    SayfaYaz(belge, Sayfa)
+                End Using
+                Sayfalar.Controls.Add(New PictureBox With {.Image = Resim, .Size = Resim.Size, .Margin = New Padding(10)})
+            Loop While Sayfa.HasMorePages
+            Pencere.Controls.Add(Sayfalar)
+            Return Pencere
+        End Function
 
         Private Sub SayfaYaz(sender As Object, e As PrintPageEventArgs)
             Dim Yazi As New Font("Arial", 9)

@@ -363,6 +363,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private lastFocusedRow As Object
         Private lastRowCount As Integer
         Private dataUpdates As Integer
+        Private cellEditor As DevExpress.XtraEditors.BaseEdit
+        Private cellEditorRow As Integer
+        Private cellEditorField As String
 
         Public ReadOnly Property Columns As GridColumnCollection
 
@@ -425,6 +428,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub LayoutChanged()
             Dim g = Grid
             If Not bound OrElse g Is Nothing OrElse initializing Then Return
+            HideCellEditor(False)
             g.Columns.Clear()
             Dim props = ListBindingHelper.GetListItemProperties(GridControl.ListSource)
             For Each c In DisplayColumns()
@@ -452,6 +456,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If attachedGrid Is g Then Return
             attachedGrid = g
             AddHandler g.CurrentCellChanged, Sub(sender, e) CheckFocusedRow()
+            AddHandler g.CurrentCellChanged, Sub(sender, e) HideCellEditor(True)
+            AddHandler g.Scroll, Sub(sender, e) HideCellEditor(True)
             AddHandler g.DataBindingComplete, Sub(sender, e) DataChanged()
             AddHandler g.RowsAdded, Sub(sender, e) DataChanged()
             AddHandler g.RowsRemoved, Sub(sender, e) DataChanged()
@@ -473,6 +479,50 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub GridCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
             If Not CanEdit() OrElse (c IsNot Nothing AndAlso Not c.OptionsColumn.AllowEdit) Then e.Cancel = True
+            If Not e.Cancel AndAlso c IsNot Nothing AndAlso UsesCellEditor(c.ColumnEdit) Then
+                e.Cancel = True
+                ShowCellEditor(e.RowIndex, e.ColumnIndex, c)
+            End If
+        End Sub
+
+        ''' <summary>Whether a column edits its cells in its own editor (buttons, a list) rather than as plain text.</summary>
+        Private Shared Function UsesCellEditor(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Boolean
+            Return item IsNot Nothing AndAlso (item.GetType() Is GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) OrElse
+                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+        End Function
+
+        ''' <summary>Opens the column's editor over the cell with the cell's value; Enter or leaving it posts the value,
+        ''' Escape drops it.</summary>
+        Private Sub ShowCellEditor(rowIndex As Integer, colIndex As Integer, c As GridColumn)
+            HideCellEditor(True)
+            Dim editor = c.ColumnEdit.CreateEditor()
+            editor.EditValue = GetRowCellValue(rowIndex, c.FieldName)
+            editor.Bounds = Grid.GetCellDisplayRectangle(colIndex, rowIndex, False)
+            cellEditor = editor
+            cellEditorRow = rowIndex
+            cellEditorField = c.FieldName
+            Grid.Controls.Add(editor)
+            AddHandler editor.Leave, Sub() Grid.BeginInvoke(Sub() If cellEditor Is editor Then HideCellEditor(True))
+            AddHandler editor.KeyDown,
+                Sub(sender, e)
+                    If e.KeyCode <> Keys.Enter AndAlso e.KeyCode <> Keys.Escape Then Return
+                    e.Handled = True
+                    Grid.BeginInvoke(Sub() If cellEditor Is editor Then HideCellEditor(e.KeyCode = Keys.Enter) : Grid.Focus())
+                End Sub
+            editor.Focus()
+        End Sub
+
+        ''' <summary>Closes the cell's editor, posting its value to the cell when asked and when it changed.</summary>
+        Private Sub HideCellEditor(post As Boolean)
+            Dim editor = cellEditor
+            If editor Is Nothing Then Return
+            cellEditor = Nothing
+            If post AndAlso cellEditorRow < DataRowCount AndAlso
+               Not DevExpress.XtraEditors.Repository.RepositoryItem.SameValue(editor.EditValue, GetRowCellValue(cellEditorRow, cellEditorField)) Then
+                SetRowCellValue(cellEditorRow, cellEditorField, editor.EditValue)
+            End If
+            Grid.Controls.Remove(editor)
+            editor.Dispose()
         End Sub
 
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
@@ -521,6 +571,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim text As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then
                 text = ""
+            ElseIf TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
+                text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
             Else
@@ -586,6 +638,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim field = SourceField(fieldName)
             If item Is Nothing OrElse field Is Nothing Then Return
             TypeDescriptor.GetProperties(item).Find(field, False).SetValue(item, If(value, DBNull.Value))
+            If cellEditor IsNot Nothing AndAlso rowHandle = cellEditorRow AndAlso String.Equals(field, SourceField(cellEditorField)) Then cellEditor.EditValue = value
             Grid.InvalidateRow(rowHandle)
             GridControl.Footer.Invalidate()
         End Sub
@@ -703,6 +756,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Ends the cell edit, keeping the edited value.</summary>
         Public Sub CloseEditor()
+            HideCellEditor(True)
             If Grid IsNot Nothing AndAlso Grid.IsCurrentCellInEditMode Then Grid.EndEdit()
         End Sub
 

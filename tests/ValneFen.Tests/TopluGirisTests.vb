@@ -1,0 +1,261 @@
+Imports ValneFen
+
+Public Class TopluGirisTests
+    Implements IDisposable
+
+    Public Sub New()
+        Baslat()
+        Calistir("DELETE FROM FINPLN; DELETE FROM CARKART; DELETE FROM BANKHESAP; DELETE FROM KASAKART")
+        Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('T-C1', 'Toplu Cari Ltd')")
+        Calistir("INSERT INTO BANKHESAP (BANHESKOD, BANHESADI, BANHESBANKOD) VALUES ('T-B1', 'Toplu Banka TL', 'TB')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HepsiniKapat()
+    End Sub
+
+    ''' <summary>Answers the modal dialogs that open one after another, each with the next result.</summary>
+    Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of String)
+        Dim Gorulen As New List(Of String)
+        Dim Sira = 0
+        Dim Son As Form = Nothing
+        Dim Zamanlayici As New Timer With {.Interval = 100}
+        AddHandler Zamanlayici.Tick,
+            Sub()
+                Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f IsNot Son)
+                If Dialog Is Nothing Then Return
+                Son = Dialog
+                Dim Alan = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Gorulen.Add(If(Alan Is Nothing, Dialog.Text, CStr(Alan.GetValue(Dialog))))
+                Dialog.DialogResult = sonuclar(Sira)
+                Sira += 1
+                If Sira = sonuclar.Length Then Zamanlayici.Stop()
+            End Sub
+        Zamanlayici.Start()
+        Return Gorulen
+    End Function
+
+    ''' <summary>Picks the row with this code in the next card list that opens.</summary>
+    Private Shared Sub ListedenSec(kod As String)
+        Dim Zamanlayici As New Timer With {.Interval = 100}
+        AddHandler Zamanlayici.Tick,
+            Sub()
+                Dim Liste = Application.OpenForms.OfType(Of ObredexCommon.Obredex.Views.KartListesi).FirstOrDefault(Function(f) f.Modal)
+                If Liste Is Nothing Then Return
+                Zamanlayici.Stop()
+                Liste.txtAra.Text = kod
+                Liste.btnSec.PerformClick()
+            End Sub
+        Zamanlayici.Start()
+    End Sub
+
+    Private Shared Function Ac() As FrmOdemeTopluGiris
+        Dim Ana As New FrmAnaMenu
+        Ana.Show()
+        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Toplu Finans Planı").PerformClick()
+        Bekle()
+        Return AcikForm(Of FrmOdemeTopluGiris)()
+    End Function
+
+    Private Shared Sub Satir(f As FrmOdemeTopluGiris, r As Integer, vade As Date, tutar As Decimal, Optional aciklama As String = "")
+        f.GridViewTopluFinans.SetRowCellValue(r, "FINPLNVADETAR", vade)
+        f.GridViewTopluFinans.SetRowCellValue(r, "FINPLNTUTAR", tutar)
+        If aciklama <> "" Then f.GridViewTopluFinans.SetRowCellValue(r, "FINPLNACIKLAMA", aciklama)
+    End Sub
+
+    Private Shared Sub GrupEkle(topId As Integer, ParamArray tutarlar As Decimal())
+        For i = 0 To tutarlar.Length - 1
+            Calistir("INSERT INTO FINPLN (FINPLNTAR, FINPLNTOPID, FINPLNISLEM, FINPLNKARTTIPI, FINPLNKARTKODU, FINPLNVADETAR, FINPLNTUTAR, FINPLNACIKLAMA, FINPLNDDOVIZKODU) VALUES (@p0, @p1, 'Tahsilat', 'Cari', 'T-C1', @p2, @p3, @p4, 'TL')",
+                     New Date(2026, 5, 1), topId, New Date(2026, 5, 10 + i), tutarlar(i), "Satır " & i)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub KaydetSatirlariTekGrupOlarakYazar()
+        Dim f = Ac()
+        f.txtislemcinsi.SelectedItem = "Ödeme"
+        f.txtkartkod.Text = "T-C1"
+        f.txtaciklama.Text = "Kira"
+        Satir(f, 0, New Date(2026, 4, 10), 1500D)
+        Satir(f, 1, New Date(2026, 5, 10), 1250.5D, "Mayıs")
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", "Banka")
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTKODU", "T-B1")
+        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        Tus(f, Keys.F2)
+        Assert.Equal({"Kayıt Edilsin mi ?", "Kayıt Edildi ..."}, Gorulen)
+        Dim TopId = CInt(Calistir("SELECT MIN(FINPLNID) FROM FINPLN"))
+        Assert.Equal(TopId.ToString, f.txtid.Text)
+        Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNTOPID = @p0", TopId)))
+        Assert.Equal("Kira", Calistir("SELECT FINPLNACIKLAMA FROM FINPLN WHERE FINPLNTUTAR = 1500"))
+        Assert.Equal("T-B1", Calistir("SELECT FINPLNKARTKODU FROM FINPLN WHERE FINPLNACIKLAMA = 'Mayıs'"))
+        Assert.Equal(2 + 26, f.GridViewTopluFinans.DataRowCount)
+
+        ' Saving the loaded group again replaces its lines.
+        Satir(f, 2, New Date(2026, 6, 10), 300D)
+        Yanitla(DialogResult.OK, DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle()
+        Assert.Equal(3, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
+        Assert.Equal(3, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNTOPID = @p0", CInt(f.txtid.Text))))
+    End Sub
+
+    <Fact>
+    Public Sub BilinmeyenKartKoduHicbirSatiriKaydetmez()
+        Dim f = Ac()
+        Satir(f, 0, New Date(2026, 4, 10), 100D)
+        Satir(f, 1, New Date(2026, 5, 10), 200D)
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", "Cari")
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTKODU", "YOK-1")
+        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle(300)
+        Assert.Equal("Belirtmiş Olduğunuz Cari Kart Listede Kayıtlı Değil ...", Gorulen(1))
+        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
+        Assert.Equal("0", f.txtid.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KaydetSatirKurallariniDener()
+        Dim f = Ac()
+        Dim Gorulen = Yanitla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle()
+        Satir(f, 0, New Date(2026, 4, 10), 0D)
+        Dim Tutarsiz = Yanitla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle()
+        f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNTUTAR", 10D)
+        f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNODEMETAR", New Date(2026, 4, 11))
+        Dim Odenmemis = Yanitla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle()
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNFATVADETAR", New Date(2026, 4, 30))
+        f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNODENENTUTAR", 10D)
+        Dim VadesizFatura = Yanitla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle()
+        Assert.Equal({"Kayıt Edilecek Bilgi Bulunamadı ..."}, Gorulen)
+        Assert.Equal({"Lütfen Tutar Girişi Yapınız ..."}, Tutarsiz)
+        Assert.Equal({"Lütfen Ödeme Tutarı Giriniz ..."}, Odenmemis)
+        Assert.Equal({"Lütfen fatura vadesi girilen kalemin Vade Tarihini de belirtiniz ..."}, VadesizFatura)
+        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
+    End Sub
+
+    <Fact>
+    Public Sub GrupAcilirSilinirVeYenisiBaslar()
+        GrupEkle(9001, 100D, 200D, 300D)
+        Dim f As New FrmOdemeTopluGiris(9001)
+        f.Show()
+        Bekle()
+        Assert.Equal(3 + 26, f.GridViewTopluFinans.DataRowCount)
+        Assert.Equal("T-C1", f.txtkartkod.Text)
+        Assert.Equal("Tahsilat", f.txtislemcinsi.SelectedItem)
+        Assert.True(f.BarButtonItem3.Enabled)
+        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        f.BarButtonItem3.PerformClick()
+        Bekle()
+        Assert.Equal("Kayıt Silindi ...", Gorulen(1))
+        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
+        Assert.Equal(51, f.GridViewTopluFinans.DataRowCount)
+        Assert.False(f.BarButtonItem3.Enabled)
+
+        Satir(f, 0, New Date(2026, 4, 10), 100D)
+        Tus(f, Keys.F4)
+        Assert.Equal(51, f.GridViewTopluFinans.DataRowCount)
+        Assert.Equal("", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNTUTAR").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub SatirAraclariVeTarihUygulama()
+        Dim f = Ac()
+        Clipboard.SetText("01.03.2026" & vbTab & "150,50" & vbTab & "Kira" & vbCrLf & "02.04.2026" & vbTab & "200" & vbTab & "Elektrik" & vbCrLf)
+        f.GridViewTopluFinans.FocusedRowHandle = 2
+        f.btnDetayYapistir.PerformClick()
+        Assert.Equal(53, f.GridViewTopluFinans.DataRowCount)
+        Assert.Equal(New Date(2026, 3, 1), f.GridViewTopluFinans.GetRowCellValue(2, "FINPLNVADETAR"))
+        Assert.Equal(150.5D, CDec(f.GridViewTopluFinans.GetRowCellValue(2, "FINPLNTUTAR")))
+        Assert.Equal("Elektrik", f.GridViewTopluFinans.GetRowCellValue(3, "FINPLNACIKLAMA"))
+
+        f.GridViewTopluFinans.FocusedRowHandle = 2
+        f.btnDetaySatirEkle.PerformClick()
+        Assert.Equal(54, f.GridViewTopluFinans.DataRowCount)
+        Assert.Equal("Elektrik", f.GridViewTopluFinans.GetRowCellValue(4, "FINPLNACIKLAMA"))
+        f.GridViewTopluFinans.FocusedRowHandle = 3
+        f.btnDetaySatirSil.PerformClick()
+        Assert.Equal(53, f.GridViewTopluFinans.DataRowCount)
+
+        f.txtFaturaVadeTarihi.EditValue = New Date(2026, 6, 30)
+        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        f.txtFaturaVadeTarihi.PerformClick(f.txtFaturaVadeTarihi.Properties.Buttons(1))
+        Bekle()
+        Assert.Equal("2 adet kalemin fatura vade tarihi 30.06.2026 olarak güncellendi ...", Gorulen(1))
+        Assert.Equal(New Date(2026, 6, 30), f.GridViewTopluFinans.GetRowCellValue(3, "FINPLNFATVADETAR"))
+        Assert.Equal(DBNull.Value, f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNFATVADETAR"))
+
+        f.txttar.EditValue = Nothing
+        Dim Bos = Yanitla(DialogResult.OK)
+        f.txttar.PerformClick(f.txttar.Properties.Buttons(1))
+        Bekle()
+        Assert.Equal({"Lütfen kalemlere uygulanacak tarihini giriniz ..."}, Bos)
+    End Sub
+
+    <Fact>
+    Public Sub DosyadanSatirAlirVeDisaVerir()
+        Dim f = Ac()
+        Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "toplu-al.txt")
+        IO.File.WriteAllLines(Dosya, {"Vade Tarihi" & vbTab & "Tutar" & vbTab & "Açıklama", "15.07.2026" & vbTab & "75,25" & vbTab & "Dosyadan"})
+        f.btnDetayDisardanAl.PerformClick()
+        Dim Al = AcikForm(Of ObredexForms.FrmImports)()
+        Al.txtDosya.Text = Dosya
+        Yanitla(DialogResult.OK)
+        Al.btnAktar.PerformClick()
+        Bekle()
+        Assert.Equal(52, f.GridViewTopluFinans.DataRowCount)
+        Assert.Equal(75.25D, CDec(f.GridViewTopluFinans.GetRowCellValue(51, "FINPLNTUTAR")))
+        Assert.Equal("Dosyadan", f.GridViewTopluFinans.GetRowCellValue(51, "FINPLNACIKLAMA"))
+    End Sub
+
+    <Fact>
+    Public Sub YazdirGrubunSatirlariniOnizler()
+        GrupEkle(9002, 100D, 250.75D)
+        GrupEkle(9003, 999D)
+        Dim f As New FrmOdemeTopluGiris(9002)
+        f.Show()
+        f.btnYazdir.PerformClick()
+        Bekle()
+        Dim Dizayn = AcikForm(Of ObredexForms.FrmListDizaynTip)()
+        Dizayn.btnOnizle.PerformClick()
+        Bekle()
+        Assert.Equal(2, Dizayn.Satirlar.Rows.Count)
+        Assert.Equal(350.75D, Dizayn.Satirlar.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("FINPLNTUTAR"))))
+        Assert.True(Dizayn.Onizleme.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HucredekiKartTekEslesmedenDolar()
+        Dim f = Ac()
+        f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNKARTTIPI", "Banka")
+        f.GridViewTopluFinans.FocusedRowHandle = 0
+        f.GridViewTopluFinans.FocusedColumn = f.GridViewTopluFinans.Columns("FINPLNKARTKODU")
+        Dim Tablo1 = Tablo(f.GridControl1)
+        Tablo1.BeginEdit(True)
+        Bekle()
+        Dim Editor = f.GridControl1.Controls.OfType(Of Control).SelectMany(Function(c) c.Controls.OfType(Of DevExpress.XtraEditors.ButtonEdit)).Single()
+        ListedenSec("T-B1")
+        Editor.PerformClick(Editor.Properties.Buttons(0))
+        Bekle()
+        Assert.Equal("T-B1", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNKARTKODU"))
+        Assert.Equal("Toplu Banka TL", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNKARTUNVAN"))
+
+        f.txtcarkod.Text = "Toplu Cari"
+        Dim Enter = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Enter.Invoke(f.txtcarkod, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal("T-C1", f.txtcarkod.Text)
+        Assert.Equal("Toplu Cari Ltd", f.txtcarunvan.Text)
+
+        f.txtislemcinsi.SelectedItem = "Ödeme"
+        Assert.Equal("Ödeme Tarihi", f.GridViewTopluFinans.Columns("FINPLNODEMETAR").Caption)
+        Assert.Equal("Ödeme Tutarı", f.GridViewTopluFinans.Columns("FINPLNODENENTUTAR").Caption)
+    End Sub
+
+End Class
