@@ -351,16 +351,18 @@ Namespace DevExpress.XtraEditors
             If Strip Is Nothing Then Return
             MyBase.PropertiesChanged()
             Dim style = Properties.TextEditStyle
-            Box.Visible = style <> TextEditStyles.HideTextEditor
+            ' The box's own setting, not Visible, which reads False until the form is shown.
+            Dim showBox = style <> TextEditStyles.HideTextEditor
+            Box.Visible = showBox
             If style = TextEditStyles.DisableTextEditor Then Box.ReadOnly = True
-            Strip.Dock = If(Box.Visible, DockStyle.Right, DockStyle.Fill)
+            Strip.Dock = If(showBox, DockStyle.Right, DockStyle.Fill)
             For Each old As Control In Strip.Controls.Cast(Of Control).ToList()
                 old.Dispose()
             Next
             Dim shown = ShownButtons()
             Dim x = 0
             For Each b In shown
-                Dim w = If(Box.Visible, If(b.Width > 0, b.Width, If(b.Caption <> "", TextRenderer.MeasureText(b.Caption, Font).Width + 8, 20)), Math.Max(20, Strip.Width \ Math.Max(1, shown.Count)))
+                Dim w = If(showBox, If(b.Width > 0, b.Width, If(b.Caption <> "", TextRenderer.MeasureText(b.Caption, Font).Width + 8, 20)), Math.Max(20, Strip.Width \ Math.Max(1, shown.Count)))
                 Dim button As New EditorButtonControl With {.TabStop = False, .Tag = b, .Enabled = b.Enabled, .Margin = Padding.Empty, .Padding = Padding.Empty,
                     .Location = New Point(x, 0), .Size = New Size(w, Math.Max(Strip.Height, Height)),
                     .Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left}
@@ -375,7 +377,7 @@ Namespace DevExpress.XtraEditors
                 Strip.Controls.Add(button)
                 x += w
             Next
-            If Box.Visible Then Strip.Width = x
+            If showBox Then Strip.Width = x
         End Sub
 
         ''' <summary>Clicks a button as the user does: the drop-down button opens the drop-down, another raises ButtonClick.</summary>

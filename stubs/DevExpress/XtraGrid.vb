@@ -458,6 +458,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler g.CurrentCellChanged, Sub(sender, e) CheckFocusedRow()
             AddHandler g.CurrentCellChanged, Sub(sender, e) HideCellEditor(True)
             AddHandler g.Scroll, Sub(sender, e) HideCellEditor(True)
+            AddHandler g.KeyPress, AddressOf GridKeyPress
             AddHandler g.DataBindingComplete, Sub(sender, e) DataChanged()
             AddHandler g.RowsAdded, Sub(sender, e) DataChanged()
             AddHandler g.RowsRemoved, Sub(sender, e) DataChanged()
@@ -512,6 +513,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             editor.Focus()
         End Sub
 
+        ''' <summary>A key typed on a cell that opened its editor starts the editor's text, as typing on a text cell does.</summary>
+        Private Sub GridKeyPress(sender As Object, e As KeyPressEventArgs)
+            Dim editor = TryCast(cellEditor, DevExpress.XtraEditors.TextEdit)
+            If editor Is Nothing OrElse Char.IsControl(e.KeyChar) Then Return
+            e.Handled = True
+            editor.Text = e.KeyChar
+            editor.Box.SelectionStart = editor.Box.TextLength
+        End Sub
+
         ''' <summary>Closes the cell's editor, posting its value to the cell when asked and when it changed.</summary>
         Private Sub HideCellEditor(post As Boolean)
             Dim editor = cellEditor
@@ -521,8 +531,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                Not DevExpress.XtraEditors.Repository.RepositoryItem.SameValue(editor.EditValue, GetRowCellValue(cellEditorRow, cellEditorField)) Then
                 SetRowCellValue(cellEditorRow, cellEditorField, editor.EditValue)
             End If
+            Dim focused = editor.ContainsFocus
             Grid.Controls.Remove(editor)
             editor.Dispose()
+            If focused Then Grid.Focus()
         End Sub
 
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
@@ -571,7 +583,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim text As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then
                 text = ""
-            ElseIf TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
+            ElseIf column.ColumnEdit IsNot Nothing AndAlso column.DisplayFormat.FormatType = FormatType.None Then
                 text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
