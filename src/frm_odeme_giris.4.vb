@@ -162,6 +162,7 @@ WHERE FINPLNID='" & vid & "'"
                 tx.Commit()
                 If Baglanti.State = 1 Then Baglanti.Close()
                 Msg.Mesaj("Kayıt İşlemi Başarıyla Tamamlandı ...", False)
+                bekle = False
                 txtid.Text = vid.ToString.Trim
                 If chktekrarla.Checked = True Then
                     txttopluid.Text = vid.ToString.Trim
@@ -246,6 +247,14 @@ WHERE FINPLNID='" & vid & "'"
             End If
         Catch ex As Exception
         End Try
+    End Sub
+
+    'Ekranda değişen bilgi kayıt edilmemiş sayılır
+    Private Sub bilgi_degisti(sender As Object, e As EventArgs) Handles txttar.EditValueChanged, txtkategori.EditValueChanged, txtislemcinsi.EditValueChanged,
+        txtkarttip.EditValueChanged, txtkartkod.EditValueChanged, txtcarkod.EditValueChanged, txtvadetar.EditValueChanged, txtFaturaVadeTarihi.EditValueChanged,
+        txttutar.EditValueChanged, txtparabirimi.EditValueChanged, txtdovtur.EditValueChanged, txtaciklama.EditValueChanged,
+        txtOzkod1.EditValueChanged, txtOzkod2.EditValueChanged, txtOzkod3.EditValueChanged, chktekrarla.EditValueChanged, txttekrarsayisi.EditValueChanged
+        bekle = True
     End Sub
 
     Private Sub txtkartkod_TextChanged(sender As Object, e As EventArgs) Handles txtkartkod.TextChanged

@@ -521,6 +521,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim text As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then
                 text = ""
+            ElseIf TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
+                ' A lookup column shows the list's text for the key.
+                text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
             Else

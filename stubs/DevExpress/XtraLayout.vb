@@ -205,7 +205,7 @@ Namespace DevExpress.XtraLayout
 
         Private controlValue As Control
         Private captionLabel As Label
-        Private shownApplied As Boolean = True
+        Private shownApplied As Boolean? = Nothing
         Private enabledApplied As Boolean = True
 
         Public Property TextLocation As Locations
@@ -263,9 +263,18 @@ Namespace DevExpress.XtraLayout
             If shown Then controlValue.Bounds = controlBounds
             ' Visible and Enabled are applied only when the item's state changes, so that what the screen sets on
             ' the control itself stays.
-            If shown <> shownApplied Then
-                controlValue.Visible = shown
-                shownApplied = shown
+            If shownApplied.HasValue Then
+                If shown <> shownApplied.Value Then
+                    controlValue.Visible = shown
+                    shownApplied = shown
+                End If
+            ElseIf Not shown Then
+                controlValue.Visible = False
+                shownApplied = False
+            ElseIf owner.Visible Then
+                ' On screen the item decides: a control the designer left hidden shows with its item.
+                If Not controlValue.Visible Then controlValue.Visible = True
+                shownApplied = True
             End If
             If enabled <> enabledApplied Then
                 controlValue.Enabled = enabled
