@@ -625,6 +625,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 text = ""
             ElseIf TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase OrElse
                    (column.ColumnEdit IsNot Nothing AndAlso column.DisplayFormat.FormatType = FormatType.None) Then
+                ' A lookup column shows the list's text for the key, another editor its own text.
                 text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
