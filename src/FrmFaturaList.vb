@@ -99,7 +99,7 @@ order by FATHARSIRANO"
 
     Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         Try
-            Dim Frm As New ObredexForms.FrmExport(sender, Me.Text)
+            Dim Frm As New ObredexForms.FrmExport(GridView1, Me.Text)
             Frm.ShowDialog()
         Catch ex As Exception
             Msg.Hata(ex)

@@ -402,13 +402,20 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Next
             End If
             bound = True
-            LayoutChanged()
-            If Not Object.ReferenceEquals(g.DataSource, source) Then
-                g.DataSource = source
-                If boundList IsNot Nothing Then RemoveHandler boundList.ListChanged, AddressOf SourceListChanged
-                boundList = TryCast(ListBindingHelper.GetList(source), IBindingList)
-                If boundList IsNot Nothing Then AddHandler boundList.ListChanged, AddressOf SourceListChanged
-            End If
+            ' The columns and rows are rebuilt in steps (the grid rebinds on each column added): the
+            ' focus events wait until the new source is in place.
+            dataUpdates += 1
+            Try
+                LayoutChanged()
+                If Not Object.ReferenceEquals(g.DataSource, source) Then
+                    g.DataSource = source
+                    If boundList IsNot Nothing Then RemoveHandler boundList.ListChanged, AddressOf SourceListChanged
+                    boundList = TryCast(ListBindingHelper.GetList(source), IBindingList)
+                    If boundList IsNot Nothing Then AddHandler boundList.ListChanged, AddressOf SourceListChanged
+                End If
+            Finally
+                dataUpdates -= 1
+            End Try
             DataChanged()
         End Sub
 
@@ -491,6 +498,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub CheckFocusedRow()
+            If dataUpdates > 0 Then Return
             Dim handle = If(DataRowCount = 0, -1, FocusedRowHandle)
             Dim row = RowItem(handle)
             Dim prev = lastFocusedHandle
