@@ -282,6 +282,12 @@ Namespace DevExpress.XtraEditors
             Box.MaxLength = If(p.MaxLength > 0, p.MaxLength, 32767)
             Box.CharacterCasing = p.CharacterCasing
             Box.BorderStyle = If(p.BorderStyle = BorderStyles.NoBorder, BorderStyle.None, BorderStyle.Fixed3D)
+            ' A numeric editor that takes no null holds 0 while empty, from the start (set quietly).
+            If EditValue Is Nothing AndAlso p.IsNumeric AndAlso Not p.MaskSettings.AllowNull Then
+                p.BeginInit()
+                EditValue = 0D
+                p.EndInit()
+            End If
             If Not Box.Focused Then ShowEditValue()
             MyBase.PropertiesChanged()
         End Sub

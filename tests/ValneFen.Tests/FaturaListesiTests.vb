@@ -102,6 +102,19 @@ Public Class FaturaListesiTests
     End Sub
 
     <Fact>
+    Public Sub TarihsizNotYazilirFaturaSevnoDegismez()
+        Hazirla()
+        Dim Detay As New ValneFen.FrmFaturaDetayGiris(802)
+        Detay.Show()
+        Detay.RadioGroup1.SelectedIndex = 2
+        Detay.txtAciklama.Text = "Görüşülecek"
+        Detay.SimpleButton1.PerformClick()
+        Assert.Equal(DialogResult.OK, Detay.DialogResult)
+        Assert.Equal("2|0|Görüşülecek", Calistir("SELECT CONVERT(nvarchar, FINFATISLEMTIPI) + '|' + CONVERT(nvarchar, FINFATVADEGUN) + '|' + FINFATACIKLAMA FROM TFINFAT WHERE FINFATREFNO=802"))
+        Assert.Equal("5", Calistir("SELECT FATFISSEVNO FROM FATFIS WHERE FATFISREFNO=802").ToString)
+    End Sub
+
+    <Fact>
     Public Sub OdenecekIleriTarihiReddeder()
         Hazirla()
         Dim Detay As New ValneFen.FrmFaturaDetayGiris(802)
