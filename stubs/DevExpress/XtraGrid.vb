@@ -413,6 +413,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 LayoutChanged()
                 If Not Object.ReferenceEquals(g.DataSource, source) Then
+                    ' A new source focuses its first row afresh, so FocusedRowChanged is raised for it.
+                    lastFocusedHandle = Integer.MinValue
                     g.DataSource = source
                     If boundList IsNot Nothing Then RemoveHandler boundList.ListChanged, AddressOf SourceListChanged
                     boundList = TryCast(ListBindingHelper.GetList(source), IBindingList)

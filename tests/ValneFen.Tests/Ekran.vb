@@ -27,7 +27,14 @@ Public Module Ekran
         Return Application.OpenForms.OfType(Of T).LastOrDefault()
     End Function
 
+    Friend ReadOnly BekleyenYanitlar As New List(Of Timer)
+
     Public Sub HepsiniKapat()
+        ' A dialog answer left waiting by a test must not answer the next test's dialogs.
+        For Each Zamanlayici In BekleyenYanitlar
+            Zamanlayici.Dispose()
+        Next
+        BekleyenYanitlar.Clear()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
@@ -38,6 +45,7 @@ Public Module Ekran
     Public Function DialogYanitla(sonuc As DialogResult) As List(Of String)
         Dim Gorulen As New List(Of String)
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)

@@ -36,6 +36,7 @@ Public Class FaturaListesiTests
     ''' <summary>Runs the action on the next open form of type T (a modal dialog) from a timer.</summary>
     Private Shared Sub Dialogda(Of T As Form)(islem As Action(Of T))
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim f = AcikForm(Of T)()

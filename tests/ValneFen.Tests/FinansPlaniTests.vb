@@ -33,6 +33,7 @@ Public Class FinansPlaniTests
         Dim Sira = 0
         Dim Son As Form = Nothing
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
@@ -51,6 +52,7 @@ Public Class FinansPlaniTests
     ''' <summary>Runs the action on the next modal form of type T (a picker or a screen shown with ShowDialog).</summary>
     Private Shared Sub Modalda(Of T As Form)(eylem As Action(Of T))
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)

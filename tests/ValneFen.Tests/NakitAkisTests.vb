@@ -83,8 +83,7 @@ Public Class NakitAkisTests
 
         ' Dışa Ver writes the rows as shown to the file given in the export dialog.
         Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "nakitakis-" & Guid.NewGuid().ToString("N") & ".xlsx")
-        DisaVerYanitla(Dosya)
-        Dim Mesaj = DialogYanitla(DialogResult.OK)
+        Dim Mesaj = DisaVerYanitla(Dosya)
         Ekran.SimpleButton2.PerformClick()
         Assert.Contains("Dışa Aktarıldı: " & Dosya, Mesaj)
         Using Zip = IO.Compression.ZipFile.OpenRead(Dosya)
@@ -95,19 +94,25 @@ Public Class NakitAkisTests
         IO.File.Delete(Dosya)
     End Sub
 
-    ''' <summary>Fills the export dialog's file name when it opens and presses its Dışa Ver button.</summary>
-    Private Shared Sub DisaVerYanitla(dosya As String)
+    ''' <summary>Fills the export dialog's file name when it opens and presses its Dışa Ver button; the list gets
+    ''' what the message after the export said.</summary>
+    Private Shared Function DisaVerYanitla(dosya As String) As List(Of String)
+        Dim Mesaj As New List(Of String)
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = AcikForm(Of ObredexForms.FrmExport)()
                 If Dialog Is Nothing OrElse Not Dialog.Visible Then Return
                 Zamanlayici.Stop()
                 Dialog.Controls.OfType(Of TextBox).Single().Text = dosya
+                Dim Gorulen = DialogYanitla(DialogResult.OK)
                 Dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = "Dışa Ver").PerformClick()
+                Mesaj.AddRange(Gorulen)
             End Sub
         Zamanlayici.Start()
-    End Sub
+        Return Mesaj
+    End Function
 
     <Fact>
     Public Sub KurDosyasiOkunamazsaKurlarBosGelirVeListeleReddeder()

@@ -45,6 +45,7 @@ Public Class OdemeListesiTests
     Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of List(Of String))
         Dim Hepsi As New List(Of List(Of String)) From {DialogYanitla(sonuclar(0))}
         Dim Zamanlayici As New Timer With {.Interval = 50}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 If Hepsi.Last().Count = 0 Then Return

@@ -50,6 +50,7 @@ Public Class PlanButceTests
         Dim Metinler As New List(Of String)
         Dim Son As Form = Nothing
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)

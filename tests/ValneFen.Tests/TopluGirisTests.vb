@@ -20,6 +20,7 @@ Public Class TopluGirisTests
         Dim Sira = 0
         Dim Son As Form = Nothing
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f IsNot Son)
@@ -38,6 +39,7 @@ Public Class TopluGirisTests
     ''' <summary>Picks the row with this code in the next card list that opens.</summary>
     Private Shared Sub ListedenSec(kod As String)
         Dim Zamanlayici As New Timer With {.Interval = 100}
+        BekleyenYanitlar.Add(Zamanlayici)
         AddHandler Zamanlayici.Tick,
             Sub()
                 Dim Liste = Application.OpenForms.OfType(Of ObredexCommon.Obredex.Views.KartListesi).FirstOrDefault(Function(f) f.Modal)
