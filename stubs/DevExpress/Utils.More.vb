@@ -87,8 +87,7 @@ Namespace DevExpress.Utils.Behaviors
 
     ''' <summary>Holds the behaviours attached to controls.</summary>
     Public Class BehaviorManager
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DesignerComponent
 
         Private ReadOnly attached As New Dictionary(Of Control, Behavior())
 
@@ -96,17 +95,11 @@ Namespace DevExpress.Utils.Behaviors
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public Sub SetBehaviors(target As Control, behaviors As Behavior())
             attached(target) = behaviors
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
@@ -272,8 +265,7 @@ Namespace DevExpress.Utils.VisualEffects
 
     ''' <summary>Holds a form's badges.</summary>
     Public Class AdornerUIManager
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DesignerComponent
 
         Public ReadOnly Property Elements As New List(Of Badge)
         Public Property Owner As Control
@@ -282,13 +274,7 @@ Namespace DevExpress.Utils.VisualEffects
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            MyBase.New(container)
         End Sub
     End Class
 

@@ -68,6 +68,25 @@ Namespace DevExpress.Utils
         Inherits AppearanceObject
     End Class
 
+    ''' <summary>A component the designer may add to the form's container and sets up between BeginInit and EndInit.</summary>
+    Public MustInherit Class DesignerComponent
+        Inherits Component
+        Implements ISupportInitialize
+
+        Protected Sub New()
+        End Sub
+
+        Protected Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
 End Namespace
 
 Namespace DevExpress.Data

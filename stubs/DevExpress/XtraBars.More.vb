@@ -60,8 +60,7 @@ Namespace DevExpress.XtraBars
 
     ''' <summary>A context menu that shows its links; controls get it through RibbonControl.SetPopupContextMenu.</summary>
     Public Class PopupMenu
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Friend ReadOnly Strip As New ContextMenuStrip
 
@@ -73,13 +72,10 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overrides Sub EndInit()
             Strip.Items.Clear()
             FillMenu(ItemLinks, Strip.Items)
         End Sub
@@ -100,8 +96,7 @@ Namespace DevExpress.XtraBars
 
     ''' <summary>Holds the look shared by bars and ribbons.</summary>
     Public Class BarAndDockingController
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public ReadOnly Property PropertiesBar As New BarManagerProperties
         Public ReadOnly Property PropertiesRibbon As New RibbonProperties
@@ -110,13 +105,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            MyBase.New(container)
         End Sub
     End Class
 
@@ -126,8 +115,7 @@ Namespace DevExpress.XtraBars.Docking
 
     ''' <summary>The form's dock panel manager; the screens dock no panels, so it only holds its settings.</summary>
     Public Class DockManager
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public Property Form As Control
         Public Property MenuManager As DevExpress.Utils.Menu.IDXMenuManager
@@ -137,13 +125,7 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            MyBase.New(container)
         End Sub
     End Class
 

@@ -239,8 +239,8 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class BarManager
-        Inherits Component
-        Implements ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
+        Inherits DesignerComponent
+        Implements DevExpress.Utils.Menu.IDXMenuManager
 
         Private formValue As Control
 
@@ -256,7 +256,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub New(container As IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public Property Form As Control
@@ -294,11 +294,8 @@ Namespace DevExpress.XtraBars
             Next
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
         ''' <summary>Puts each bar's buttons into the dock control on its side, or into its standalone dock control.</summary>
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overrides Sub EndInit()
             For Each item In Items
                 item.Manager = Me
             Next

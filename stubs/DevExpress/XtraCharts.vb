@@ -124,8 +124,7 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class Series
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DesignerComponent
 
         Public Property Name As String = ""
         Public Property Label As SeriesLabelBase
@@ -140,12 +139,6 @@ Namespace DevExpress.XtraCharts
 
         Friend Sub Changed()
             If Chart IsNot Nothing Then Chart.Invalidate()
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
