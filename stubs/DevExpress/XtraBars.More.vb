@@ -174,19 +174,9 @@ Namespace DevExpress.XtraBars.Docking2010
                        isLeft As Boolean)
             Me.ImageOptions = If(imageOptions, New WindowsUIButtonImageOptions)
             Me.SuperTip = superTip
-            With Properties
-                .Caption = caption
-                .UseCaption = useCaption
-                .Image = Me.ImageOptions.Image
-                .UseImage = useImage
-                .ToolTip = If(superTip IsNot Nothing, superTip.ToString(), toolTip)
-                .Width = width
-                .Enabled = enabled
-                .Checked = checked
-                .Visible = visible
-                .Tag = tag
-                .GroupIndex = groupIndex
-            End With
+            Properties.Fill(caption, useCaption, Me.ImageOptions.Image, useImage,
+                            If(superTip IsNot Nothing, superTip.ToString(), toolTip), width, enabled, checked, visible, tag,
+                            groupIndex)
         End Sub
     End Class
 

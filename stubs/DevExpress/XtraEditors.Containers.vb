@@ -19,6 +19,23 @@ Namespace DevExpress.XtraEditors.ButtonPanel
         Public Property Checked As Boolean
         Public Property Tag As Object
         Public Property GroupIndex As Integer = -1
+
+        ''' <summary>Takes the values a button's constructor is given.</summary>
+        Friend Sub Fill(caption As String, useCaption As Boolean, image As Image, useImage As Boolean, toolTip As String,
+                        width As Integer, enabled As Boolean, checked As Boolean, visible As Boolean, tag As Object,
+                        groupIndex As Integer)
+            Me.Caption = caption
+            Me.UseCaption = useCaption
+            Me.Image = image
+            Me.UseImage = useImage
+            Me.ToolTip = toolTip
+            Me.Width = width
+            Me.Enabled = enabled
+            Me.Checked = checked
+            Me.Visible = visible
+            Me.Tag = tag
+            Me.GroupIndex = groupIndex
+        End Sub
     End Class
 
     Public Interface IBaseButton
@@ -60,19 +77,8 @@ Namespace DevExpress.XtraEditors.ButtonsPanelControl
                        style As DevExpress.XtraBars.Docking2010.ButtonStyle, toolTip As String, width As Integer,
                        enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean,
                        visible As Boolean, tag As Object, groupIndex As Integer)
-            With Properties
-                .Caption = caption
-                .UseCaption = useCaption
-                .Image = If(imageOptions IsNot Nothing, imageOptions.Image, Nothing)
-                .UseImage = useImage
-                .ToolTip = toolTip
-                .Width = width
-                .Enabled = enabled
-                .Checked = checked
-                .Visible = visible
-                .Tag = tag
-                .GroupIndex = groupIndex
-            End With
+            Properties.Fill(caption, useCaption, If(imageOptions IsNot Nothing, imageOptions.Image, Nothing), useImage, toolTip,
+                            width, enabled, checked, visible, tag, groupIndex)
         End Sub
     End Class
 
