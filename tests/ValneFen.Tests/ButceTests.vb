@@ -13,11 +13,6 @@ Public Class ButceTests
                   VALUES (0, @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 'Cari', @p8)", islem, tutar, doviz, vade, If(faturaVade, vade), kategori, unvan, odendi, unvan & " " & islem)
     End Sub
 
-    Private Shared Sub Hareket(hesap As String, tarih As Date, gc As Integer, tutar As Decimal, dovtutar As Decimal)
-        Calistir("INSERT INTO BANKAHAR (BANHARHESKOD, BANHARTAR, BANHARGCFLAG, BANHARTUTAR, BANHARDOVTUTAR) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                 hesap, tarih, gc, tutar, dovtutar)
-    End Sub
-
     ''' <summary>Plans in TL, USD and EURO on both sides in January and February 2030, and bank movements before the period.</summary>
     Private Shared Sub Veriler()
         Calistir("DELETE FROM FINPLN; DELETE FROM FINPLANKAT; DELETE FROM BANKAHAR; DELETE FROM BANKHESAP")
@@ -31,21 +26,17 @@ Public Class ButceTests
         Plan("Tahsilat", 100D, "EURO", New Date(2030, 2, 10), Satis, "Müşteri")
         Plan("Tahsilat", 9999D, "TL", New Date(2030, 1, 16), Satis, "Müşteri", odendi:=1)
         Calistir("INSERT INTO BANKHESAP (BANHESKOD, BANHESOZKOD2, BANHESOZKOD3) VALUES ('TL1', 'MVD', ''), ('EU1', 'DVZ', 'EURO'), ('US1', 'DVZ', 'USD')")
-        Hareket("TL1", New Date(2029, 12, 1), 1, 2000D, 0D)
-        Hareket("TL1", New Date(2029, 12, 15), 2, 500D, 0D)
-        Hareket("TL1", New Date(2030, 1, 1), 1, 700D, 0D)
-        Hareket("EU1", New Date(2029, 12, 2), 1, 400D, 10D)
-        Hareket("US1", New Date(2029, 12, 3), 1, 600D, 20D)
-        Hareket("US1", New Date(2029, 12, 4), 2, 150D, 5D)
+        BankaHareketi("TL1", New Date(2029, 12, 1), 1, 2000D, 0D)
+        BankaHareketi("TL1", New Date(2029, 12, 15), 2, 500D, 0D)
+        BankaHareketi("TL1", New Date(2030, 1, 1), 1, 700D, 0D)
+        BankaHareketi("EU1", New Date(2029, 12, 2), 1, 400D, 10D)
+        BankaHareketi("US1", New Date(2029, 12, 3), 1, 600D, 20D)
+        BankaHareketi("US1", New Date(2029, 12, 4), 2, 150D, 5D)
     End Sub
 
     ''' <summary>The budget as the main window opens it, for January and February 2030 at USD 30 and EUR 40.</summary>
     Private Shared Function Hesapla() As ValneFen.FrmButce
-        Dim Ana As New ValneFen.FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Bütçe").PerformClick()
-        Bekle()
-        Dim Butce = AcikForm(Of ValneFen.FrmButce)()
+        Dim Butce = AnaMenudenAc(Of ValneFen.FrmButce)("Bütçe")
         Butce.txtilktar.EditValue = New Date(2030, 1, 1)
         Butce.txtsontar.EditValue = New Date(2030, 2, 28)
         Butce.txtusd.EditValue = 30D

@@ -37,6 +37,26 @@ Public Module Ekran
     ''' title and visible texts, so a test can see what it said.</summary>
     Public Function DialogYanitla(sonuc As DialogResult) As List(Of String)
         Dim Gorulen As New List(Of String)
+        DialogBekle(sonuc,
+            Sub(Dialog)
+                Gorulen.Add(Dialog.Text)
+                Gorulen.AddRange(MetinleriTopla(Dialog))
+            End Sub)
+        Return Gorulen
+    End Function
+
+    ''' <summary>Answers the modal dialogs that come one after another, each with the next result; the returned list
+    ''' gets each one's message: a message box's text, another dialog's title.</summary>
+    Public Function MesajlariYanitla(ParamArray sonuclar As DialogResult()) As List(Of String)
+        Dim Mesajlar As New List(Of String)
+        For Each Sonuc In sonuclar
+            DialogBekle(Sonuc, Sub(Dialog) Mesajlar.Add(If(MesajMetni(Dialog), Dialog.Text)))
+        Next
+        Return Mesajlar
+    End Function
+
+    ''' <summary>Shows the next modal dialog to the action, then answers it with the result.</summary>
+    Private Sub DialogBekle(sonuc As DialogResult, gorunce As Action(Of Form))
         Dim Zamanlayici As New Timer With {.Interval = 100}
         AddHandler Zamanlayici.Tick,
             Sub()
@@ -45,18 +65,35 @@ Public Module Ekran
                 ' answer dialogs that come one after another.
                 If Dialog Is Nothing OrElse Dialog.DialogResult <> DialogResult.None Then Return
                 Zamanlayici.Stop()
-                Gorulen.Add(Dialog.Text)
-                Gorulen.AddRange(MetinleriTopla(Dialog))
+                gorunce(Dialog)
                 Dialog.DialogResult = sonuc
             End Sub
         Zamanlayici.Start()
-        Return Gorulen
+    End Sub
+
+    ''' <summary>Runs the action on the next modal form of type T (a picker or a screen shown with ShowDialog).</summary>
+    Public Sub Modalda(Of T As Form)(eylem As Action(Of T))
+        Dim Zamanlayici As New Timer With {.Interval = 100}
+        AddHandler Zamanlayici.Tick,
+            Sub()
+                Dim Dialog = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If Dialog Is Nothing Then Return
+                Zamanlayici.Stop()
+                eylem(Dialog)
+            End Sub
+        Zamanlayici.Start()
+    End Sub
+
+    ''' <summary>A message box's text; Nothing for other controls.</summary>
+    Private Function MesajMetni(c As Control) As String
+        Dim Alan = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(Alan Is Nothing, Nothing, CStr(Alan.GetValue(c)))
     End Function
 
     Private Function MetinleriTopla(c As Control) As IEnumerable(Of String)
         Dim Metinler As New List(Of String)
-        Dim Alan = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If Alan IsNot Nothing Then Metinler.Add(CStr(Alan.GetValue(c)))
+        Dim Mesaj = MesajMetni(c)
+        If Mesaj IsNot Nothing Then Metinler.Add(Mesaj)
         For Each Alt As Control In c.Controls
             If Not String.IsNullOrEmpty(Alt.Text) Then Metinler.Add(Alt.Text)
             Metinler.AddRange(MetinleriTopla(Alt))
@@ -76,6 +113,21 @@ Public Module Ekran
             End Using
         End Using
     End Function
+
+    ''' <summary>Opens a screen from the main window's entry, as a user does.</summary>
+    Public Function AnaMenudenAc(Of T As Form)(giris As String, Optional ms As Integer = 50) As T
+        Dim Ana As New ValneFen.FrmAnaMenu
+        Ana.Show()
+        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = giris).PerformClick()
+        Bekle(ms)
+        Return AcikForm(Of T)()
+    End Function
+
+    ''' <summary>Puts a movement on a bank account: gc 1 in, 2 out; the foreign currency amount beside the TL one.</summary>
+    Public Sub BankaHareketi(hesap As String, tarih As Date, gc As Integer, tutar As Decimal, dovizTutar As Decimal)
+        Calistir("INSERT INTO BANKAHAR (BANHARHESKOD, BANHARTAR, BANHARGCFLAG, BANHARTUTAR, BANHARDOVTUTAR) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                 hesap, tarih, gc, tutar, dovizTutar)
+    End Sub
 
     ''' <summary>Presses a key on the form as the keyboard does.</summary>
     Public Sub Tus(form As Form, tus As Keys)

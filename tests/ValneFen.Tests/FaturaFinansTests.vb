@@ -17,11 +17,7 @@ Public Class FaturaFinansTests
         Baslat()
         Calistir("DELETE FROM TFINFAT; DELETE FROM FATFIS")
         FaturaEkle(701, "Ödenecek")
-        Dim Ana As New ValneFen.FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Fatura Finans Kayıtları").PerformClick()
-        Bekle()
-        Dim Liste = AcikForm(Of ValneFen.FrmListFinFatura)()
+        Dim Liste = AnaMenudenAc(Of ValneFen.FrmListFinFatura)("Fatura Finans Kayıtları")
         Assert.Equal(1, Liste.GridView1.DataRowCount)
         Assert.Equal("F-701", Liste.GridView1.GetRowCellValue(0, "FATFISEVRAKNO1"))
         Assert.Equal("Ödenecek", Liste.GridView1.GetRowCellValue(0, "FINFATACIKLAMA"))

@@ -15,51 +15,13 @@ Public Class FinansPlaniTests
         Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU LIKE 'I8%'; DELETE FROM CARKART WHERE CARKOD LIKE 'I8%'; DELETE FROM CARHAR WHERE CARHARCARKOD LIKE 'I8%'; DELETE FROM AKTIVITE WHERE AKTKARTKODU LIKE 'I8%'")
         Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('I8-A1', 'Ege Gıda'), ('I8-A2', 'Ege Tekstil'), ('I8-B1', 'Marmara Lojistik')")
         kategori = CInt(Calistir("INSERT INTO FINPLANKAT (PLANKATADI) VALUES ('Kira'); SELECT SCOPE_IDENTITY()"))
-        Dim Ana As New FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Finans Planı").PerformClick()
-        Bekle()
-        Return AcikForm(Of frm_odeme_giris)()
+        Return AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
     End Function
 
     Private Shared Function PlanEkle(islem As String, kart As String, vade As Date, Optional topid As Object = Nothing) As Integer
         Return CInt(Calistir("INSERT INTO FINPLN (FINPLNFIRMA, FINPLNTAR, FINPLNTOPID, FINPLNKATEGORI, FINPLNISLEM, FINPLNKARTTIPI, FINPLNKARTKODU, FINPLNVADETAR, FINPLNTUTAR, FINPLNDDOVIZKODU, FINPLNDOVIZTURU, FINPLNODENENTUTAR, FINPLNODENDIFLAG, FINPLNTEKRARSAYISI, FINPLNTEKRARHSONU) " &
                              "VALUES (0, @p0, @p1, 1, @p2, 'Cari', @p3, @p4, 100, 'TL', '', 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", Date.Today, If(topid, 0), islem, kart, vade))
     End Function
-
-    ''' <summary>Answers the modal dialogs that open one after another, in order; returns their messages.</summary>
-    Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of String)
-        Dim Gorulen As New List(Of String)
-        Dim Sira = 0
-        Dim Son As Form = Nothing
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
-                If Dialog Is Nothing OrElse Dialog Is Son Then Return
-                Son = Dialog
-                Dim Alan = Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Gorulen.Add(If(Alan Is Nothing, Dialog.Text, CStr(Alan.GetValue(Dialog))))
-                Dialog.DialogResult = sonuclar(Sira)
-                Sira += 1
-                If Sira = sonuclar.Length Then Zamanlayici.Stop()
-            End Sub
-        Zamanlayici.Start()
-        Return Gorulen
-    End Function
-
-    ''' <summary>Runs the action on the next modal form of type T (a picker or a screen shown with ShowDialog).</summary>
-    Private Shared Sub Modalda(Of T As Form)(eylem As Action(Of T))
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Dialog = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                If Dialog Is Nothing Then Return
-                Zamanlayici.Stop()
-                eylem(Dialog)
-            End Sub
-        Zamanlayici.Start()
-    End Sub
 
     Private Shared Sub Olay(c As Control, metot As String, e As EventArgs)
         GetType(Control).GetMethod(metot, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
@@ -80,7 +42,7 @@ Public Class FinansPlaniTests
         Dim Kat As Integer
         Dim f = Ac(Kat)
         Doldur(f, Kat, "I8-B1")
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle(300)
         Dim Id = CInt(f.txtid.Text)
@@ -92,12 +54,12 @@ Public Class FinansPlaniTests
         Assert.Equal(1, f.GridView2.DataRowCount)
 
         ' Save as new writes a copy; save and new updates the loaded plan and clears the screen.
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem3.PerformClick()
         Bekle(300)
         Assert.NotEqual(Id, CInt(f.txtid.Text))
         Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='I8-B1'")))
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem2.PerformClick()
         Bekle(300)
         Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='I8-B1'")))
@@ -150,12 +112,12 @@ Public Class FinansPlaniTests
         Assert.Equal("I8-B1", f.txtkartkod.Text)
 
         f.txttutar.EditValue = 750D
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle(300)
         Assert.Equal(750D, CDec(Calistir("SELECT FINPLNTUTAR FROM FINPLN WHERE FINPLNID=@p0", Id)))
 
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.btndelete.PerformClick()
         Bekle(300)
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNID=@p0", Id)))

@@ -12,15 +12,6 @@ Public Class KategoriOzelKodTests
         HepsiniKapat()
     End Sub
 
-    ''' <summary>Opens a screen from the main window's entry, as a user does.</summary>
-    Private Shared Function AnaMenudenAc(Of T As Form)(giris As String) As T
-        Dim Ana As New FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = giris).PerformClick()
-        Bekle(200)
-        Return AcikForm(Of T)()
-    End Function
-
     Private Shared Function KategoriId(ad As String) As Object
         Return Calistir("SELECT PLANKATID FROM FINPLANKAT WHERE PLANKATADI = @p0", ad)
     End Function
@@ -51,7 +42,7 @@ Public Class KategoriOzelKodTests
     <Fact>
     Public Sub KategoriKaydedilirCiftTiklamaylaYuklenipGuncellenir()
         Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI LIKE 'J2 Kira%'")
-        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri")
+        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
         Kaydet(Ekran, "Gider", "J2 Kira")
         Dim Id = KategoriId("J2 Kira")
         Assert.NotNull(Id)
@@ -69,7 +60,7 @@ Public Class KategoriOzelKodTests
     <Fact>
     Public Sub KullanilmayanKategoriSorudanSonraSilinir()
         KategoriEkle("J2 Silinecek")
-        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri")
+        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
         SatiraCiftTikla(Ekran, "J2 Silinecek")
         Dim Soru = DialogYanitla(DialogResult.OK)
         DialogYanitla(DialogResult.OK)
@@ -85,7 +76,7 @@ Public Class KategoriOzelKodTests
         Dim Id = KategoriEkle("J2 Kullanilan")
         Calistir("INSERT INTO FINPLN (FINPLNFIRMA, FINPLNKATEGORI, FINPLNACIKLAMA) VALUES (1, @p0, 'J2 plan')", Id)
         Try
-            Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri")
+            Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
             SatiraCiftTikla(Ekran, "J2 Kullanilan")
             Dim Mesaj = DialogYanitla(DialogResult.OK)
             Ekran.btnSil.PerformClick()
@@ -100,7 +91,7 @@ Public Class KategoriOzelKodTests
     <Fact>
     Public Sub YuklenmisKategoriYokkenSilUyarir()
         KategoriEkle("J2 Duran")
-        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri")
+        Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
         Dim Mesaj = DialogYanitla(DialogResult.OK)
         Ekran.btnSil.PerformClick()
         Bekle()
@@ -111,7 +102,7 @@ Public Class KategoriOzelKodTests
     <Fact>
     Public Sub PlanGirisindenAcilanKategorilerKapanincaYeniListeyiVerir()
         Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI = 'J2 Yeni'")
-        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
+        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı", 200)
         Giris.BarButtonItem7.PerformClick()
         Bekle()
         Dim Ekran = AcikForm(Of frm_odeme_kategori)()
@@ -133,9 +124,9 @@ Public Class KategoriOzelKodTests
 
     ''' <summary>The three special-code captions of each screen: editors first, then the grid columns.</summary>
     Private Shared Function Basliklar() As String()
-        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
-        Dim Toplu = AnaMenudenAc(Of FrmOdemeTopluGiris)("Toplu Finans Planı")
-        Dim Liste = AnaMenudenAc(Of frm_odeme_liste)("Finans Planı Listesi")
+        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı", 200)
+        Dim Toplu = AnaMenudenAc(Of FrmOdemeTopluGiris)("Toplu Finans Planı", 200)
+        Dim Liste = AnaMenudenAc(Of frm_odeme_liste)("Finans Planı Listesi", 200)
         Return {Giris.itemOzkod1.Text, Giris.itemOzkod2.Text, Giris.itemOzkod3.Text,
                 Giris.GridView4.Columns("FINPLNOZKOD1").Caption, Giris.GridView4.Columns("FINPLNOZKOD3").Caption,
                 Toplu.itemOzkod1.Text, Toplu.itemOzkod2.Text, Toplu.itemOzkod3.Text, Toplu.colOzkod2.Caption,
@@ -168,8 +159,8 @@ Public Class KategoriOzelKodTests
             Dim Alan = Kod.Split(","c)
             Calistir("INSERT INTO OZELKOD (OZKODMODUL, OZKODKONU, OZKODKODU) VALUES (@p0, @p1, @p2)", CInt(Alan(0)), CInt(Alan(1)), Alan(2))
         Next
-        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
-        Dim Toplu = AnaMenudenAc(Of FrmOdemeTopluGiris)("Toplu Finans Planı")
+        Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı", 200)
+        Dim Toplu = AnaMenudenAc(Of FrmOdemeTopluGiris)("Toplu Finans Planı", 200)
         Dim Beklenen = {"P1,P2", "B1", "S1"}
         Dim Liste = Function(items As IEnumerable) String.Join(",", items.Cast(Of Object))
         Assert.Equal(Beklenen, {Liste(Giris.txtOzkod1.Properties.Items), Liste(Giris.txtOzkod2.Properties.Items), Liste(Giris.txtOzkod3.Properties.Items)})

@@ -13,11 +13,6 @@ Public Class NakitAkisTests
                  islem, vade, tutar, doviz, odendi)
     End Sub
 
-    Private Shared Sub BankaHareketi(hesap As String, tarih As Date, gc As Integer, tutar As Decimal, dovizTutar As Decimal)
-        Calistir("INSERT INTO BANKAHAR (BANHARHESKOD, BANHARTAR, BANHARGCFLAG, BANHARTUTAR, BANHARDOVTUTAR) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                 hesap, tarih, gc, tutar, dovizTutar)
-    End Sub
-
     ''' <summary>The screen as the main window opens it, with a date range and rates entered.</summary>
     Private Shared Function Ac(ilk As Date, son As Date, usd As Decimal, euro As Decimal) As ValneFen.FrmNakitAkis
         Dim Ekran As New ValneFen.FrmNakitAkis

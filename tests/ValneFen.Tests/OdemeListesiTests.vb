@@ -15,11 +15,7 @@ Public Class OdemeListesiTests
     Private Shared Function ListeAc() As ValneFen.frm_odeme_liste
         Baslat()
         Calistir("DELETE FROM FINPLN; DELETE FROM SIPFIS; IF NOT EXISTS (SELECT * FROM FINPLANKAT WHERE PLANKATADI='Kira') INSERT INTO FINPLANKAT (PLANKATADI) VALUES ('Kira')")
-        Dim Ana As New ValneFen.FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Finans Planı Listesi").PerformClick()
-        Bekle()
-        Return AcikForm(Of ValneFen.frm_odeme_liste)()
+        Return AnaMenudenAc(Of ValneFen.frm_odeme_liste)("Finans Planı Listesi")
     End Function
 
     Private Shared Sub Listele(liste As ValneFen.frm_odeme_liste, ilk As Object, son As Object, Optional durum As Integer = 0)
@@ -43,19 +39,7 @@ Public Class OdemeListesiTests
 
     ''' <summary>Answers the next modal dialogs in turn; each list gets the texts that dialog showed.</summary>
     Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of List(Of String))
-        Dim Hepsi As New List(Of List(Of String)) From {DialogYanitla(sonuclar(0))}
-        Dim Zamanlayici As New Timer With {.Interval = 50}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                If Hepsi.Last().Count = 0 Then Return
-                If Hepsi.Count = sonuclar.Length Then
-                    Zamanlayici.Stop()
-                Else
-                    Hepsi.Add(DialogYanitla(sonuclar(Hepsi.Count)))
-                End If
-            End Sub
-        Zamanlayici.Start()
-        Return Hepsi
+        Return sonuclar.Select(Function(s) DialogYanitla(s)).ToList()
     End Function
 
     Private Shared Function Deger(sql As String, id As Integer) As Object

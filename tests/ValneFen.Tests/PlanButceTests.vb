@@ -38,30 +38,7 @@ Public Class PlanButceTests
     End Sub
 
     Private Shared Function Ac() As ValneFen.frm_PlanButce
-        Dim Ana As New ValneFen.FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Bütçe Planı").PerformClick()
-        Bekle()
-        Return AcikForm(Of ValneFen.frm_PlanButce)()
-    End Function
-
-    ''' <summary>Answers the coming modal dialogs one after another; returns each message box's text.</summary>
-    Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of String)
-        Dim Metinler As New List(Of String)
-        Dim Son As Form = Nothing
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
-                If Dialog Is Nothing OrElse Dialog Is Son Then Return
-                Son = Dialog
-                Dim Alan = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Metinler.Add(If(Alan Is Nothing, Dialog.Text, CStr(Alan.GetValue(Dialog))))
-                Dialog.DialogResult = sonuclar(Metinler.Count - 1)
-                If Metinler.Count = sonuclar.Length Then Zamanlayici.Stop()
-            End Sub
-        Zamanlayici.Start()
-        Return Metinler
+        Return AnaMenudenAc(Of ValneFen.frm_PlanButce)("Bütçe Planı")
     End Function
 
     Private Shared Function Tutar(kod As String) As Object
@@ -83,7 +60,7 @@ Public Class PlanButceTests
         Ekran.barYeni.PerformClick()
         Ekran.sluHesap.EditValue = "770 01"
         Ekran.txtMiktar.Text = "1500,5"
-        Yanitla(DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK)
         Ekran.barKaydet.PerformClick()
         Bekle()
         Assert.Equal(1500.5D, CDec(Tutar("770 01")))
@@ -93,7 +70,7 @@ Public Class PlanButceTests
         Ekran.gvButcePlan.FocusedRowHandle = 0
         Ekran.sluHesap.EditValue = "770 02"
         Ekran.txtMiktar.Text = "2000"
-        Yanitla(DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK)
         Ekran.barKaydet.PerformClick()
         Bekle()
         Assert.Equal(1, Calistir("SELECT COUNT(*) FROM TF_BUTCE"))
@@ -102,20 +79,20 @@ Public Class PlanButceTests
         Ekran.barYeni.PerformClick()
         Ekran.sluHesap.EditValue = "600"
         Ekran.txtMiktar.Text = "10"
-        Yanitla(DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK)
         Ekran.barKaydet.PerformClick()
         Bekle()
         Assert.Equal(2, Ekran.gvButcePlan.DataRowCount)
 
         Ekran.gvButcePlan.FocusedRowHandle = 0
-        Dim Sorulan = Yanitla(DialogResult.OK, DialogResult.OK)
+        Dim Sorulan = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         Ekran.barSil.PerformClick()
         Bekle()
         Assert.StartsWith("Seçili bütçe kaydını", Sorulan(0))
         Assert.Null(Tutar("600"))
         Assert.Equal(1, Ekran.gvButcePlan.DataRowCount)
 
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         Ekran.barTumunuSil.PerformClick()
         Bekle()
         Assert.Equal(0, Calistir("SELECT COUNT(*) FROM TF_BUTCE"))
@@ -129,7 +106,7 @@ Public Class PlanButceTests
         Dim Ekran = Ac()
         Clipboard.SetText(String.Join(Environment.NewLine, "770 01" & vbTab & "Personel" & vbTab & "1.234,56", "999 99" & vbTab & "10",
                                       "770 02" & vbTab & "abc", "600" & vbTab & "7.500"))
-        Dim Mesajlar = Yanitla(DialogResult.OK)
+        Dim Mesajlar = MesajlariYanitla(DialogResult.OK)
         Ekran.barYapistir.PerformClick()
         Bekle()
         Assert.StartsWith("2 adet", Mesajlar.Single())
@@ -139,7 +116,7 @@ Public Class PlanButceTests
         Assert.Equal(2, Ekran.gvButcePlan.DataRowCount)
 
         Clipboard.SetText("770 01" & vbTab & "99,9")
-        Yanitla(DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK)
         Ekran.barYapistir.PerformClick()
         Bekle()
         Assert.Equal(2, Calistir("SELECT COUNT(*) FROM TF_BUTCE"))

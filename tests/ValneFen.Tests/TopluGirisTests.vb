@@ -14,47 +14,17 @@ Public Class TopluGirisTests
         HepsiniKapat()
     End Sub
 
-    ''' <summary>Answers the modal dialogs that open one after another, each with the next result.</summary>
-    Private Shared Function Yanitla(ParamArray sonuclar As DialogResult()) As List(Of String)
-        Dim Gorulen As New List(Of String)
-        Dim Sira = 0
-        Dim Son As Form = Nothing
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f IsNot Son)
-                If Dialog Is Nothing Then Return
-                Son = Dialog
-                Dim Alan = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Gorulen.Add(If(Alan Is Nothing, Dialog.Text, CStr(Alan.GetValue(Dialog))))
-                Dialog.DialogResult = sonuclar(Sira)
-                Sira += 1
-                If Sira = sonuclar.Length Then Zamanlayici.Stop()
-            End Sub
-        Zamanlayici.Start()
-        Return Gorulen
-    End Function
-
     ''' <summary>Picks the row with this code in the next card list that opens.</summary>
     Private Shared Sub ListedenSec(kod As String)
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Liste = Application.OpenForms.OfType(Of ObredexCommon.Obredex.Views.KartListesi).FirstOrDefault(Function(f) f.Modal)
-                If Liste Is Nothing Then Return
-                Zamanlayici.Stop()
+        Modalda(Of ObredexCommon.Obredex.Views.KartListesi)(
+            Sub(Liste)
                 Liste.txtAra.Text = kod
                 Liste.btnSec.PerformClick()
-            End Sub
-        Zamanlayici.Start()
+            End Sub)
     End Sub
 
     Private Shared Function Ac() As FrmOdemeTopluGiris
-        Dim Ana As New FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Toplu Finans Planı").PerformClick()
-        Bekle()
-        Return AcikForm(Of FrmOdemeTopluGiris)()
+        Return AnaMenudenAc(Of FrmOdemeTopluGiris)("Toplu Finans Planı")
     End Function
 
     Private Shared Sub Satir(f As FrmOdemeTopluGiris, r As Integer, vade As Date, tutar As Decimal, Optional aciklama As String = "")
@@ -80,7 +50,7 @@ Public Class TopluGirisTests
         Satir(f, 1, New Date(2026, 5, 10), 1250.5D, "Mayıs")
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", "Banka")
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTKODU", "T-B1")
-        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         Tus(f, Keys.F2)
         Assert.Equal({"Kayıt Edilsin mi ?", "Kayıt Edildi ..."}, Gorulen)
         Dim TopId = CInt(Calistir("SELECT MIN(FINPLNID) FROM FINPLN"))
@@ -92,7 +62,7 @@ Public Class TopluGirisTests
 
         ' Saving the loaded group again replaces its lines.
         Satir(f, 2, New Date(2026, 6, 10), 300D)
-        Yanitla(DialogResult.OK, DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle()
         Assert.Equal(3, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
@@ -106,7 +76,7 @@ Public Class TopluGirisTests
         Satir(f, 1, New Date(2026, 5, 10), 200D)
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", "Cari")
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTKODU", "YOK-1")
-        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle(300)
         Assert.Equal("Belirtmiş Olduğunuz Cari Kart Listede Kayıtlı Değil ...", Gorulen(1))
@@ -117,21 +87,21 @@ Public Class TopluGirisTests
     <Fact>
     Public Sub KaydetSatirKurallariniDener()
         Dim f = Ac()
-        Dim Gorulen = Yanitla(DialogResult.OK)
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle()
         Satir(f, 0, New Date(2026, 4, 10), 0D)
-        Dim Tutarsiz = Yanitla(DialogResult.OK)
+        Dim Tutarsiz = MesajlariYanitla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle()
         f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNTUTAR", 10D)
         f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNODEMETAR", New Date(2026, 4, 11))
-        Dim Odenmemis = Yanitla(DialogResult.OK)
+        Dim Odenmemis = MesajlariYanitla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle()
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNFATVADETAR", New Date(2026, 4, 30))
         f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNODENENTUTAR", 10D)
-        Dim VadesizFatura = Yanitla(DialogResult.OK)
+        Dim VadesizFatura = MesajlariYanitla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle()
         Assert.Equal({"Kayıt Edilecek Bilgi Bulunamadı ..."}, Gorulen)
@@ -151,7 +121,7 @@ Public Class TopluGirisTests
         Assert.Equal("T-C1", f.txtkartkod.Text)
         Assert.Equal("Tahsilat", f.txtislemcinsi.SelectedItem)
         Assert.True(f.BarButtonItem3.Enabled)
-        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem3.PerformClick()
         Bekle()
         Assert.Equal("Kayıt Silindi ...", Gorulen(1))
@@ -185,7 +155,7 @@ Public Class TopluGirisTests
         Assert.Equal(53, f.GridViewTopluFinans.DataRowCount)
 
         f.txtFaturaVadeTarihi.EditValue = New Date(2026, 6, 30)
-        Dim Gorulen = Yanitla(DialogResult.OK, DialogResult.OK)
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.txtFaturaVadeTarihi.PerformClick(f.txtFaturaVadeTarihi.Properties.Buttons(1))
         Bekle()
         Assert.Equal("2 adet kalemin fatura vade tarihi 30.06.2026 olarak güncellendi ...", Gorulen(1))
@@ -193,7 +163,7 @@ Public Class TopluGirisTests
         Assert.Equal(DBNull.Value, f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNFATVADETAR"))
 
         f.txttar.EditValue = Nothing
-        Dim Bos = Yanitla(DialogResult.OK)
+        Dim Bos = MesajlariYanitla(DialogResult.OK)
         f.txttar.PerformClick(f.txttar.Properties.Buttons(1))
         Bekle()
         Assert.Equal({"Lütfen kalemlere uygulanacak tarihini giriniz ..."}, Bos)
@@ -207,7 +177,7 @@ Public Class TopluGirisTests
         f.btnDetayDisardanAl.PerformClick()
         Dim Al = AcikForm(Of ObredexForms.FrmImports)()
         Al.txtDosya.Text = Dosya
-        Yanitla(DialogResult.OK)
+        MesajlariYanitla(DialogResult.OK)
         Al.btnAktar.PerformClick()
         Bekle()
         Assert.Equal(52, f.GridViewTopluFinans.DataRowCount)
