@@ -12,19 +12,9 @@ Public Class frm_detay_carekstre
 
     Public Sub New(cardCode As String)
         CarKod = cardCode
-        Text = "Cari Ekstre - " & cardCode
-        Size = New Size(800, 500)
-        StartPosition = FormStartPosition.CenterParent
-        ShowInTaskbar = False
+        AltPencere(Me, "Cari Ekstre - " & cardCode, New Size(800, 500))
 
-        Liste.Dock = DockStyle.Fill
-        Liste.ReadOnly = True
-        Liste.AllowUserToAddRows = False
-        Liste.AllowUserToDeleteRows = False
-        Liste.RowHeadersVisible = False
-        Liste.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        Liste.AutoGenerateColumns = False
-        Liste.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+        SaltOkunurListe(Liste)
         Liste.Columns.Add(Kolon("TARIH", "Tarih", "dd.MM.yyyy", 15))
         Liste.Columns.Add(Kolon("ACIKLAMA", "Açıklama", "", 40))
         Liste.Columns.Add(Kolon("BORC", "Borç", "n2", 15))
@@ -39,13 +29,6 @@ Public Class frm_detay_carekstre
         Controls.Add(Liste)
         Controls.Add(lblToplam)
     End Sub
-
-    Private Shared Function Kolon(alan As String, baslik As String, bicim As String, genislik As Single) As DataGridViewTextBoxColumn
-        Dim k As New DataGridViewTextBoxColumn With {.Name = alan, .DataPropertyName = alan, .HeaderText = baslik, .FillWeight = genislik}
-        k.DefaultCellStyle.Format = bicim
-        If bicim = "n2" Then k.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        Return k
-    End Function
 
     ''' <summary>Lists the card's movements in date order and adds up the balance (debit minus credit) row by row.</summary>
     Private Sub Ekstre() Handles Me.Load

@@ -21,24 +21,13 @@ Namespace Global.ObredexCrmForms
         Public Sub New(id As Integer, cardCode As String, type As Integer)
             KartKod = cardCode
             Tip = type
-            Text = "Aktiviteler - " & cardCode
-            Size = New Size(760, 560)
-            StartPosition = FormStartPosition.CenterParent
-            ShowInTaskbar = False
+            AltPencere(Me, "Aktiviteler - " & cardCode, New Size(760, 560))
 
-            Liste.Dock = DockStyle.Fill
-            Liste.ReadOnly = True
-            Liste.AllowUserToAddRows = False
-            Liste.AllowUserToDeleteRows = False
-            Liste.RowHeadersVisible = False
-            Liste.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            Liste.AutoGenerateColumns = False
-            Liste.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "AKTTAR", .DataPropertyName = "AKTTAR", .HeaderText = "Tarih", .FillWeight = 15})
-            Liste.Columns("AKTTAR").DefaultCellStyle.Format = "dd.MM.yyyy"
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "AKTKONU", .DataPropertyName = "AKTKONU", .HeaderText = "Konu", .FillWeight = 30})
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "AKTNOT", .DataPropertyName = "AKTNOT", .HeaderText = "Not", .FillWeight = 45})
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "AKTKULKOD", .DataPropertyName = "AKTKULKOD", .HeaderText = "Kullanıcı", .FillWeight = 10})
+            SaltOkunurListe(Liste)
+            Liste.Columns.Add(Kolon("AKTTAR", "Tarih", "dd.MM.yyyy", 15))
+            Liste.Columns.Add(Kolon("AKTKONU", "Konu", "", 30))
+            Liste.Columns.Add(Kolon("AKTNOT", "Not", "", 45))
+            Liste.Columns.Add(Kolon("AKTKULKOD", "Kullanıcı", "", 10))
 
             Dim giris As New Panel With {.Dock = DockStyle.Bottom, .Height = 170, .Width = ClientSize.Width}
             giris.Controls.Add(New Label With {.Text = "Tarih", .Location = New Point(10, 14), .AutoSize = True})
@@ -61,10 +50,7 @@ Namespace Global.ObredexCrmForms
             btnKaydet.Text = "Kaydet"
             btnKaydet.SetBounds(560, 134, 80, 26)
             btnKaydet.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            btnKapat.Text = "Kapat"
-            btnKapat.DialogResult = DialogResult.Cancel
-            btnKapat.SetBounds(650, 134, 80, 26)
-            btnKapat.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            KapatDugmesi(btnKapat, 650, 134)
             giris.Controls.Add(btnKaydet)
             giris.Controls.Add(btnKapat)
 

@@ -24,23 +24,13 @@ Namespace Global.ObredexCommon.Obredex.Views
             Me.Tablo = tablo
             Me.KodAlani = kodAlani
             Me.AdAlani = adAlani
-            Text = baslik
-            Size = New Size(640, 480)
-            StartPosition = FormStartPosition.CenterParent
+            AltPencere(Me, baslik, New Size(640, 480))
             MinimizeBox = False
-            ShowInTaskbar = False
 
-            Liste.Dock = DockStyle.Fill
-            Liste.ReadOnly = True
-            Liste.AllowUserToAddRows = False
-            Liste.AllowUserToDeleteRows = False
-            Liste.RowHeadersVisible = False
-            Liste.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            SaltOkunurListe(Liste)
             Liste.MultiSelect = pick
-            Liste.AutoGenerateColumns = False
-            Liste.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "KOD", .DataPropertyName = "KOD", .HeaderText = kodBaslik, .FillWeight = 35})
-            Liste.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ADI", .DataPropertyName = "ADI", .HeaderText = adBaslik, .FillWeight = 65})
+            Liste.Columns.Add(Kolon("KOD", kodBaslik, "", 35))
+            Liste.Columns.Add(Kolon("ADI", adBaslik, "", 65))
 
             Dim ust As New Panel With {.Dock = DockStyle.Top, .Height = 34, .Width = ClientSize.Width}
             ust.Controls.Add(New Label With {.Text = "Ara", .Location = New Point(8, 9), .AutoSize = True})
@@ -53,10 +43,7 @@ Namespace Global.ObredexCommon.Obredex.Views
             btnSec.Visible = pick
             btnSec.SetBounds(ClientSize.Width - 180, 8, 80, 26)
             btnSec.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            btnKapat.Text = "Kapat"
-            btnKapat.DialogResult = DialogResult.Cancel
-            btnKapat.SetBounds(ClientSize.Width - 92, 8, 80, 26)
-            btnKapat.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            KapatDugmesi(btnKapat, ClientSize.Width - 92, 8)
             alt.Controls.Add(btnSec)
             alt.Controls.Add(btnKapat)
 
