@@ -28,29 +28,16 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     End Class
 
     Public Class GridBand
-        Inherits Component
+        Inherits ViewPart
 
-        Private captionValue As String = ""
         Private visibleIndexValue As Integer = -1
 
-        Public Property View As BandedGridView
-        Public Property Name As String
         Public Property Width As Integer
         Public ReadOnly Property Columns As GridBandColumnCollection
 
         Public Sub New()
             Columns = New GridBandColumnCollection(Me)
         End Sub
-
-        Public Property Caption As String
-            Get
-                Return captionValue
-            End Get
-            Set(value As String)
-                captionValue = value
-                Changed()
-            End Set
-        End Property
 
         Public Property VisibleIndex As Integer
             Get
@@ -61,31 +48,13 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
                 Changed()
             End Set
         End Property
-
-        Friend Sub Changed()
-            If View IsNot Nothing Then View.LayoutChanged()
-        End Sub
     End Class
 
     Public Class GridBandCollection
-        Inherits System.Collections.ObjectModel.Collection(Of GridBand)
-
-        Private ReadOnly owner As BandedGridView
+        Inherits ViewPartCollection(Of GridBand)
 
         Public Sub New(owner As BandedGridView)
-            Me.owner = owner
-        End Sub
-
-        Public Sub AddRange(bands As GridBand())
-            For Each b In bands
-                Add(b)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GridBand)
-            item.View = owner
-            MyBase.InsertItem(index, item)
-            owner.LayoutChanged()
+            MyBase.New(owner)
         End Sub
     End Class
 

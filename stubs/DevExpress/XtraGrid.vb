@@ -177,15 +177,12 @@ Namespace DevExpress.XtraGrid.Columns
     End Class
 
     Public Class GridColumn
-        Inherits Component
+        Inherits ViewPart
 
-        Private captionValue As String = ""
         Private visibleValue As Boolean
         Private visibleIndexValue As Integer = -1
         Friend widthValue As Integer = 75
 
-        Public Property View As ColumnView
-        Public Property Name As String
         Public Property FieldName As String = ""
         Public Property MinWidth As Integer
         Public Property MaxWidth As Integer
@@ -197,20 +194,10 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter
         Public ReadOnly Property Summary As New List(Of GridSummaryItem)
 
-        Public Property Caption As String
-            Get
-                Return captionValue
-            End Get
-            Set(value As String)
-                captionValue = value
-                Changed()
-            End Set
-        End Property
-
         ''' <summary>The header text: the caption, or the field name when there is none.</summary>
         Public ReadOnly Property GetCaption As String
             Get
-                Return If(String.IsNullOrEmpty(captionValue), FieldName, captionValue)
+                Return If(String.IsNullOrEmpty(Caption), FieldName, Caption)
             End Get
         End Property
 
@@ -246,19 +233,13 @@ Namespace DevExpress.XtraGrid.Columns
                 Changed()
             End Set
         End Property
-
-        Private Sub Changed()
-            If View IsNot Nothing Then View.LayoutChanged()
-        End Sub
     End Class
 
     Public Class GridColumnCollection
-        Inherits System.Collections.ObjectModel.Collection(Of GridColumn)
-
-        Private ReadOnly owner As ColumnView
+        Inherits ViewPartCollection(Of GridColumn)
 
         Public Sub New(owner As ColumnView)
-            Me.owner = owner
+            MyBase.New(owner)
         End Sub
 
         Default Public Overloads ReadOnly Property Item(fieldName As String) As GridColumn
@@ -270,18 +251,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
         End Function
-
-        Public Sub AddRange(columns As GridColumn())
-            For Each c In columns
-                Add(c)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
-            item.View = owner
-            MyBase.InsertItem(index, item)
-            owner.LayoutChanged()
-        End Sub
     End Class
 
 End Namespace
