@@ -84,40 +84,11 @@ Namespace Global.ValneFen.SqlServer
                     i = If(e < 0, n, e + 2)
                 ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso nx = "'"c) Then
                     If c <> "'"c Then i += 1
-                    Dim sb As New StringBuilder
                     i += 1
-                    While i < n
-                        If sql(i) = "'"c Then
-                            If i + 1 < n AndAlso sql(i + 1) = "'"c Then
-                                sb.Append("'"c)
-                                i += 2
-                                Continue While
-                            End If
-                            Exit While
-                        End If
-                        sb.Append(sql(i))
-                        i += 1
-                    End While
-                    i += 1
-                    r.Add(New Tok(TokKind.Str, sb.ToString()))
+                    r.Add(New Tok(TokKind.Str, Quoted(sql, i, "'"c)))
                 ElseIf c = "["c OrElse c = """"c Then
-                    Dim close = If(c = "["c, "]"c, """"c)
-                    Dim sb As New StringBuilder
                     i += 1
-                    While i < n
-                        If sql(i) = close Then
-                            If i + 1 < n AndAlso sql(i + 1) = close Then
-                                sb.Append(close)
-                                i += 2
-                                Continue While
-                            End If
-                            Exit While
-                        End If
-                        sb.Append(sql(i))
-                        i += 1
-                    End While
-                    i += 1
-                    r.Add(New Tok(TokKind.Word, sb.ToString()) With {.Quoted = True})
+                    r.Add(New Tok(TokKind.Word, Quoted(sql, i, If(c = "["c, "]"c, """"c))) With {.Quoted = True})
                 ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso Char.IsDigit(nx)) Then
                     Dim s = i
                     While i < n AndAlso (Char.IsDigit(sql(i)) OrElse sql(i) = "."c) : i += 1 : End While
@@ -143,6 +114,26 @@ Namespace Global.ValneFen.SqlServer
                 End If
             End While
             Return r
+        End Function
+
+        ''' <summary>The text from i up to the closing character, a doubled one standing for itself; i is left
+        ''' after the closing character.</summary>
+        Private Function Quoted(sql As String, ByRef i As Integer, close As Char) As String
+            Dim sb As New StringBuilder
+            While i < sql.Length
+                If sql(i) = close Then
+                    If i + 1 < sql.Length AndAlso sql(i + 1) = close Then
+                        sb.Append(close)
+                        i += 2
+                        Continue While
+                    End If
+                    Exit While
+                End If
+                sb.Append(sql(i))
+                i += 1
+            End While
+            i += 1
+            Return sb.ToString()
         End Function
 
         Public Function Render(toks As List(Of Tok)) As String
