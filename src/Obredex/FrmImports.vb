@@ -6,29 +6,13 @@ Namespace Global.ObredexForms
     ''' <summary>Adds the rows of a file (an Excel sheet, or tab-separated text) to a grid view's lines. The file's
     ''' first row names the columns, by the view's captions or field names.</summary>
     Public Class FrmImports
-        Inherits Form
+        Inherits DosyaPenceresi
 
         Private ReadOnly View As DevExpress.XtraGrid.Views.Base.ColumnView
-        Friend ReadOnly txtDosya As New TextBox
-        Friend WithEvents btnSec As New Button With {.Text = "..."}
-        Friend WithEvents btnAktar As New Button With {.Text = "Aktar"}
-        Private ReadOnly btnKapat As New Button With {.Text = "Kapat", .DialogResult = DialogResult.Cancel}
-        Private ReadOnly Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
 
         Public Sub New(view As DevExpress.XtraGrid.Views.Base.ColumnView, modul As ObredexCommon.Obredex.Enums.Moduller)
+            MyBase.New("Dışarıdan Al", "Aktar")
             Me.View = view
-            Text = "Dışarıdan Al"
-            FormBorderStyle = FormBorderStyle.FixedDialog
-            StartPosition = FormStartPosition.CenterScreen
-            ClientSize = New Size(520, 90)
-            Controls.Add(New Label With {.Text = "Dosya", .Location = New Point(10, 16), .AutoSize = True})
-            txtDosya.SetBounds(60, 12, 410, 24)
-            btnSec.SetBounds(476, 11, 34, 26)
-            btnAktar.SetBounds(340, 50, 80, 28)
-            btnKapat.SetBounds(430, 50, 80, 28)
-            Controls.AddRange({txtDosya, btnSec, btnAktar, btnKapat})
-            AcceptButton = btnAktar
-            CancelButton = btnKapat
         End Sub
 
         Private Sub btnSec_Click(sender As Object, e As EventArgs) Handles btnSec.Click
