@@ -78,10 +78,7 @@ End Namespace
 Namespace DevExpress.Utils.Behaviors
 
     Public Class Behavior
-        Public ReadOnly Property SourceType As Type
-
-        Protected Sub New(sourceType As Type)
-            Me.SourceType = sourceType
+        Protected Sub New()
         End Sub
     End Class
 
@@ -90,9 +87,6 @@ Namespace DevExpress.Utils.Behaviors
         Inherits DesignerComponent
 
         Private ReadOnly attached As New Dictionary(Of Control, Behavior())
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             MyBase.New(container)
@@ -112,13 +106,12 @@ Namespace DevExpress.Utils.Behaviors.Common
 
         Public ReadOnly Property Options As Controls.SnapOptions
 
-        Private Sub New(sourceType As Type, options As Controls.SnapOptions)
-            MyBase.New(sourceType)
+        Private Sub New(options As Controls.SnapOptions)
             Me.Options = options
         End Sub
 
         Public Shared Function Create(sourceType As Type, options As Controls.SnapOptions) As Behavior
-            Return New SnapWindowBehavior(sourceType, options)
+            Return New SnapWindowBehavior(options)
         End Function
     End Class
 
@@ -269,9 +262,6 @@ Namespace DevExpress.Utils.VisualEffects
 
         Public ReadOnly Property Elements As New List(Of Badge)
         Public Property Owner As Control
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             MyBase.New(container)

@@ -18,20 +18,12 @@ Namespace DevExpress.Utils
         [Default]
         Top
         Center
-        Bottom
-    End Enum
-
-    Public Enum WordWrap
-        [Default]
-        Wrap
-        NoWrap
     End Enum
 
     Public Enum FormatType
         None
         Numeric
         DateTime
-        Custom
     End Enum
 
     Public Class FormatInfo
@@ -43,7 +35,6 @@ Namespace DevExpress.Utils
         Public Property UseFont As Boolean
         Public Property UseForeColor As Boolean
         Public Property UseBackColor As Boolean
-        Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
         Public Property UseImage As Boolean
     End Class
@@ -51,15 +42,12 @@ Namespace DevExpress.Utils
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment
         Public Property VAlignment As VertAlignment
-        Public Property WordWrap As WordWrap
     End Class
 
     Public Class AppearanceObject
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Empty
         Public Property BackColor As Color = Color.Empty
-        Public Property BackColor2 As Color = Color.Empty
-        Public Property BorderColor As Color = Color.Empty
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
     End Class
@@ -93,11 +81,7 @@ Namespace DevExpress.Data
 
     Public Enum SummaryItemType
         Sum
-        Min
-        Max
         Count
-        Average
-        Custom
         None
     End Enum
 

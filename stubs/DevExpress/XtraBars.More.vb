@@ -68,9 +68,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String
         Public Property Ribbon As Ribbon.RibbonControl
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             MyBase.New(container)
         End Sub
@@ -101,9 +98,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property PropertiesBar As New BarManagerProperties
         Public ReadOnly Property PropertiesRibbon As New RibbonProperties
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             MyBase.New(container)
         End Sub
@@ -120,9 +114,6 @@ Namespace DevExpress.XtraBars.Docking
         Public Property Form As Control
         Public Property MenuManager As DevExpress.Utils.Menu.IDXMenuManager
         Public ReadOnly Property TopZIndexControls As New List(Of String)
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             MyBase.New(container)

@@ -6,34 +6,23 @@ Namespace DevExpress.XtraBars
 
     Public Enum BarDockStyle
         None
-        Left
         Top
-        Right
         Bottom
         Standalone
     End Enum
 
     Public Enum BarCanDockStyle
         All
-        Left
-        Top
-        Right
         Bottom
-        Floating
-        Standalone
     End Enum
 
     Public Enum BarItemPaintStyle
         [Standard]
-        Caption
-        CaptionInMenu
         CaptionGlyph
     End Enum
 
     Public Enum BarLinkUserDefines
         None
-        Caption
-        Glyph
         PaintStyle
         Width
     End Enum
@@ -41,8 +30,6 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always
         Never
-        OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Class BarShortcut
@@ -57,11 +44,9 @@ Namespace DevExpress.XtraBars
         Inherits EventArgs
 
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As Object
 
-        Public Sub New(item As BarItem, link As Object)
+        Public Sub New(item As BarItem)
             Me.Item = item
-            Me.Link = link
         End Sub
     End Class
 
@@ -143,7 +128,7 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>Raises ItemClick as a click on one of the item's links does, with the ribbon or manager as sender.</summary>
         Public Sub PerformClick()
-            RaiseEvent ItemClick(If(CObj(Ribbon), If(CObj(Manager), Me)), New ItemClickEventArgs(Me, Nothing))
+            RaiseEvent ItemClick(If(CObj(Ribbon), If(CObj(Manager), Me)), New ItemClickEventArgs(Me))
         End Sub
 
         ''' <summary>A tool strip button for one link; large links (ribbon) show the large image above the caption.</summary>
@@ -252,9 +237,6 @@ Namespace DevExpress.XtraBars
         Public Property MaxItemId As Integer
         Public Property DockManager As Docking.DockManager
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             MyBase.New(container)
         End Sub
@@ -318,8 +300,6 @@ Namespace DevExpress.XtraBars
         Private Shared Function DockSideOf(style As BarDockStyle) As DockStyle
             Select Case style
                 Case BarDockStyle.Bottom : Return DockStyle.Bottom
-                Case BarDockStyle.Left : Return DockStyle.Left
-                Case BarDockStyle.Right : Return DockStyle.Right
                 Case Else : Return DockStyle.Top
             End Select
         End Function

@@ -6,17 +6,11 @@ Namespace DevExpress.XtraCharts
 
     Public Enum FillMode
         Empty
-        Solid
-        Gradient
-        Hatch
     End Enum
 
     Public Enum PieSeriesLabelPosition
         Inside
         Outside
-        TwoColumns
-        Radial
-        Tangent
     End Enum
 
     Public Class BorderOptions

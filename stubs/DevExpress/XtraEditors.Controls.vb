@@ -27,14 +27,11 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum PictureSizeMode
         Clip
-        Stretch
-        Zoom
         Squeeze
     End Enum
 
     Public Enum CameraMenuItemVisibility
         Auto
-        Always
         Never
     End Enum
 
@@ -80,8 +77,6 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class EditorButton
-        Friend Collection As EditorButtonCollection
-
         Public Property Kind As ButtonPredefines = ButtonPredefines.Ellipsis
         Public Property Caption As String = ""
         Public Property Width As Integer = -1
@@ -129,13 +124,6 @@ Namespace DevExpress.XtraEditors.Controls
             Me.ToolTipAnchor = toolTipAnchor
         End Sub
 
-        ''' <summary>The button's position in its editor's Buttons, or -1.</summary>
-        Public ReadOnly Property Index As Integer
-            Get
-                Return If(Collection Is Nothing, -1, Collection.IndexOf(Me))
-            End Get
-        End Property
-
         ''' <summary>What the button shows when it has no image: its caption or a sign of its kind.</summary>
         Friend ReadOnly Property DisplayText As String
             Get
@@ -151,11 +139,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class EditorButtonCollection
         Inherits EditorItemCollection(Of EditorButton)
-
-        Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
-            item.Collection = Me
-            MyBase.InsertItem(index, item)
-        End Sub
     End Class
 
     Public Class ButtonPressedEventArgs
@@ -179,9 +162,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Description As String = ""
         Public Property Enabled As Boolean = True
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
@@ -202,9 +182,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Alignment As HorzAlignment = HorzAlignment.Default
         Public Property SortOrder As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.None
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(fieldName As String, caption As String)
             Me.FieldName = fieldName
@@ -310,8 +287,6 @@ Namespace DevExpress.Data
 
     Public Enum ColumnSortOrder
         None
-        Ascending
-        Descending
     End Enum
 
 End Namespace

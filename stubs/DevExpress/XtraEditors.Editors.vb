@@ -18,14 +18,12 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Default]
         Horizontal
-        Vertical
         None
     End Enum
 
     Public Enum PopupFilterMode
         [Default]
         StartsWith
-        Contains
     End Enum
 
     Public MustInherit Class BaseEdit
@@ -403,7 +401,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnButtonPressed(e As ButtonPressedEventArgs)
             RaiseEvent ButtonPressed(Me, e)
-            Properties.RaiseButtonPressed(Me, e)
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
@@ -733,16 +730,6 @@ Namespace DevExpress.XtraEditors
             If IsDBNull(value) Then Return Nothing
             Return value
         End Function
-
-        ''' <summary>The value of a field of the row chosen.</summary>
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim row = LookUpProperties.FindRow(EditValue)
-            If row Is Nothing Then Return Nothing
-            For Each p As PropertyDescriptor In TypeDescriptor.GetProperties(row)
-                If String.Equals(p.Name, fieldName, StringComparison.OrdinalIgnoreCase) Then Return p.GetValue(row)
-            Next
-            Return Nothing
-        End Function
     End Class
 
     Public Class LookUpEdit
@@ -889,8 +876,7 @@ Namespace DevExpress.XtraEditors
         Friend Overrides Sub PropertiesChanged()
             If Picture Is Nothing Then Return
             Select Case Properties.SizeMode
-                Case PictureSizeMode.Stretch : Picture.SizeMode = PictureBoxSizeMode.StretchImage
-                Case PictureSizeMode.Zoom, PictureSizeMode.Squeeze : Picture.SizeMode = PictureBoxSizeMode.Zoom
+                Case PictureSizeMode.Squeeze : Picture.SizeMode = PictureBoxSizeMode.Zoom
                 Case Else : Picture.SizeMode = PictureBoxSizeMode.Normal
             End Select
             Picture.BorderStyle = If(Properties.BorderStyle = BorderStyles.NoBorder, BorderStyle.None, BorderStyle.FixedSingle)

@@ -230,7 +230,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public ReadOnly Property Buttons As New EditorButtonCollection
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
             Buttons.Owner = Me
@@ -253,10 +252,6 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>Raises ButtonClick for a button of an editor that uses these settings.</summary>
         Public Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
-        End Sub
-
-        Public Sub RaiseButtonPressed(sender As Object, e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
         End Sub
     End Class
 

@@ -153,9 +153,6 @@ Namespace DevExpress.XtraGrid
     Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(summaryType As DevExpress.Data.SummaryItemType, fieldName As String, displayFormat As String)
             Me.SummaryType = summaryType
             Me.FieldName = fieldName
@@ -280,28 +277,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-
-        Public Sub New(prevFocusedRowHandle As Integer, focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle
-            Me.FocusedRowHandle = focusedRowHandle
-        End Sub
-
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
     End Class
 
     Public Delegate Sub FocusedRowChangedEventHandler(sender As Object, e As FocusedRowChangedEventArgs)
 
     Public Class FocusedRowObjectChangedEventArgs
         Inherits EventArgs
-
-        Public Sub New(rowHandle As Integer, row As Object)
-            Me.RowHandle = rowHandle
-            Me.Row = row
-        End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Row As Object
     End Class
 
     Public Delegate Sub FocusedRowObjectChangedEventHandler(sender As Object, e As FocusedRowObjectChangedEventArgs)
@@ -309,15 +290,13 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class CustomColumnDisplayTextEventArgs
         Inherits EventArgs
 
-        Public Sub New(column As GridColumn, rowHandle As Integer, value As Object, displayText As String)
+        Public Sub New(column As GridColumn, value As Object, displayText As String)
             Me.Column = column
-            Me.RowHandle = rowHandle
             Me.Value = value
             Me.DisplayText = displayText
         End Sub
 
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Value As Object
         Public Property DisplayText As String
     End Class
@@ -578,9 +557,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prevRow = lastFocusedRow
             lastFocusedHandle = handle
             lastFocusedRow = row
-            If prev <> handle Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, handle))
+            If prev <> handle Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs)
             If prev <> handle OrElse Not Object.Equals(prevRow, row) Then
-                RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(handle, row))
+                RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs)
             End If
         End Sub
 
@@ -590,7 +569,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim c = TryCast(col.Tag, GridColumn)
             OnRowCellStyle(e.RowIndex, e.CellStyle)
             If c Is Nothing OrElse TypeOf col Is DataGridViewCheckBoxColumn OrElse TypeOf col Is DataGridViewButtonColumn Then Return
-            e.Value = DisplayText(c, e.RowIndex, e.Value)
+            e.Value = DisplayText(c, e.Value)
             e.FormattingApplied = True
         End Sub
 
@@ -598,7 +577,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ''' <summary>A cell's text: the value in the column's display format, as CustomColumnDisplayText leaves it.</summary>
-        Friend Function DisplayText(column As GridColumn, rowHandle As Integer, value As Object) As String
+        Friend Function DisplayText(column As GridColumn, value As Object) As String
             Dim text As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then
                 text = ""
@@ -611,7 +590,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Else
                 text = Convert.ToString(value)
             End If
-            Dim args As New CustomColumnDisplayTextEventArgs(column, rowHandle, value, text)
+            Dim args As New CustomColumnDisplayTextEventArgs(column, value, text)
             RaiseEvent CustomColumnDisplayText(Me, args)
             Return args.DisplayText
         End Function
@@ -638,12 +617,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     result = DataRowCount
                 Case DevExpress.Data.SummaryItemType.Sum
                     result = values.Sum(Function(v) Convert.ToDecimal(v))
-                Case DevExpress.Data.SummaryItemType.Average
-                    If values.Count > 0 Then result = values.Average(Function(v) Convert.ToDecimal(v))
-                Case DevExpress.Data.SummaryItemType.Min
-                    If values.Count > 0 Then result = values.Min()
-                Case DevExpress.Data.SummaryItemType.Max
-                    If values.Count > 0 Then result = values.Max()
             End Select
             If result Is Nothing Then Return ""
             Return FormatValue(result, If(String.IsNullOrEmpty(item.DisplayFormat), "{0}", item.DisplayFormat))
@@ -679,11 +652,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
             SetRowCellValue(FocusedRowHandle, fieldName, value)
         End Sub
-
-        Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Dim v = TryCast(RowItem(rowHandle), DataRowView)
-            Return If(v Is Nothing, Nothing, v.Row)
-        End Function
 
         ''' <summary>The row's position in the data source (a table's row index for a DataTable).</summary>
         Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
@@ -879,12 +847,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(Grid Is Nothing, 0, Grid.Rows.Count)
             End Get
         End Property
-
-        Public ReadOnly Property RowCount As Integer
-            Get
-                Return DataRowCount
-            End Get
-        End Property
     End Class
 
 End Namespace
@@ -893,7 +855,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum GridMultiSelectMode
         RowSelect
-        CellSelect
         CheckBoxRowSelect
     End Enum
 
@@ -943,7 +904,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class GridViewAppearances
         Public ReadOnly Property HeaderPanel As New AppearanceObject
-        Public ReadOnly Property FooterPanel As New AppearanceObject
         Public ReadOnly Property Row As New AppearanceObject
         Public ReadOnly Property EvenRow As New AppearanceObject
         Public ReadOnly Property FocusedRow As New AppearanceObject

@@ -34,13 +34,10 @@ Namespace DevExpress.XtraLayout.Utils
     Public Enum LayoutVisibility
         Always
         Never
-        OnlyInCustomization
-        OnlyInRuntime
     End Enum
 
     Public Enum LayoutMode
         Regular
-        Flow
         Table
     End Enum
 
@@ -56,7 +53,6 @@ Namespace DevExpress.XtraLayout
 
     Public Enum SizeConstraintsType
         [Default]
-        SupportHorzAlignment
         Custom
     End Enum
 

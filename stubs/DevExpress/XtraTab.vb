@@ -45,15 +45,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
             If pendingPage IsNot Nothing AndAlso e.Control Is pendingPage Then SelectedTabPage = pendingPage
