@@ -293,12 +293,6 @@ Namespace Global.ValneFen.SqlServer
         ' Turkish_CI_AS: the client encodes varchar parameters with its code page (1254).
         Public Shared ReadOnly Collation As Byte() = {&H1F, &H4, &HD0, &H0, &H0}
 
-        Public ReadOnly Property Length As Long
-            Get
-                Return _ms.Length
-            End Get
-        End Property
-
         Public Function ToArray() As Byte()
             Return _ms.ToArray()
         End Function
