@@ -7,7 +7,7 @@ Public Class OdemeListesiTests
 
     Private Shared Function PlanEkle(vade As Date, tutar As Decimal, odendi As Boolean, Optional topId As Integer = 0) As Integer
         Return CInt(Calistir("INSERT INTO FINPLN (FINPLNFIRMA, FINPLNTAR, FINPLNTOPID, FINPLNKATEGORI, FINPLNISLEM, FINPLNKARTTIPI, FINPLNKARTKODU, FINPLNKARTUNVAN, FINPLNVADETAR, FINPLNTUTAR, FINPLNDDOVIZKODU, FINPLNDOVIZTURU, FINPLNODEMETAR, FINPLNODENENTUTAR, FINPLNODENDIFLAG, FINPLNKAYNAK, FINPLNKAYNAKID, FINPLNTEKRARSAYISI, FINPLNTEKRARHSONU) " &
-            "VALUES (0, @p0, @p1, (SELECT MIN(PLANKATID) FROM FINPLANKAT), 'Ödeme', 'Cari', 'C1', 'Cari Bir', @p0, @p2, 'TL', 'TL', @p3, @p4, @p5, 1, @p6, 0, 0); SELECT SCOPE_IDENTITY()",
+            "VALUES (0, @p0, @p1, (SELECT MIN(PLANKATID) FROM FINPLANKAT WHERE PLANKATADI='Kira'), 'Ödeme', 'Cari', 'C1', 'Cari Bir', @p0, @p2, 'TL', 'TL', @p3, @p4, @p5, 1, @p6, 0, 0); SELECT SCOPE_IDENTITY()",
             vade, topId, tutar, If(odendi, vade, New Date(1900, 1, 1)), If(odendi, tutar, 0D), odendi, CInt(tutar)))
     End Function
 
