@@ -249,7 +249,7 @@ WHERE FINPLNID='" & vid & "'"
         End Try
     End Sub
 
-    'Ekranda değişen bilgi kayıt edilmemiş sayılır
+    ' Input changed on the screen counts as unsaved until it is saved.
     Private Sub bilgi_degisti(sender As Object, e As EventArgs) Handles txttar.EditValueChanged, txtkategori.EditValueChanged, txtislemcinsi.EditValueChanged,
         txtkarttip.EditValueChanged, txtkartkod.EditValueChanged, txtcarkod.EditValueChanged, txtvadetar.EditValueChanged, txtFaturaVadeTarihi.EditValueChanged,
         txttutar.EditValueChanged, txtparabirimi.EditValueChanged, txtdovtur.EditValueChanged, txtaciklama.EditValueChanged,
