@@ -10,7 +10,11 @@ Public Class FrmAnaMenu
         New KeyValuePair(Of String, Func(Of Form))("Faturalar", Function() New FrmFaturaList(Islemler.KulKod)),
         New KeyValuePair(Of String, Func(Of Form))("Nakit Akış", Function() New FrmNakitAkis),
         New KeyValuePair(Of String, Func(Of Form))("Bütçe Planı", Function() New frm_PlanButce),
-        New KeyValuePair(Of String, Func(Of Form))("Finans Planı", Function() New frm_odeme_giris),
+        New KeyValuePair(Of String, Func(Of Form))("Finans Planı", Function()
+                                                                      Dim Plan As New frm_odeme_giris
+                                                                      Plan.yeni_plan()
+                                                                      Return Plan
+                                                                  End Function),
         New KeyValuePair(Of String, Func(Of Form))("Finans Planı Listesi", Function() New frm_odeme_liste),
         New KeyValuePair(Of String, Func(Of Form))("Ödeme Kategorileri", Function() New frm_odeme_kategori),
         New KeyValuePair(Of String, Func(Of Form))("Toplu Finans Planı", Function() New FrmOdemeTopluGiris(0)),

@@ -29,7 +29,6 @@ Public Class FinansPlaniTests
     End Sub
 
     Private Shared Sub Doldur(f As frm_odeme_giris, kategori As Integer, kart As String)
-        f.txttar.EditValue = Date.Today
         f.txtkategori.EditValue = kategori
         f.txtkartkod.Text = kart
         f.txtvadetar.EditValue = New Date(2031, 3, 14)
@@ -47,6 +46,7 @@ Public Class FinansPlaniTests
         Bekle(300)
         Dim Id = CInt(f.txtid.Text)
         Assert.Equal(2500.5D, CDec(Calistir("SELECT FINPLNTUTAR FROM FINPLN WHERE FINPLNID=@p0", Id)))
+        Assert.Equal(Date.Today, Calistir("SELECT FINPLNTAR FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal("Ödeme", Calistir("SELECT FINPLNISLEM FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal(New Date(1900, 1, 1), Calistir("SELECT FINPLNODEMETAR FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal(False, Calistir("SELECT FINPLNODENDIFLAG FROM FINPLN WHERE FINPLNID=@p0", Id))
