@@ -492,7 +492,6 @@ Namespace DevExpress.XtraEditors
                     drop.Close()
                     EditValue = e.Start.Date
                 End Sub
-            AddHandler drop.Closed, Sub() drop.Dispose()
             drop.Show(Me, New Point(0, Height))
         End Sub
     End Class
@@ -929,7 +928,6 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Function IndexOfValue(value As Object) As Integer
-            If value Is Nothing Then Return -1
             For i = 0 To Properties.Items.Count - 1
                 If RepositoryItem.SameValue(Properties.Items(i).Value, value) Then Return i
             Next

@@ -473,7 +473,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Whether a column edits its cells in its own editor (buttons, a list) rather than as plain text.</summary>
         Private Shared Function UsesCellEditor(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Boolean
             Return item IsNot Nothing AndAlso (item.GetType() Is GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) OrElse
-                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase OrElse
+                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemComboBox OrElse
+                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemDateEdit)
         End Function
 
         ''' <summary>Opens the column's editor over the cell with the cell's value; Enter or leaving it posts the value,
@@ -587,6 +589,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 text = column.ColumnEdit.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None AndAlso column.DisplayFormat.FormatString <> "" Then
                 text = FormatValue(value, column.DisplayFormat.FormatString)
+            ElseIf TypeOf value Is Date Then
+                text = CDate(value).ToShortDateString()
             Else
                 text = Convert.ToString(value)
             End If

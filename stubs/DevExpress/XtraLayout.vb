@@ -215,6 +215,8 @@ Namespace DevExpress.XtraLayout
             End Get
             Set(value As Control)
                 controlValue = value
+                ' A control whose item is hidden stays hidden, whatever the screen sets on it.
+                If value IsNot Nothing Then AddHandler value.VisibleChanged, Sub(s, e) If shownApplied = False Then value.Visible = False
                 Changed()
             End Set
         End Property
@@ -264,8 +266,8 @@ Namespace DevExpress.XtraLayout
             ' the control itself stays.
             If shownApplied.HasValue Then
                 If shown <> shownApplied.Value Then
-                    controlValue.Visible = shown
                     shownApplied = shown
+                    controlValue.Visible = shown
                 End If
             ElseIf Not shown Then
                 controlValue.Visible = False
