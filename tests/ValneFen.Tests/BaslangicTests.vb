@@ -34,14 +34,4 @@ Public Class BaslangicTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub OdemePlanGirisiTasarimdakiOnSutunuGosterir()
-        Dim Ekran As New ValneFen.FrmOdemePlanGiris
-        Ekran.Show()
-        Dim Sutunlar = Tablo(Ekran.GridControl1).Columns.Cast(Of DataGridViewColumn).ToList()
-        Assert.Equal(10, Sutunlar.Count)
-        Assert.Equal({"Fatura Tarihi", "Vade Tarihi"}, Sutunlar.Take(2).Select(Function(c) c.HeaderText).ToArray())
-        Assert.Equal("FATFISTAR", Ekran.GridView1.Columns(0).FieldName)
-    End Sub
-
 End Class

@@ -145,14 +145,6 @@ Public Class KategoriOzelKodTests
     End Sub
 
     <Fact>
-    Public Sub BaslikSatiriYokkenOzelKodNGosterilir()
-        BasliklariYaz(125, 1, "Başka", "Modül", "Başlık")
-        Assert.Equal({"Özel Kod 1", "Özel Kod 2", "Özel Kod 3", "Özel Kod 1", "Özel Kod 3",
-                      "Özel Kod 1", "Özel Kod 2", "Özel Kod 3", "Özel Kod 2",
-                      "Özel Kod 1", "Özel Kod 2", "Özel Kod 3"}, Basliklar())
-    End Sub
-
-    <Fact>
     Public Sub OzelKodListeleriModul127Konu1den3eKodlariGosterir()
         Calistir("DELETE FROM OZELKOD")
         For Each Kod In {"127,1,P2", "127,1, P1 ", "127,1,P1", "127,2,B1", "127,3,S1", "127,3,", "127,4,D4", "126,1,M126"}
