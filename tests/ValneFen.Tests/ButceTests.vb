@@ -1,5 +1,3 @@
-Imports DocumentFormat.OpenXml.Packaging
-
 Public Class ButceTests
     Implements IDisposable
 
@@ -144,18 +142,14 @@ Public Class ButceTests
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Pivot, {EventArgs.Empty})
         Bekle()
         Dim Disa = AcikForm(Of ObredexForms.FrmExport)()
-        Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "butce-odeme.xlsx")
+        Dim Dosya = GeciciXlsx()
         Disa.txtDosya.Text = Dosya
         DialogYanitla(DialogResult.OK)
         Disa.btnAktar.PerformClick()
-        Bekle()
-        Using Belge = SpreadsheetDocument.Open(Dosya, False)
-            Dim Satirlar = Belge.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Row)().
-                Select(Function(r) r.Elements(Of DocumentFormat.OpenXml.Spreadsheet.Cell)().Select(Function(c) c.InnerText).ToList()).ToList()
-            Dim Toplam = Satirlar(0).IndexOf("Grand Total | Tutar")
-            Assert.Equal("6.000,00", Satirlar.Single(Function(r) r(0) = "2030-01")(Toplam))
-            Assert.Equal("8.000,00", Satirlar.Single(Function(r) r(0) = "Grand Total")(Toplam))
-        End Using
+        Dim Satirlar = XlsxSatirlari(Dosya)
+        Dim Toplam = Array.IndexOf(Satirlar(0), "Grand Total | Tutar")
+        Assert.Equal("6.000,00", Satirlar.Single(Function(r) r(0) = "2030-01")(Toplam))
+        Assert.Equal("8.000,00", Satirlar.Single(Function(r) r(0) = "Grand Total")(Toplam))
     End Sub
 
 End Class

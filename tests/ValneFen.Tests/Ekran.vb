@@ -145,6 +145,31 @@ Public Module Ekran
         Bekle()
     End Sub
 
+    ''' <summary>Gives the next export dialog shown with ShowDialog the file and presses its Dışa Ver button,
+    ''' answering the message after it.</summary>
+    Public Sub DisaVerYanitla(dosya As String)
+        Modalda(Of ObredexForms.FrmExport)(
+            Sub(Dialog)
+                Dialog.txtDosya.Text = dosya
+                DialogYanitla(DialogResult.OK)
+                Dialog.btnAktar.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>The cell texts of each row of an .xlsx file's first sheet; the file is deleted after reading.</summary>
+    Public Function XlsxSatirlari(dosya As String) As List(Of String())
+        Using Belge = DocumentFormat.OpenXml.Packaging.SpreadsheetDocument.Open(dosya, False)
+            XlsxSatirlari = Belge.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Row)().
+                Select(Function(r) r.Elements(Of DocumentFormat.OpenXml.Spreadsheet.Cell)().Select(Function(c) c.InnerText).ToArray()).ToList()
+        End Using
+        IO.File.Delete(dosya)
+    End Function
+
+    ''' <summary>A new file name for an export in the temporary folder.</summary>
+    Public Function GeciciXlsx() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "valnefen-" & Guid.NewGuid.ToString("N") & ".xlsx")
+    End Function
+
     ''' <summary>The DataGridView that a grid control shows its view in.</summary>
     Public Function Tablo(grid As DevExpress.XtraGrid.GridControl) As DataGridView
         Return grid.Controls.OfType(Of DataGridView).Single()

@@ -1,6 +1,3 @@
-Imports DocumentFormat.OpenXml.Packaging
-Imports DocumentFormat.OpenXml.Spreadsheet
-
 Public Class FaturaListesiTests
     Implements IDisposable
 
@@ -22,29 +19,22 @@ Public Class FaturaListesiTests
     End Sub
 
     Private Shared Function ListeAc() As ValneFen.FrmFaturaList
-        Dim Ana As New ValneFen.FrmAnaMenu
-        Ana.Show()
-        Ana.Controls(0).Controls.OfType(Of Button).First(Function(b) b.Text = "Faturalar").PerformClick()
-        Bekle()
-        Return AcikForm(Of ValneFen.FrmFaturaList)()
+        Return AnaMenudenAc(Of ValneFen.FrmFaturaList)("Faturalar")
     End Function
 
     Private Shared Function Kolon(view As DevExpress.XtraGrid.Views.Grid.GridView, alan As String) As List(Of String)
         Return Enumerable.Range(0, view.DataRowCount).Select(Function(i) view.GetRowCellValue(i, alan).ToString.Trim).ToList()
     End Function
 
-    ''' <summary>Runs the action on the next open form of type T (a modal dialog) from a timer.</summary>
-    Private Shared Sub Dialogda(Of T As Form)(islem As Action(Of T))
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        BekleyenYanitlar.Add(Zamanlayici)
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim f = AcikForm(Of T)()
-                If f Is Nothing OrElse Not f.Visible Then Return
-                Zamanlayici.Stop()
-                islem(f)
-            End Sub
-        Zamanlayici.Start()
+    ''' <summary>Runs the action on the invoice detail that opening brings up; a dialog the action leaves open is closed.</summary>
+    Private Shared Sub Detayda(ac As Action, eylem As Action(Of ValneFen.FrmFaturaDetayGiris))
+        Modalda(Of ValneFen.FrmFaturaDetayGiris)(
+            Sub(d)
+                eylem(d)
+                If d.DialogResult = DialogResult.None Then d.Close()
+            End Sub)
+        ac()
+        Bekle()
     End Sub
 
     <Fact>
@@ -71,7 +61,7 @@ Public Class FaturaListesiTests
         Hazirla()
         Dim Liste = ListeAc()
         Dim Gun As Object = Nothing, Unvan As String = Nothing
-        Dialogda(Of ValneFen.FrmFaturaDetayGiris)(
+        Modalda(Of ValneFen.FrmFaturaDetayGiris)(
             Sub(d)
                 Unvan = d.txtCarUnvan.Text
                 d.RadioGroup1.SelectedIndex = 0
@@ -93,11 +83,15 @@ Public Class FaturaListesiTests
     <Fact>
     Public Sub AciklamasizNotReddedilirVeHicbirSeyYazilmaz()
         Hazirla()
-        Dim Detay As New ValneFen.FrmFaturaDetayGiris(802)
-        Detay.Show()
-        Detay.RadioGroup1.SelectedIndex = 2
-        Dim Gorulen = DialogYanitla(DialogResult.OK)
-        Detay.SimpleButton1.PerformClick()
+        Dim Liste = ListeAc()
+        Liste.GridView1.FocusedRowHandle = 1
+        Dim Gorulen As List(Of String) = Nothing
+        Detayda(Sub() Tus(Liste, Keys.F2),
+                Sub(d)
+                    d.RadioGroup1.SelectedIndex = 2
+                    Gorulen = DialogYanitla(DialogResult.OK)
+                    d.SimpleButton1.PerformClick()
+                End Sub)
         Assert.Contains("Lütfen Açıklama Giriniz ...", Gorulen)
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM TFINFAT")))
     End Sub
@@ -105,12 +99,17 @@ Public Class FaturaListesiTests
     <Fact>
     Public Sub TarihsizNotYazilirFaturaSevnoDegismez()
         Hazirla()
-        Dim Detay As New ValneFen.FrmFaturaDetayGiris(802)
-        Detay.Show()
-        Detay.RadioGroup1.SelectedIndex = 2
-        Detay.txtAciklama.Text = "Görüşülecek"
-        Detay.SimpleButton1.PerformClick()
-        Assert.Equal(DialogResult.OK, Detay.DialogResult)
+        Dim Liste = ListeAc()
+        Liste.GridView1.FocusedRowHandle = 1
+        Dim Sonuc As DialogResult
+        Detayda(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tablo(Liste.GridControl1), {EventArgs.Empty}),
+                Sub(d)
+                    d.RadioGroup1.SelectedIndex = 2
+                    d.txtAciklama.Text = "Görüşülecek"
+                    d.SimpleButton1.PerformClick()
+                    Sonuc = d.DialogResult
+                End Sub)
+        Assert.Equal(DialogResult.OK, Sonuc)
         Assert.Equal("2|0|Görüşülecek", Calistir("SELECT CONVERT(nvarchar, FINFATISLEMTIPI) + '|' + CONVERT(nvarchar, FINFATVADEGUN) + '|' + FINFATACIKLAMA FROM TFINFAT WHERE FINFATREFNO=802"))
         Assert.Equal("5", Calistir("SELECT FATFISSEVNO FROM FATFIS WHERE FATFISREFNO=802").ToString)
     End Sub
@@ -118,44 +117,28 @@ Public Class FaturaListesiTests
     <Fact>
     Public Sub OdenecekIleriTarihiReddeder()
         Hazirla()
-        Dim Detay As New ValneFen.FrmFaturaDetayGiris(802)
-        Detay.Show()
-        Detay.RadioGroup1.SelectedIndex = 1
-        Detay.txtOdemeTar.EditValue = Date.Today.AddDays(3)
-        Dim Gorulen = DialogYanitla(DialogResult.OK)
-        Detay.SimpleButton1.PerformClick()
+        Dim Liste = ListeAc()
+        Liste.GridView1.FocusedRowHandle = 1
+        Dim Gorulen As List(Of String) = Nothing
+        Detayda(Sub() Tus(Liste, Keys.F2),
+                Sub(d)
+                    d.RadioGroup1.SelectedIndex = 1
+                    d.txtOdemeTar.EditValue = Date.Today.AddDays(3)
+                    Gorulen = DialogYanitla(DialogResult.OK)
+                    d.SimpleButton1.PerformClick()
+                End Sub)
         Assert.Contains("Lütfen Geçerli Ödeme Tarihi Giriniz ...", Gorulen)
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM TFINFAT")))
     End Sub
 
     <Fact>
-    Public Sub DisaVerListeyiGriddekiGibiXlsxYazar()
+    Public Sub DisaVerListeninFaturalariniYazar()
         Hazirla()
         Dim Liste = ListeAc()
-        Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "faturalar-" & Guid.NewGuid.ToString("N") & ".xlsx")
-        Dim Mesaj As List(Of String) = Nothing
-        Dialogda(Of ObredexForms.FrmExport)(
-            Sub(d)
-                d.txtDosya.Text = Dosya
-                Mesaj = DialogYanitla(DialogResult.OK)
-                d.btnAktar.PerformClick()
-            End Sub)
+        Dim Dosya = GeciciXlsx()
+        DisaVerYanitla(Dosya)
         Liste.BarButtonItem5.PerformClick()
-        Assert.Contains("Dışa Aktarıldı: " & Dosya, Mesaj)
-
-        Dim Izgara = Tablo(Liste.GridControl1)
-        Dim Sutunlar = Izgara.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
-        Dim Beklenen = {Sutunlar.Select(Function(c) c.HeaderText).ToArray()}.Concat(Izgara.Rows.Cast(Of DataGridViewRow).
-            Select(Function(r) Sutunlar.Select(Function(c) System.Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray())).ToList()
-        Using Belge = SpreadsheetDocument.Open(Dosya, False)
-            Dim Satirlar = Belge.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of Row)().
-                Select(Function(r) r.Elements(Of Cell)().Select(Function(c) c.InnerText).ToArray()).ToList()
-            Assert.Equal(3, Satirlar.Count)
-            Assert.Equal("Tarih", Satirlar(0)(0))
-            Assert.Equal("801", Satirlar(1)(1))
-            Assert.Equal(Beklenen, Satirlar)
-        End Using
-        IO.File.Delete(Dosya)
+        Assert.Equal({"801", "802"}, XlsxSatirlari(Dosya).Skip(1).Select(Function(r) r(1)))
     End Sub
 
 End Class

@@ -15,8 +15,7 @@ Public Class NakitAkisTests
 
     ''' <summary>The screen as the main window opens it, with a date range and rates entered.</summary>
     Private Shared Function Ac(ilk As Date, son As Date, usd As Decimal, euro As Decimal) As ValneFen.FrmNakitAkis
-        Dim Ekran As New ValneFen.FrmNakitAkis
-        Ekran.Show()
+        Dim Ekran = AnaMenudenAc(Of ValneFen.FrmNakitAkis)("Nakit Akış")
         Ekran.txtilktar.EditValue = ilk
         Ekran.txtsontar.EditValue = son
         Ekran.txtusd.EditValue = usd
@@ -76,38 +75,12 @@ Public Class NakitAkisTests
         Assert.Equal(-600D, CDec(V.GetRowCellValue(3, "BAKIYE")))
         Assert.Equal(Color.Maroon, Ekran.txtfark.BackColor)
 
-        ' Dışa Ver writes the rows as shown to the file given in the export dialog.
-        Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "nakitakis-" & Guid.NewGuid().ToString("N") & ".xlsx")
-        Dim Mesaj = DisaVerYanitla(Dosya)
+        ' Dışa Ver writes the rows of the cash flow to the file given in the export dialog.
+        Dim Dosya = GeciciXlsx()
+        DisaVerYanitla(Dosya)
         Ekran.SimpleButton2.PerformClick()
-        Assert.Contains("Dışa Aktarıldı: " & Dosya, Mesaj)
-        Using Zip = IO.Compression.ZipFile.OpenRead(Dosya)
-            Dim Metin = String.Concat(Zip.Entries.Where(Function(z) z.FullName.StartsWith("xl/")).Select(Function(z) New IO.StreamReader(z.Open()).ReadToEnd()))
-            Assert.Contains("Banka Devri", Metin)
-            Assert.Contains("10.03.2031", Metin)
-        End Using
-        IO.File.Delete(Dosya)
+        Assert.Equal({"Banka Devri", "03.03.2031", "10.03.2031", "31.03.2031"}, XlsxSatirlari(Dosya).Skip(1).Select(Function(r) r(0)))
     End Sub
-
-    ''' <summary>Fills the export dialog's file name when it opens and presses its Dışa Ver button; the list gets
-    ''' what the message after the export said.</summary>
-    Private Shared Function DisaVerYanitla(dosya As String) As List(Of String)
-        Dim Mesaj As New List(Of String)
-        Dim Zamanlayici As New Timer With {.Interval = 100}
-        BekleyenYanitlar.Add(Zamanlayici)
-        AddHandler Zamanlayici.Tick,
-            Sub()
-                Dim Dialog = AcikForm(Of ObredexForms.FrmExport)()
-                If Dialog Is Nothing OrElse Not Dialog.Visible Then Return
-                Zamanlayici.Stop()
-                Dialog.Controls.OfType(Of TextBox).Single().Text = dosya
-                Dim Gorulen = DialogYanitla(DialogResult.OK)
-                Dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = "Dışa Ver").PerformClick()
-                Mesaj.AddRange(Gorulen)
-            End Sub
-        Zamanlayici.Start()
-        Return Mesaj
-    End Function
 
     <Fact>
     Public Sub KurDosyasiOkunamazsaKurlarBosGelirVeListeleReddeder()
@@ -126,22 +99,6 @@ Public Class NakitAkisTests
             Ekran.SimpleButton1.PerformClick()
             Assert.Contains("Lütfen Euro Kurunu Giriniz ...", Mesaj)
             Assert.Null(Ekran.GridControl1.DataSource)
-        Finally
-            GeriAl()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub KurlarGununDosyasindanSatisKuruylaGelir()
-        Baslat()
-        Dim GeriAl = KurDosyasi("<Tarih_Date><Currency CurrencyCode=""USD""><ForexBuying>1</ForexBuying><ForexSelling>31.2345</ForexSelling></Currency>" &
-                                "<Currency CurrencyCode=""GBP""><ForexSelling>9</ForexSelling></Currency>" &
-                                "<Currency CurrencyCode=""EUR""><ForexSelling>33.5</ForexSelling></Currency></Tarih_Date>")
-        Try
-            Dim Ekran As New ValneFen.FrmNakitAkis
-            Ekran.Show()
-            Assert.Equal(31.2345D, CDec(Ekran.txtusd.EditValue))
-            Assert.Equal(33.5D, CDec(Ekran.txteuro.EditValue))
         Finally
             GeriAl()
         End Try

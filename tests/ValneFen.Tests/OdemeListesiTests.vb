@@ -112,15 +112,13 @@ Public Class OdemeListesiTests
     Public Sub GiristenAcilanListeKaydedilmemisBilgiIcinSorar()
         ListeAc().Close()
         Dim A = PlanEkle(New Date(2031, 3, 10), 100D, False)
-        Dim Giris As New ValneFen.frm_odeme_giris
-        Giris.Show()
-        Bekle()
+        Dim Giris = AnaMenudenAc(Of ValneFen.frm_odeme_giris)("Finans Planı")
         Giris.BarButtonItem4.PerformClick()
         Bekle()
         Dim Liste = AcikForm(Of ValneFen.frm_odeme_liste)()
         Assert.False(Liste.btnyeni.Enabled)
         Listele(Liste, New Date(2031, 3, 1), New Date(2031, 3, 31))
-        Giris.bekle = True
+        Giris.txtaciklama.Text = "Yazılmakta olan not"
         Dim Soru = DialogYanitla(DialogResult.Cancel)
         Liste.BarButtonItem5.PerformClick()
         Assert.Contains("Ekrandaki Bilgi Kayıt Edilmemiş." & vbCrLf & "Yinede Kaydı Açmak İstediğinizden Emin misiniz ...", Soru)
@@ -253,18 +251,19 @@ Public Class OdemeListesiTests
         Liste.BarButtonItem4.PerformClick()
         Bekle()
         Dim Disa = AcikForm(Of ObredexForms.FrmExport)()
-        Dim Dosya = IO.Path.Combine(IO.Path.GetTempPath(), "odeme-listesi-" & Guid.NewGuid.ToString("N") & ".xlsx")
+        Dim Dosya = GeciciXlsx()
         Disa.txtDosya.Text = Dosya
-        DialogYanitla(DialogResult.OK)
+        Dim Mesaj = DialogYanitla(DialogResult.OK)
         Disa.btnAktar.PerformClick()
-        Using Belge = DocumentFormat.OpenXml.Packaging.SpreadsheetDocument.Open(Dosya, False)
-            Dim Satirlar = Belge.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Row)().
-                Select(Function(r) r.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Text)().Select(Function(t) t.Text).ToList()).ToList()
-            Assert.Equal(2, Satirlar.Count)
-            Assert.Equal({"Tarih", "Kart Tipi", "Kart Kodu"}, Satirlar(0).Take(3).ToArray())
-            Assert.Equal({"Cari", "C1", "Cari Bir", "Kira"}, Satirlar(1).Skip(1).Take(4).ToArray())
-        End Using
-        IO.File.Delete(Dosya)
+        Assert.Contains("Dışa Aktarıldı: " & Dosya, Mesaj)
+        ' The file holds the visible columns' headers and the rows' texts as the grid shows them.
+        Dim Izgara = Tablo(Liste.GridControl1)
+        Dim Sutunlar = Izgara.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible AndAlso c.HeaderText <> "").OrderBy(Function(c) c.DisplayIndex).ToList()
+        Dim Beklenen = {Sutunlar.Select(Function(c) c.HeaderText).ToArray()}.Concat(Izgara.Rows.Cast(Of DataGridViewRow).
+            Select(Function(r) Sutunlar.Select(Function(c) System.Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray())).ToList()
+        Dim Satirlar = XlsxSatirlari(Dosya)
+        Assert.Equal({"Cari", "C1", "Cari Bir", "Kira"}, Satirlar(1).Skip(1).Take(4).ToArray())
+        Assert.Equal(Beklenen, Satirlar)
     End Sub
 
 End Class

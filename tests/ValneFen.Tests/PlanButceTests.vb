@@ -50,6 +50,17 @@ Public Class PlanButceTests
             Function(i) String.Join("|", alanlar.Select(Function(a) Convert.ToString(gorunum.GetRowCellValue(i, a), Globalization.CultureInfo.InvariantCulture)))).ToList()
     End Function
 
+    ''' <summary>Answers the next save dialog with the file (its name box holds the proposed .xlsx name), and the
+    ''' message that opening the written file brings where no spreadsheet program is installed.</summary>
+    Private Shared Sub KaydetYanitla(dosya As String)
+        Modalda(Of Form)(
+            Sub(d)
+                d.Controls.OfType(Of ComboBox).Single(Function(c) c.Text.EndsWith(".xlsx")).Text = dosya
+                MesajlariYanitla(DialogResult.OK)
+                DirectCast(d.AcceptButton, Button).PerformClick()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub PlanKaydedilirGuncellenirSilinirVeTumuSilinir()
         Baslat()
@@ -155,6 +166,11 @@ Public Class PlanButceTests
         Assert.Equal({"600 01|Hesap 600 01|2000.00|1300.00|700.00|65", "770|Hesap 770|1000.00|80.00|920.00|8",
                       "770 01|Hesap 770 01|500.00|400.00|100.00|80"},
                      Satirlar(Ekran.gvRapor, Alanlar).Select(AddressOf OranYuvarla))
+
+        Dim Dosya = GeciciXlsx()
+        KaydetYanitla(Dosya)
+        Ekran.barExcel.PerformClick()
+        Assert.Equal({"600 01", "770", "770 01"}, XlsxSatirlari(Dosya).Skip(1).Select(Function(r) r(0)))
     End Sub
 
     Private Shared Function OranYuvarla(satir As String) As String
@@ -176,6 +192,11 @@ Public Class PlanButceTests
         Assert.Equal({"600 01|Gelir|1300.00", "770 01 001|Gider|300.00", "770 01 002|Gider|100.00", "770 02|Gider|80.00"},
                      Satirlar(Ekran.gvGG, "HESAPKODU", "TIP", "TUTAR"))
         Assert.Equal("Hesap 600 01", Ekran.gvGG.GetRowCellValue(0, "HESAPADI"))
+
+        Dim Dosya = GeciciXlsx()
+        KaydetYanitla(Dosya)
+        Ekran.barExcel.PerformClick()
+        Assert.Equal({"600 01", "770 01 001", "770 01 002", "770 02"}, XlsxSatirlari(Dosya).Skip(1).Select(Function(r) r(0)))
     End Sub
 
 End Class

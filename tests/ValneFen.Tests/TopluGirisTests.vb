@@ -183,6 +183,12 @@ Public Class TopluGirisTests
         Assert.Equal(52, f.GridViewTopluFinans.DataRowCount)
         Assert.Equal(75.25D, CDec(f.GridViewTopluFinans.GetRowCellValue(51, "FINPLNTUTAR")))
         Assert.Equal("Dosyadan", f.GridViewTopluFinans.GetRowCellValue(51, "FINPLNACIKLAMA"))
+
+        ' The lines, the imported one with them, go out to the file given in the export dialog.
+        Dim Cikti = GeciciXlsx()
+        DisaVerYanitla(Cikti)
+        f.btnDetayDisaVer.PerformClick()
+        Assert.Contains(XlsxSatirlari(Cikti), Function(r) r.Contains("15.07.2026") AndAlso r.Contains("Dosyadan"))
     End Sub
 
     <Fact>
