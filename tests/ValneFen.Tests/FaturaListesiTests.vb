@@ -63,11 +63,10 @@ Public Class FaturaListesiTests
         Dim Gun As Object = Nothing, Unvan As String = Nothing
         Modalda(Of ValneFen.FrmFaturaDetayGiris)(
             Sub(d)
+                ' Only a date: the dialog opens on "1-Ödendi" and "Vadeli".
                 Unvan = d.txtCarUnvan.Text
-                d.RadioGroup1.SelectedIndex = 0
                 d.txtOdemeTar.EditValue = New Date(2025, 4, 1)
                 Gun = d.txtOdemeGun.EditValue
-                d.txtOdemeSekli.SelectedItem = "Nakit"
                 d.SimpleButton1.PerformClick()
             End Sub)
         Calistir("UPDATE FATFIS SET FATFISCARUNVAN='Yeni' WHERE FATFISREFNO=801")
@@ -75,7 +74,7 @@ Public Class FaturaListesiTests
         Assert.Equal("Yeni", Unvan)
         Assert.Equal(30, CInt(Gun))
         Assert.Equal("0", Calistir("SELECT FATFISSEVNO FROM FATFIS WHERE FATFISREFNO=801").ToString)
-        Assert.Equal("F-801|0|2025-04-01|30|Nakit|ADMIN", Calistir(
+        Assert.Equal("F-801|0|2025-04-01|30|Vadeli|ADMIN", Calistir(
             "SELECT FINFATEVRAKNO + '|' + CONVERT(nvarchar, FINFATISLEMTIPI) + '|' + CONVERT(nvarchar(10), FINFATVADETAR, 120) + '|' + CONVERT(nvarchar, FINFATVADEGUN) + '|' + FINFATODEMESEKLI + '|' + FINFATILKKULKOD FROM TFINFAT WHERE FINFATREFNO=801"))
         Assert.Equal("Yeni", Liste.GridView1.GetRowCellValue(0, "FATFISCARUNVAN").ToString.Trim)
     End Sub

@@ -18,10 +18,11 @@ Public Class OdemeListesiTests
         Return AnaMenudenAc(Of ValneFen.frm_odeme_liste)("Finans Planı Listesi")
     End Function
 
-    Private Shared Sub Listele(liste As ValneFen.frm_odeme_liste, ilk As Object, son As Object, Optional durum As Integer = 0)
+    ''' <summary>Lists the range; the status stays as the screen shows it unless one is given.</summary>
+    Private Shared Sub Listele(liste As ValneFen.frm_odeme_liste, ilk As Object, son As Object, Optional durum As Integer? = Nothing)
         liste.txtTarih.EditValue = ilk
         liste.txtTarih2.EditValue = son
-        liste.RadioGroup1.SelectedIndex = durum
+        If durum.HasValue Then liste.RadioGroup1.SelectedIndex = durum.Value
         liste.SimpleButton1.PerformClick()
         Bekle()
     End Sub
@@ -56,6 +57,7 @@ Public Class OdemeListesiTests
         Assert.Equal(Date.Today, CDate(Liste.txtTarih.EditValue).Date)
         Assert.Equal(Date.Today, CDate(Liste.txtTarih2.EditValue).Date)
 
+        ' The list opens on "Tümü": its first Listele shows paid and unpaid plans.
         Listele(Liste, New Date(2031, 3, 1), New Date(2031, 3, 31))
         Assert.Equal({A, B}, Idler(Liste))
         Listele(Liste, New Date(2031, 3, 1), New Date(2031, 3, 31), 1)
@@ -67,7 +69,7 @@ Public Class OdemeListesiTests
         Assert.Equal("Kira", Satir.Cells("GridColumn5").FormattedValue)
         Assert.Equal("", Satir.Cells("GridColumn13").FormattedValue)
 
-        Listele(Liste, Nothing, New Date(2031, 4, 30))
+        Listele(Liste, Nothing, New Date(2031, 4, 30), 0)
         Assert.Equal({A, B}, Idler(Liste))
         Listele(Liste, New Date(2031, 4, 1), Nothing)
         Assert.Equal({C}, Idler(Liste))
