@@ -470,12 +470,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
 
-        ''' <summary>Whether a column edits its cells in its own editor (buttons, a list) rather than as plain text.</summary>
+        ''' <summary>Whether a column edits its cells in its own editor (buttons, a list, a calendar) rather than as plain text.</summary>
         Private Shared Function UsesCellEditor(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Boolean
-            Return item IsNot Nothing AndAlso (item.GetType() Is GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) OrElse
-                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase OrElse
-                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemComboBox OrElse
-                                               TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemDateEdit)
+            Return TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
         End Function
 
         ''' <summary>Opens the column's editor over the cell with the cell's value; Enter or leaving it posts the value,

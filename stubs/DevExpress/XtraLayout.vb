@@ -263,7 +263,7 @@ Namespace DevExpress.XtraLayout
             If controlValue Is Nothing Then Return
             If shown Then controlValue.Bounds = controlBounds
             ' Visible and Enabled are applied only when the item's state changes, so that what the screen sets on
-            ' the control itself stays.
+            ' the control of a shown item stays.
             If shownApplied.HasValue Then
                 If shown <> shownApplied.Value Then
                     shownApplied = shown
