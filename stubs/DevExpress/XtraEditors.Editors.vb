@@ -482,17 +482,41 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Drops down a calendar under the box; the chosen day becomes EditValue.</summary>
         Friend Overrides Sub ShowPopup()
             If Properties.ReadOnly Then Return
-            Dim calendar As New MonthCalendar With {.MaxSelectionCount = 1}
-            calendar.SetDate(If(TypeOf EditValue Is Date, CDate(EditValue), Date.Today))
-            Dim host As New ToolStripControlHost(calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty}
-            Dim drop As New ToolStripDropDown With {.Padding = Padding.Empty}
-            drop.Items.Add(host)
-            AddHandler calendar.DateSelected,
-                Sub(s, e)
-                    drop.Close()
-                    EditValue = e.Start.Date
-                End Sub
+            If drop Is Nothing Then
+                drop = New CalendarDropDown
+                AddHandler drop.Calendar.DateSelected,
+                    Sub(s, e)
+                        drop.Dismiss()
+                        EditValue = e.Start.Date
+                    End Sub
+            End If
+            drop.Calendar.SetDate(If(TypeOf EditValue Is Date, CDate(EditValue), Date.Today))
             drop.Show(Me, New Point(0, Height))
+        End Sub
+
+        Private drop As CalendarDropDown
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso drop IsNot Nothing Then drop.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ''' <summary>A date box's calendar drop-down.</summary>
+    Friend Class CalendarDropDown
+        Inherits ToolStripDropDown
+
+        Friend ReadOnly Calendar As New MonthCalendar With {.MaxSelectionCount = 1}
+
+        Public Sub New()
+            Padding = Padding.Empty
+            Items.Add(New ToolStripControlHost(Calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
+        End Sub
+
+        ''' <summary>Closes as Escape does, which also hands the keyboard back to the form; Close only hides the
+        ''' drop-down and leaves the keys typed next with it.</summary>
+        Friend Sub Dismiss()
+            ProcessDialogKey(Keys.Escape)
         End Sub
     End Class
 

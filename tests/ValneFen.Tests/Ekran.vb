@@ -145,6 +145,16 @@ Public Module Ekran
         Bekle()
     End Sub
 
+    ''' <summary>Drops down a date box's calendar with its button and picks the day in it, as a click on the day does.</summary>
+    Public Sub TakvimdenSec(kutu As DevExpress.XtraEditors.DateEdit, gun As Date)
+        kutu.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of Button)()).First().PerformClick()
+        Dim Gizli = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim Acilir = GetType(DevExpress.XtraEditors.DateEdit).GetField("drop", Gizli).GetValue(kutu)
+        Dim Takvim = CType(Acilir.GetType().GetField("Calendar", Gizli).GetValue(Acilir), MonthCalendar)
+        Takvim.SetDate(gun)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", Gizli).Invoke(Takvim, {New DateRangeEventArgs(gun, gun)})
+    End Sub
+
     ''' <summary>Gives the next export dialog shown with ShowDialog the file and presses its Dışa Ver button,
     ''' answering the message after it.</summary>
     Public Sub DisaVerYanitla(dosya As String)

@@ -41,12 +41,16 @@ Public Class FinansPlaniTests
         Dim Kat As Integer
         Dim f = Ac(Kat)
         Doldur(f, Kat, "I8-B1")
+        ' The due date picked from its calendar; the keys typed next go to the screen again, not to the calendar.
+        TakvimdenSec(f.txtvadetar, New Date(2031, 3, 20))
+        Assert.Null(GetType(Application).GetProperty("KeyboardCapture", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
         MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Bekle(300)
         Dim Id = CInt(f.txtid.Text)
         Assert.Equal(2500.5D, CDec(Calistir("SELECT FINPLNTUTAR FROM FINPLN WHERE FINPLNID=@p0", Id)))
         Assert.Equal(Date.Today, Calistir("SELECT FINPLNTAR FROM FINPLN WHERE FINPLNID=@p0", Id))
+        Assert.Equal(New Date(2031, 3, 20), Calistir("SELECT FINPLNVADETAR FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal("Ödeme", Calistir("SELECT FINPLNISLEM FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal(New Date(1900, 1, 1), Calistir("SELECT FINPLNODEMETAR FROM FINPLN WHERE FINPLNID=@p0", Id))
         Assert.Equal(False, Calistir("SELECT FINPLNODENDIFLAG FROM FINPLN WHERE FINPLNID=@p0", Id))
