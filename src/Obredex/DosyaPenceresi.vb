@@ -24,6 +24,8 @@ Namespace Global.ObredexForms
             Controls.AddRange({txtDosya, btnSec, btnAktar, btnKapat})
             AcceptButton = btnAktar
             CancelButton = btnKapat
+            ' A dialog shown with Show closes here; one shown with ShowDialog closes with Cancel.
+            AddHandler btnKapat.Click, Sub() If Not Modal Then Close()
         End Sub
 
     End Class

@@ -266,6 +266,13 @@ Public Class OdemeListesiTests
         Dim Satirlar = XlsxSatirlari(Dosya)
         Assert.Equal({"Cari", "C1", "Cari Bir", "Kira"}, Satirlar(1).Skip(1).Take(4).ToArray())
         Assert.Equal(Beklenen, Satirlar)
+
+        ' Kapat closes the dialog that the list shows with Show.
+        Liste.BarButtonItem4.PerformClick()
+        Bekle()
+        AcikForm(Of ObredexForms.FrmExport)().Controls.OfType(Of Button).First(Function(b) b.Text = "Kapat").PerformClick()
+        Bekle()
+        Assert.Empty(Application.OpenForms.OfType(Of ObredexForms.FrmExport))
     End Sub
 
 End Class
