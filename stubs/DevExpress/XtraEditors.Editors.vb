@@ -443,6 +443,7 @@ Namespace DevExpress.XtraEditors
         Inherits ButtonEdit
 
         Private ReadOnly defaultButton As New EditorButton(ButtonPredefines.Combo)
+        Private drop As CalendarDropDown
 
         Public Sub New()
             PropertiesChanged()
@@ -493,8 +494,6 @@ Namespace DevExpress.XtraEditors
             drop.Calendar.SetDate(If(TypeOf EditValue Is Date, CDate(EditValue), Date.Today))
             drop.Show(Me, New Point(0, Height))
         End Sub
-
-        Private drop As CalendarDropDown
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso drop IsNot Nothing Then drop.Dispose()
