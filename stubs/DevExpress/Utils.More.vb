@@ -283,7 +283,7 @@ Namespace DevExpress.LookAndFeel
         End Class
 
         Public Class FillColors
-            Public Shared ReadOnly Property Danger As Color = Color.FromArgb(255, 220, 220)
+            Public Shared ReadOnly Property Danger As Color = Color.FromArgb(192, 0, 0)
         End Class
 
     End Class
