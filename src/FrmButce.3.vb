@@ -177,10 +177,10 @@ INNER JOIN " & SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BANHARHESKO
                 txtfark.ForeColor = Color.White
             End If
             ChartControl1.Series("Series 1").Points.Clear()
-            ' The first point holds the payments total, and the second holds collections plus the
-            ' opening balance.
-            Dim p1 As New DevExpress.XtraCharts.SeriesPoint("gelir", New Object() {CDec(txttopodeme.EditValue)}, 0)
-            Dim p2 As New DevExpress.XtraCharts.SeriesPoint("gider", New Object() {CDec(txttoptahsilat.EditValue) + CDec(txttopdevir.EditValue)}, 1)
+            ' The first point holds the payments total (expense), and the second holds collections
+            ' plus the opening balance (income).
+            Dim p1 As New DevExpress.XtraCharts.SeriesPoint("gider", New Object() {CDec(txttopodeme.EditValue)}, 0)
+            Dim p2 As New DevExpress.XtraCharts.SeriesPoint("gelir", New Object() {CDec(txttoptahsilat.EditValue) + CDec(txttopdevir.EditValue)}, 1)
             p1.ColorSerializable = "#953734"
             p2.ColorSerializable = "Green"
             ChartControl1.Series("Series 1").Points.AddRange({p1, p2})

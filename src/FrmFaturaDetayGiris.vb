@@ -38,9 +38,9 @@ Public Class FrmFaturaDetayGiris
             Else
                 Tablo.Close()
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
-                ' No uncancelled invoice has this reference number, so the form closes without
-                ' filling the fields.
-                Close()
+                ' No uncancelled invoice has this reference number, so the dialog ends with Cancel
+                ' as it loads, without filling the fields.
+                AddHandler Load, Sub() DialogResult = DialogResult.Cancel
             End If
         Catch ex As Exception
             Msg.Hata(ex)
@@ -74,9 +74,10 @@ Public Class FrmFaturaDetayGiris
                             Exit Sub
                         End If
                     End If
-                    If n = 1 Then
+                    If n = 0 Then
                         ' Both dates are fixed-width yyyyMMdd strings, so comparing them as text
-                        ' orders them like dates. For index 1, a date after today is rejected.
+                        ' orders them like dates. For index 0 (paid), a date after today is
+                        ' rejected.
                         If (CDate(txtOdemeTar.EditValue).ToString("yyyyMMdd") > Now.ToString("yyyyMMdd")) = True Then
                             Msg.Mesaj("Lütfen Geçerli Ödeme Tarihi Giriniz ...", True)
                             txtOdemeTar.Focus()

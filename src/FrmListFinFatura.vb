@@ -42,7 +42,10 @@ Public Class FrmListFinFatura
                 Baglan.Close()
             End If
         Catch ex As Exception
-
+            If Baglan.State = 1 Then
+                Baglan.Close()
+            End If
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick

@@ -170,7 +170,8 @@ INNER JOIN " & Islemler.SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BA
             txtfark.EditValue = CDec(txttopdevir.EditValue) + CDec(txttoptahsilat.EditValue) - CDec(txttopodeme.EditValue)
             GridControl1.DataSource = dt
         Catch ex As Exception
-
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 

@@ -42,7 +42,8 @@ Partial Public Class FrmOdemeTopluGiris
             lookKategori.DisplayMember = "PLANKATADI"
 
         Catch ex As Exception
-
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
 
         Try
@@ -161,6 +162,7 @@ Partial Public Class FrmOdemeTopluGiris
                         txtcarunvan.Text = frmcari.Result(0).Unvan1
                     End If
                 End If
+                frmcari.Dispose()
             Else
                 ' The same command and its @carkodu parameter are reused, so this row comes from
                 ' the same filter that counted exactly one match.

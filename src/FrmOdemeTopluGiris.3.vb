@@ -66,17 +66,16 @@ Partial Public Class FrmOdemeTopluGiris
                 Car.txtAra.Text = txtkartkod.Text.Trim()
                 If Car.ShowDialog = DialogResult.OK Then
                     txtkartkod.Text = Car.Result(0).CarKod
-                    ' The chosen code is looked up again to fill the title. Because the search is
-                    ' a substring match, a code contained in other codes or titles opens the
-                    ' picker a second time.
-                    kart_getir(txtkarttip.SelectedItem.ToString().Trim(), txtkartkod.Text.Trim, False)
+                    ' The chosen record fills the title as it is; a code that is part of other
+                    ' codes or titles is not looked up again.
+                    txtkartunvan.Text = Car.Result(0).Unvan1
                 End If
             ElseIf txtkarttip.SelectedItem.ToString().Trim() = "Banka" Then
                 Dim Banka As New ObredexBankaForms.FrmListBankHesap(True)
                 Banka.txtAra.Text = txtkartkod.Text.Trim()
                 If Banka.ShowDialog = DialogResult.OK Then
                     txtkartkod.Text = Banka.Result(0).BanKod
-                    kart_getir(txtkarttip.SelectedItem.ToString().Trim(), txtkartkod.Text.Trim, False)
+                    txtkartunvan.Text = Banka.Result(0).BankHesAd
                 End If
 
             ElseIf txtkarttip.SelectedItem.ToString().Trim() = "Kasa" Then
@@ -84,7 +83,7 @@ Partial Public Class FrmOdemeTopluGiris
                 Dim Kasa As New ObredexKasaForms.FrmListKasaKart(True)
                 If Kasa.ShowDialog = DialogResult.OK Then
                     txtkartkod.Text = Kasa.Result(0).KasKod
-                    kart_getir(txtkarttip.SelectedItem.ToString().Trim(), txtkartkod.Text.Trim, False)
+                    txtkartunvan.Text = Kasa.Result(0).KasAdi
                 End If
             End If
         Catch ex As Exception
@@ -99,22 +98,23 @@ Partial Public Class FrmOdemeTopluGiris
                 Dim Car As New ObredexCariForms.FrmListCarKart(True)
                 Car.txtAra.Text = GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTKODU").ToString().Trim()
                 If Car.ShowDialog = DialogResult.OK Then
+                    GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTTIPI", "Cari")
                     GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTKODU", Car.Result(0).CarKod)
-                    kart_getir(GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTTIPI").ToString().Trim(), GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTKODU").ToString().Trim(), True)
+                    GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTUNVAN", Car.Result(0).Unvan1)
                 End If
             ElseIf GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTTIPI").ToString().Trim() = "Banka" Then
                 Dim Banka As New ObredexBankaForms.FrmListBankHesap(True)
                 Banka.txtAra.Text = GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTKODU").ToString().Trim()
                 If Banka.ShowDialog = DialogResult.OK Then
                     GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTKODU", Banka.Result(0).BanKod)
-                    kart_getir(GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTTIPI").ToString().Trim(), GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTKODU").ToString().Trim(), True)
+                    GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTUNVAN", Banka.Result(0).BankHesAd)
                 End If
 
             ElseIf GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTTIPI").ToString().Trim() = "Kasa" Then
                 Dim Kasa As New ObredexKasaForms.FrmListKasaKart(True)
                 If Kasa.ShowDialog = DialogResult.OK Then
                     GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTKODU", Kasa.Result(0).KasKod)
-                    kart_getir(GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTTIPI").ToString().Trim(), GridViewTopluFinans.GetFocusedRowCellValue("FINPLNKARTKODU").ToString().Trim(), True)
+                    GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTUNVAN", Kasa.Result(0).KasAdi)
 
                 End If
             End If
@@ -168,7 +168,7 @@ Partial Public Class FrmOdemeTopluGiris
                     ' user browses.
                     If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Dim Car As New ObredexCariForms.FrmListCarKart(True)
-                    Car.txtAra.Text = txtkartkod.Text.Trim()
+                    Car.txtAra.Text = kartkodu
                     If Car.ShowDialog = DialogResult.OK Then
                         If Grid Then
                             GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTKODU", Car.Result(0).CarKod)
@@ -178,6 +178,7 @@ Partial Public Class FrmOdemeTopluGiris
                             txtkartunvan.Text = Car.Result(0).Unvan1
                         End If
                     End If
+                    Car.Dispose()
                 Else
                     SqlCmd.CommandText = "select TOP 1 CARKOD,CARUNVAN from " & ObredexCommon.Islemler.SirketName() & "..CARKART WITH(NOLOCK) WHERE CARKOD +' ' + CARUNVAN LIKE '%'  + @kartkodu +'%'"
                     reader = SqlCmd.ExecuteReader()
@@ -205,8 +206,9 @@ Partial Public Class FrmOdemeTopluGiris
                 SqlCmd.CommandText = "select COUNT(*) from " & ObredexCommon.Islemler.SirketName() & "..BANKHESAP WITH(NOLOCK) WHERE BANHESKOD + ' ' + BANHESADI + ' ' + BANHESBANKOD  LIKE '%' + @kartkodu +'%'"
                 RecordCount = SqlCmd.ExecuteScalar
                 If RecordCount = 0 Or RecordCount > 1 Then
+                    If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Dim Banka As New ObredexBankaForms.FrmListBankHesap(True)
-                    Banka.txtAra.Text = txtkartkod.Text.Trim()
+                    Banka.txtAra.Text = kartkodu
                     If Banka.ShowDialog = DialogResult.OK Then
                         If Grid Then
                             GridViewTopluFinans.SetFocusedRowCellValue("FINPLNKARTKODU", Banka.Result(0).BanKod)
@@ -216,6 +218,7 @@ Partial Public Class FrmOdemeTopluGiris
                             txtkartunvan.Text = Banka.Result(0).BankHesAd
                         End If
                     End If
+                    Banka.Dispose()
                 Else
                     SqlCmd.CommandText = "select TOP 1 BANHESKOD,BANHESADI from " & ObredexCommon.Islemler.SirketName() & "..BANKHESAP WITH(NOLOCK) WHERE BANHESKOD + ' ' + BANHESADI + ' ' + BANHESBANKOD  LIKE '%' + @kartkodu +'%'"
                     reader = SqlCmd.ExecuteReader()
@@ -236,6 +239,7 @@ Partial Public Class FrmOdemeTopluGiris
                 SqlCmd.CommandText = "select COUNT(*) from " & ObredexCommon.Islemler.SirketName() & "..KASAKART WITH(NOLOCK) WHERE KASKOD +' ' + KASADI LIKE '%' + @kartkodu +'%'"
                 RecordCount = SqlCmd.ExecuteScalar
                 If RecordCount = 0 Or RecordCount > 1 Then
+                    If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Dim Kasa As New ObredexKasaForms.FrmListKasaKart(True)
 
                     If Kasa.ShowDialog = DialogResult.OK Then
@@ -247,6 +251,7 @@ Partial Public Class FrmOdemeTopluGiris
                             txtkartunvan.Text = Kasa.Result(0).KasAdi
                         End If
                     End If
+                    Kasa.Dispose()
                 Else
                     SqlCmd.CommandText = "select TOP 1 KASKOD,KASADI from " & ObredexCommon.Islemler.SirketName() & "..KASAKART WITH(NOLOCK) WHERE KASKOD +' ' + KASADI LIKE '%' + @kartkodu +'%'"
                     reader = SqlCmd.ExecuteReader()
@@ -267,10 +272,10 @@ Partial Public Class FrmOdemeTopluGiris
 
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         Finally
-            ' Runs on every exit, including a swallowed exception, so the shared connection is
-            ' never left open.
+            ' Runs on every exit, including after an error, so the shared connection is never
+            ' left open.
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
 
@@ -352,11 +357,13 @@ Partial Public Class FrmOdemeTopluGiris
                         Dim RowIndex As Integer
 
                         ' The values are written starting at the row that was focused before the
-                        ' paste, going down. With handle 2 focused and three lines pasted, handles
-                        ' 2, 3 and 4 receive the values, and the added rows make room below.
+                        ' paste, going down. With handle 2 focused and three lines pasted, three
+                        ' rows are inserted at handle 2 and handles 2, 3 and 4 receive the values;
+                        ' the rows that stood there move down below them.
                         RowIndex = GridViewTopluFinans.FocusedRowHandle - 1
+                        Dim table As DataTable = TryCast(GridViewTopluFinans.GridControl.DataSource, DataTable)
                         For i As Integer = 0 To YapistirTable.Rows.Count - 1
-                            GridViewTopluFinans.AddNewRow()
+                            table.Rows.InsertAt(table.NewRow(), GridViewTopluFinans.GetDataSourceRowIndex(RowIndex + 1))
                         Next
 
                         For rc As Integer = 0 To YapistirTable.Rows.Count - 1
@@ -372,6 +379,7 @@ Partial Public Class FrmOdemeTopluGiris
                         ' On a failed paste the temporary table is released; rows already added to
                         ' the grid stay.
                         YapistirTable.Dispose()
+                        Msg.Hata(ex)
                     End Try
 
                 Case 5 'Satir Disaridan Al

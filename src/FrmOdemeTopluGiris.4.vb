@@ -37,8 +37,13 @@ Partial Public Class FrmOdemeTopluGiris
                 Dim dt As New DataTable
                 Dim dr As New SqlDataAdapter(cmd)
                 dr.Fill(dt)
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 GridControl1.DataSource = dt
             Catch ex As Exception
+                ' The lines of the group shown before are not kept under a new group.
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
+                GridControl1.DataSource = Nothing
+                Msg.Hata(ex)
             End Try
             ' Adds 51 blank rows, handles 0 through 50.
             For i As Integer = 0 To 50

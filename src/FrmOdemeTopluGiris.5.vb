@@ -155,9 +155,11 @@ Partial Public Class FrmOdemeTopluGiris
                         ' as empty ones.
                         If CDate(GridViewTopluFinans.GetRowCellValue(r, "FINPLNVADETAR").ToString.Trim).Year <> 1900 Then
                             ' The card code is checked against the table of its card type. Types
-                            ' other than Cari, Banka and Kasa are not looked up.
-                            comm.Parameters("@AranaKod").Value = GridViewTopluFinans.GetRowCellValue(r, "FINPLNKARTKODU").ToString.Trim
-                            If GridViewTopluFinans.GetRowCellValue(r, "FINPLNKARTTIPI").ToString.Trim = "Cari" Then
+                            ' other than Cari, Banka and Kasa are not looked up. An empty code or
+                            ' type cell takes the header's, as the insert below does.
+                            comm.Parameters("@AranaKod").Value = If(GridHucreText(r, "FINPLNKARTKODU") = "", txtkartkod.Text.Trim, GridHucreText(r, "FINPLNKARTKODU"))
+                            Dim AranaTip As String = If(GridHucreText(r, "FINPLNKARTTIPI") = "", CStr(txtkarttip.SelectedItem), GridHucreText(r, "FINPLNKARTTIPI"))
+                            If AranaTip = "Cari" Then
                                 comm.CommandText = "SELECT TOP 1 CARKOD,CARUNVAN FROM " & Islemler.SirketName & "..CARKART WITH(NOLOCK) WHERE CARKOD=@AranaKod"
                                 Dim dr As SqlDataReader = comm.ExecuteReader
                                 If dr.Read = True Then
@@ -173,7 +175,7 @@ Partial Public Class FrmOdemeTopluGiris
                                     GridViewTopluFinans.FocusedColumn = GridViewTopluFinans.Columns("FINPLNKARTKODU")
                                     Exit Sub
                                 End If
-                            ElseIf GridViewTopluFinans.GetRowCellValue(r, "FINPLNKARTTIPI").ToString.Trim = "Banka" Then
+                            ElseIf AranaTip = "Banka" Then
                                 comm.CommandText = "SELECT TOP 1 BANHESKOD FROM " & Islemler.SirketName & "..BANKHESAP WITH(NOLOCK) WHERE BANHESKOD=@AranaKod"
                                 Dim dr As SqlDataReader = comm.ExecuteReader
                                 If dr.Read = True Then
@@ -188,7 +190,7 @@ Partial Public Class FrmOdemeTopluGiris
                                     GridViewTopluFinans.FocusedColumn = GridViewTopluFinans.Columns("FINPLNKARTKODU")
                                     Exit Sub
                                 End If
-                            ElseIf GridViewTopluFinans.GetRowCellValue(r, "FINPLNKARTTIPI").ToString.Trim = "Kasa" Then
+                            ElseIf AranaTip = "Kasa" Then
                                 comm.CommandText = "SELECT TOP 1 KASKOD FROM " & Islemler.SirketName & "..KASAKART WITH(NOLOCK) WHERE KASKOD=@AranaKod"
                                 Dim dr As SqlDataReader = comm.ExecuteReader
                                 If dr.Read = True Then

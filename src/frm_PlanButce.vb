@@ -142,15 +142,18 @@ Public Class frm_PlanButce
             ' If the code is not in the loaded account list, an empty name is stored.
             If rowView IsNot Nothing Then hesapAdi = rowView("HESAPADI").ToString()
 
-            ' The shared connection is opened only if closed and is closed again after the write.
-            ' If an exception is thrown, it is left open.
+            ' The shared connection is opened only if closed and is closed again after the write,
+            ' also when an exception is thrown.
             If Baglan.State = ConnectionState.Closed Then Baglan.Open()
 
-            ' An ID of 0 means no grid row is loaded, so the save inserts. Any other value updates
-            ' that row by ID, and the account code may be changed too.
+            ' An ID of 0 means no grid row is loaded, so the save inserts, or updates the row the
+            ' account already has, as the paste does. Any other value updates that row by ID, and
+            ' the account code may be changed too.
             If selectedPlanId = 0 Then
                 ' INSERT
-                Using cmdUpdate As New SqlCommand("INSERT INTO TF_BUTCE (HESAPKODU, HESAPADI, BUTCE_TUTARI) VALUES (@KOD, @ADI, @TUTAR)", Baglan)
+                Using cmdUpdate As New SqlCommand("IF EXISTS (SELECT 1 FROM TF_BUTCE WHERE HESAPKODU=@KOD) " & _
+                                                  "UPDATE TF_BUTCE SET BUTCE_TUTARI=@TUTAR, HESAPADI=@ADI WHERE HESAPKODU=@KOD " & _
+                                                  "ELSE INSERT INTO TF_BUTCE (HESAPKODU, HESAPADI, BUTCE_TUTARI) VALUES (@KOD, @ADI, @TUTAR)", Baglan)
                     cmdUpdate.Parameters.AddWithValue("@KOD", hesapKodu)
                     cmdUpdate.Parameters.AddWithValue("@ADI", hesapAdi)
                     cmdUpdate.Parameters.AddWithValue("@TUTAR", butceTutari)
@@ -173,6 +176,7 @@ Public Class frm_PlanButce
             LoadButcePlan()
             
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub
@@ -195,6 +199,7 @@ Public Class frm_PlanButce
                 LoadButcePlan()
             End If
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub
@@ -213,6 +218,7 @@ Public Class frm_PlanButce
                 LoadButcePlan()
             End If
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub
@@ -300,6 +306,7 @@ Public Class frm_PlanButce
                 Msg.Mesaj("Pano (Clipboard) içerisinde uygun metin verisi bulunamadı.", True)
             End If
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub

@@ -38,6 +38,8 @@ Partial Public Class frm_odeme_giris
             GridColumn1.ColumnEdit = seckategori
             GridColumn15.ColumnEdit = seckategori
         Catch ex As Exception
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+            Msg.Hata(ex)
         End Try
 
 

@@ -40,6 +40,7 @@ Partial Public Class frm_odeme_giris
                     txtcarkod.Text = listform.Result(0).CarKod
                     txtcarunvan.Text = listform.Result(0).Unvan1
                 End If
+                listform.Dispose()
             Else
                 Komut.CommandText = "select TOP 1 CARKOD,CARUNVAN from " & ObredexCommon.Islemler.SirketName & "..CARKART WITH(NOLOCK) " & _
                                     "WHERE CARKOD +' ' + CARUNVAN LIKE '%'  + @kod +'%'"
@@ -122,11 +123,12 @@ Partial Public Class frm_odeme_giris
                     listform.txtAra.Text = txtkartkod.Text.Trim
                     If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                         txtkartkod.Text = listform.Result(0).CarKod
-                        ' The chosen code is looked up again with the same contains-match. This
-                        ' fills the title and loads the plans. If the code still matches more than
-                        ' one record, the list opens again.
-                        kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                        ' The chosen record fills the title as it is and its plans are loaded; a
+                        ' code that is part of other codes or titles is not looked up again.
+                        txtkartunvan.Text = listform.Result(0).Unvan1
+                        hareketler()
                     End If
+                    listform.Dispose()
                 Else
 
                     Komut.CommandText = "select TOP 1 CARKOD,CARUNVAN from " & ObredexCommon.Islemler.SirketName & "..CARKART WITH(NOLOCK) " & _
@@ -153,12 +155,15 @@ Partial Public Class frm_odeme_giris
                                     " WHERE BANHESKOD +' ' + BANHESADI LIKE '%' + @kod +'%'"
                 sayi = Komut.ExecuteScalar
                 If sayi = 0 Or sayi > 1 Then
+                    If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Dim listform = New ObredexBankaForms.FrmListBankHesap(True)
                     listform.txtAra.Text = txtkartkod.Text.Trim
                     If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                         txtkartkod.Text = listform.Result(0).BanKod
-                        kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                        txtkartunvan.Text = listform.Result(0).BankHesAd
+                        hareketler()
                     End If
+                    listform.Dispose()
                 Else
                     Komut.CommandText = "select TOP 1 BANHESKOD,BANHESADI from " & ObredexCommon.Islemler.SirketName & "..BANKHESAP WITH(NOLOCK) " & _
                                         "WHERE BANHESKOD +' ' + BANHESADI LIKE '%' + @kod +'%'"
@@ -179,11 +184,14 @@ Partial Public Class frm_odeme_giris
                                     " WHERE KASKOD +' ' + KASADI LIKE '%' + @kod +'%'"
                 sayi = Komut.ExecuteScalar
                 If sayi = 0 Or sayi > 1 Then
+                    If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Dim listform = New ObredexKasaForms.FrmListKasaKart(True)
                     If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                         txtkartkod.Text = listform.Result(0).KasKod
-                        kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                        txtkartunvan.Text = listform.Result(0).KasAdi
+                        hareketler()
                     End If
+                    listform.Dispose()
                 Else
                     Komut.CommandText = "select TOP 1 KASKOD,KASADI from " & ObredexCommon.Islemler.SirketName & "..KASAKART WITH(NOLOCK) " & _
                                         "WHERE KASKOD +' ' + KASADI LIKE '%' + @kod +'%'"
@@ -201,7 +209,8 @@ Partial Public Class frm_odeme_giris
                 End If
             End If
         Catch ex As Exception
-
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -271,7 +280,8 @@ Partial Public Class frm_odeme_giris
             End If
 
         Catch ex As Exception
-
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -355,20 +365,23 @@ Partial Public Class frm_odeme_giris
                 listform.txtAra.Text = txtkartkod.Text.Trim
                 If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     txtkartkod.Text = listform.Result(0).CarKod
-                    kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                    txtkartunvan.Text = listform.Result(0).Unvan1
+                    hareketler()
                 End If
             ElseIf txtkarttip.SelectedItem.ToString.Trim = "Banka" Then
                 Dim listform = New ObredexBankaForms.FrmListBankHesap(True)
                 listform.txtAra.Text = txtkartkod.Text.Trim
                 If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     txtkartkod.Text = listform.Result(0).BanKod
-                    kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                    txtkartunvan.Text = listform.Result(0).BankHesAd
+                    hareketler()
                 End If
             ElseIf txtkarttip.SelectedItem.ToString.Trim = "Kasa" Then
                 Dim listform = New ObredexKasaForms.FrmListKasaKart(True)
                 If listform.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     txtkartkod.Text = listform.Result(0).KasKod
-                    kart_getir(txtkarttip.SelectedItem.ToString.Trim, txtkartkod.Text.Trim)
+                    txtkartunvan.Text = listform.Result(0).KasAdi
+                    hareketler()
                 End If
             End If
         Catch ex As Exception
@@ -475,7 +488,7 @@ Partial Public Class frm_odeme_giris
             ' unchecked. Either way, the hide-and-reset branch runs once at the end.
             chktekrarla.Checked = True
             chktekrarla.Checked = False
-            txttekrartipi.SelectedText = "Aylık"
+            txttekrartipi.SelectedItem = "Aylık"
             txttekrarsayisi.Text = ""
             txttutar.EditValue = Nothing
             txttopluid.Text = ""

@@ -259,7 +259,8 @@ Partial Public Class frm_odeme_giris
                 Me.GridControl5.DataSource = ""
             End If
         Catch ex As Exception
-
+            If Me.Baglanti.State = ConnectionState.Open Then Me.Baglanti.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 

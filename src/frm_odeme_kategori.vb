@@ -66,6 +66,8 @@ Public Class frm_odeme_kategori
             GridControl1.DataSource = dt
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -179,6 +181,8 @@ Public Class frm_odeme_kategori
                 Msg.Mesaj(Msg.Deleted, False)
                 liste()
             Catch ex As Exception
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
+                Msg.Hata(ex)
             End Try
 
         Catch ex As Exception

@@ -137,7 +137,8 @@ ORDER BY FINPLNTAR DESC"
             If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             GridControl1.DataSource = dttable
         Catch ex As Exception
-
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+            Msg.Hata(ex)
         End Try
 
     End Sub
@@ -284,13 +285,15 @@ ORDER BY FINPLNTAR DESC"
                 cmd.Transaction = tran
                 ' One command is reused and only @FinPlnId changes per row. The paid amount is set
                 ' equal to the planned amount, and dates are stored as 8-character yyyyMMdd text.
+                ' The WHERE repeats the unpaid check on the server, so a plan paid or removed after
+                ' the list was loaded changes no row and stops the whole batch.
                 cmd.CommandText = "UPDATE " & SirketName & "..FINPLN" & vbCrLf &
                                   "SET FINPLNODENENTUTAR=FINPLNTUTAR," & vbCrLf &
                                   "FINPLNODEMETAR=@OdemeTarihi," & vbCrLf &
                                   "FINPLNODENDIFLAG=1," & vbCrLf &
                                   "FINPLNSONKULKOD=@KulKod," & vbCrLf &
                                   "FINPLNSONTAR=@SonTarih" & vbCrLf &
-                                  "WHERE FINPLNID=@FinPlnId"
+                                  "WHERE FINPLNID=@FinPlnId AND FINPLNODENDIFLAG=0"
                 cmd.Parameters.Add("@OdemeTarihi", SqlDbType.VarChar, 8)
                 cmd.Parameters.Add("@KulKod", SqlDbType.VarChar, 50)
                 cmd.Parameters.Add("@SonTarih", SqlDbType.VarChar, 8)
@@ -302,7 +305,7 @@ ORDER BY FINPLNTAR DESC"
                 For Each rowHandle In rowHandles
                     If rowHandle < 0 Then Continue For
                     cmd.Parameters("@FinPlnId").Value = CInt(GridView1.GetRowCellValue(rowHandle, "FINPLNID").ToString.Trim)
-                    cmd.ExecuteNonQuery()
+                    If cmd.ExecuteNonQuery() <> 1 Then Throw New Exception("Seçili finans planlarından biri ödenmiş veya listeden kaldırılmış. Toplu ödendi işlemi yapılamadı ...")
                 Next
                 ' A failure on any row rolls back the whole batch and rethrows. The outer Catch
                 ' then closes the connection and shows the error.

@@ -82,6 +82,8 @@ Public Class ButceTests
         Assert.Equal(-1150D, CDec(Butce.txtfark.EditValue))
         Assert.Equal(Color.Maroon, Butce.txtfark.BackColor)
         Assert.Equal({8000.0, 6850.0}, Butce.ChartControl1.Series("Series 1").Points.Cast(Of DevExpress.XtraCharts.SeriesPoint).Select(Function(p) p.Values(0)))
+        ' Payments are the expense (gider), collections with the carry-over the income (gelir).
+        Assert.Equal({"gider", "gelir"}, Butce.ChartControl1.Series("Series 1").Points.Cast(Of DevExpress.XtraCharts.SeriesPoint).Select(Function(p) p.Argument))
     End Sub
 
     <Fact>

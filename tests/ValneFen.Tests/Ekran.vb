@@ -14,6 +14,13 @@ Public Module Ekran
         End If
     End Sub
 
+    ''' <summary>Points a screen's own connection at a port where no server listens, as when the database is unreachable.</summary>
+    Public Sub BaglantiyiKes(ekran As Form)
+        Dim Alan = ekran.GetType().GetField("Baglan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim Baglanti = CType(Alan.GetValue(ekran), SqlConnection)
+        Baglanti.ConnectionString = Text.RegularExpressions.Regex.Replace(Baglanti.ConnectionString, "127\.0\.0\.1,\d+", "127.0.0.1,1")
+    End Sub
+
     ''' <summary>Lets the form's pending events run.</summary>
     Public Sub Bekle(Optional ms As Integer = 50)
         Dim Son = Date.Now.AddMilliseconds(ms)

@@ -25,6 +25,12 @@ Public Class FaturaFinansTests
         FaturaEkle(702, "Not")
         Tus(Liste, Keys.F5)
         Assert.Equal(2, Liste.GridView1.DataRowCount)
+
+        ' With the database out of reach, the list says so.
+        BaglantiyiKes(Liste)
+        Dim Hata = MesajlariYanitla(DialogResult.OK)
+        Tus(Liste, Keys.F5)
+        Assert.Single(Hata)
     End Sub
 
 End Class

@@ -114,19 +114,38 @@ Public Class FaturaListesiTests
     End Sub
 
     <Fact>
-    Public Sub OdenecekIleriTarihiReddeder()
+    Public Sub OdendiIleriTarihiReddederOdenecekKabulEder()
         Hazirla()
         Dim Liste = ListeAc()
         Liste.GridView1.FocusedRowHandle = 1
         Dim Gorulen As List(Of String) = Nothing
+        Dim Reddedilince As Integer = -1
         Detayda(Sub() Tus(Liste, Keys.F2),
                 Sub(d)
-                    d.RadioGroup1.SelectedIndex = 1
+                    d.RadioGroup1.SelectedIndex = 0
                     d.txtOdemeTar.EditValue = Date.Today.AddDays(3)
                     Gorulen = DialogYanitla(DialogResult.OK)
                     d.SimpleButton1.PerformClick()
+                    Reddedilince = CInt(Calistir("SELECT COUNT(*) FROM TFINFAT"))
+                    ' A payment still to be made may fall due later.
+                    d.RadioGroup1.SelectedIndex = 1
+                    d.SimpleButton1.PerformClick()
                 End Sub)
         Assert.Contains("Lütfen Geçerli Ödeme Tarihi Giriniz ...", Gorulen)
+        Assert.Equal(0, Reddedilince)
+        Assert.Equal("1", Calistir("SELECT CONVERT(nvarchar, FINFATISLEMTIPI) FROM TFINFAT WHERE FINFATREFNO=802"))
+    End Sub
+
+    <Fact>
+    Public Sub IptalEdilmisFaturaDetayAcmaz()
+        Hazirla()
+        Dim Liste = ListeAc()
+        Calistir("UPDATE FATFIS SET FATFISIPTALFLAG=1 WHERE FATFISREFNO=801")
+        Dim Gorulen = MesajlariYanitla(DialogResult.OK)
+        Tus(Liste, Keys.F2)
+        Bekle(300)
+        Assert.Empty(Gorulen)
+        Assert.Empty(Application.OpenForms.OfType(Of ValneFen.FrmFaturaDetayGiris))
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM TFINFAT")))
     End Sub
 

@@ -13,7 +13,7 @@ Public Class FinansPlaniTests
     Private Shared Function Ac(ByRef kategori As Integer) As frm_odeme_giris
         Baslat()
         Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU LIKE 'I8%'; DELETE FROM CARKART WHERE CARKOD LIKE 'I8%'; DELETE FROM CARHAR WHERE CARHARCARKOD LIKE 'I8%'; DELETE FROM AKTIVITE WHERE AKTKARTKODU LIKE 'I8%'")
-        Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('I8-A1', 'Ege Gıda'), ('I8-A2', 'Ege Tekstil'), ('I8-B1', 'Marmara Lojistik')")
+        Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('I8-A1', 'Ege Gıda'), ('I8-A2', 'Ege Tekstil'), ('I8-A20', 'Ege Yapı'), ('I8-B1', 'Marmara Lojistik')")
         kategori = CInt(Calistir("INSERT INTO FINPLANKAT (PLANKATADI) VALUES ('Kira'); SELECT SCOPE_IDENTITY()"))
         Return AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
     End Function
@@ -161,17 +161,25 @@ Public Class FinansPlaniTests
         Assert.Equal("I8-B1", f.txtkartkod.Text)
         Assert.Equal("Marmara Lojistik", f.txtkartunvan.Text)
 
+        ' I8-A2, picked from the list, is also part of I8-A20: the pick is taken as it is.
         f.txtkartkod.Text = "I8-A"
         Dim Arama As String = Nothing
+        Dim YenidenAcildi = False
         Modalda(Of ObredexCariForms.FrmListCarKart)(
             Sub(l)
                 Arama = l.txtAra.Text
                 l.Liste.CurrentCell = l.Liste.Rows(1).Cells(0)
                 l.btnSec.PerformClick()
+                Modalda(Of ObredexCariForms.FrmListCarKart)(
+                    Sub(Ikinci)
+                        YenidenAcildi = True
+                        Ikinci.Close()
+                    End Sub)
             End Sub)
         Olay(f.txtkartkod, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Bekle(200)
         Assert.Equal("I8-A", Arama)
+        Assert.False(YenidenAcildi)
         Assert.Equal("I8-A2", f.txtkartkod.Text)
         Assert.Equal("Ege Tekstil", f.txtkartunvan.Text)
         Assert.Equal(1, f.GridView2.DataRowCount)

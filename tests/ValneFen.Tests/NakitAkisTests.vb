@@ -80,6 +80,12 @@ Public Class NakitAkisTests
         DisaVerYanitla(Dosya)
         Ekran.SimpleButton2.PerformClick()
         Assert.Equal({"Banka Devri", "03.03.2031", "10.03.2031", "31.03.2031"}, XlsxSatirlari(Dosya).Skip(1).Select(Function(r) r(0)))
+
+        ' With the database out of reach, Listele says so.
+        BaglantiyiKes(Ekran)
+        Dim Hata = MesajlariYanitla(DialogResult.OK)
+        Ekran.SimpleButton1.PerformClick()
+        Assert.Single(Hata)
     End Sub
 
     <Fact>

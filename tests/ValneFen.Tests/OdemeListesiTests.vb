@@ -184,6 +184,20 @@ Public Class OdemeListesiTests
             Assert.Equal(Date.Today, CDate(Deger("SELECT FINPLNODEMETAR", Id)))
             Assert.Equal(CDec(Deger("SELECT FINPLNTUTAR", Id)), CDec(Deger("SELECT FINPLNODENENTUTAR", Id)))
         Next
+
+        ' A checked plan paid elsewhere after the list was loaded keeps its payment, and the batch stops.
+        Dim C = PlanEkle(New Date(2031, 3, 13), 400D, False)
+        Dim D = PlanEkle(New Date(2031, 3, 14), 500D, False)
+        Listele(Liste, New Date(2031, 3, 1), New Date(2031, 3, 31), 2)
+        Isaretle(Liste, C)
+        Isaretle(Liste, D)
+        Calistir("UPDATE FINPLN SET FINPLNODENDIFLAG=1, FINPLNODEMETAR=@p1, FINPLNODENENTUTAR=50 WHERE FINPLNID=@p0", D, New Date(2031, 3, 5))
+        Yanitlar = Yanitla(DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        Liste.BarButtonItem6.PerformClick()
+        Assert.Contains("Seçili finans planlarından biri ödenmiş veya listeden kaldırılmış. Toplu ödendi işlemi yapılamadı ...", Yanitlar(2))
+        Assert.Equal(New Date(2031, 3, 5), CDate(Deger("SELECT FINPLNODEMETAR", D)))
+        Assert.Equal(50D, CDec(Deger("SELECT FINPLNODENENTUTAR", D)))
+        Assert.False(CBool(Deger("SELECT FINPLNODENDIFLAG", C)))
     End Sub
 
     <Fact>

@@ -95,6 +95,16 @@ Public Class PlanButceTests
         Bekle()
         Assert.Equal(2, Ekran.gvButcePlan.DataRowCount)
 
+        ' A new budget for an account that has one updates it.
+        Ekran.barYeni.PerformClick()
+        Ekran.sluHesap.EditValue = "600"
+        Ekran.txtMiktar.Text = "25"
+        MesajlariYanitla(DialogResult.OK)
+        Ekran.barKaydet.PerformClick()
+        Bekle()
+        Assert.Equal(2, Ekran.gvButcePlan.DataRowCount)
+        Assert.Equal(25D, CDec(Tutar("600")))
+
         Ekran.gvButcePlan.FocusedRowHandle = 0
         Dim Sorulan = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         Ekran.barSil.PerformClick()

@@ -47,6 +47,8 @@ Public Class TopluGirisTests
         f.txtkartkod.Text = "T-C1"
         f.txtaciklama.Text = "Kira"
         Satir(f, 0, New Date(2026, 4, 10), 1500D)
+        ' A line with its card type and no card code takes the header's code.
+        f.GridViewTopluFinans.SetRowCellValue(0, "FINPLNKARTTIPI", "Cari")
         Satir(f, 1, New Date(2026, 5, 10), 1250.5D, "Mayıs")
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", "Banka")
         f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTKODU", "T-B1")
@@ -82,6 +84,16 @@ Public Class TopluGirisTests
         Assert.Equal("Belirtmiş Olduğunuz Cari Kart Listede Kayıtlı Değil ...", Gorulen(1))
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
         Assert.Equal("0", f.txtid.Text)
+
+        ' A line without its card type takes the header's, and its code is checked in that card list.
+        f.txtkartkod.Text = "T-C1"
+        f.GridViewTopluFinans.SetRowCellValue(1, "FINPLNKARTTIPI", DBNull.Value)
+        Gorulen = MesajlariYanitla(DialogResult.OK, DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Bekle(300)
+        Assert.Equal("Belirtmiş Olduğunuz Cari Kart Listede Kayıtlı Değil ...", Gorulen(1))
+        Assert.Equal(1, f.GridViewTopluFinans.FocusedRowHandle)
+        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN")))
     End Sub
 
     <Fact>
@@ -133,18 +145,29 @@ Public Class TopluGirisTests
         Tus(f, Keys.F4)
         Assert.Equal(51, f.GridViewTopluFinans.DataRowCount)
         Assert.Equal("", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNTUTAR").ToString)
+
+        ' New with the database out of reach says so and leaves none of the shown lines.
+        Satir(f, 0, New Date(2026, 4, 10), 100D)
+        BaglantiyiKes(f)
+        Dim Hata = MesajlariYanitla(DialogResult.OK)
+        Tus(f, Keys.F4)
+        Assert.Single(Hata)
+        Assert.Equal(0, f.GridViewTopluFinans.DataRowCount)
     End Sub
 
     <Fact>
     Public Sub SatirAraclariVeTarihUygulama()
         Dim f = Ac()
         Clipboard.SetText("01.03.2026" & vbTab & "150,50" & vbTab & "Kira" & vbCrLf & "02.04.2026" & vbTab & "200" & vbTab & "Elektrik" & vbCrLf)
+        f.GridViewTopluFinans.SetRowCellValue(2, "FINPLNKARTTIPI", "Banka")
         f.GridViewTopluFinans.FocusedRowHandle = 2
         f.btnDetayYapistir.PerformClick()
         Assert.Equal(53, f.GridViewTopluFinans.DataRowCount)
         Assert.Equal(New Date(2026, 3, 1), f.GridViewTopluFinans.GetRowCellValue(2, "FINPLNVADETAR"))
         Assert.Equal(150.5D, CDec(f.GridViewTopluFinans.GetRowCellValue(2, "FINPLNTUTAR")))
         Assert.Equal("Elektrik", f.GridViewTopluFinans.GetRowCellValue(3, "FINPLNACIKLAMA"))
+        ' The pasted lines go in at the focused row; the row that stood there moves down under them.
+        Assert.Equal("Banka", f.GridViewTopluFinans.GetRowCellValue(4, "FINPLNKARTTIPI"))
 
         f.GridViewTopluFinans.FocusedRowHandle = 2
         f.btnDetaySatirEkle.PerformClick()
