@@ -296,7 +296,7 @@ Partial Class FrmFaturaDetayGiris
         '
         'SimpleButton1
         '
-        Me.SimpleButton1.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.SimpleButton1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SimpleButton1.ImageOptions.Image = CType(resources.GetObject("SimpleButton1.ImageOptions.Image"), System.Drawing.Image)
         Me.SimpleButton1.ImageOptions.ImageToTextAlignment = DevExpress.XtraEditors.ImageAlignToText.TopCenter
         Me.SimpleButton1.Location = New System.Drawing.Point(167, 440)

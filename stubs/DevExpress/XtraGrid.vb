@@ -390,6 +390,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             ' An open cell editor is closed first, so it does not stay behind over the new columns.
             HideCellEditor(False)
             If g.IsCurrentCellInEditMode Then g.EndEdit()
+            ' Mono's DataGridView keeps its first shown column when the columns are cleared, and its next paint
+            ' fails: a grid scrolled sideways goes back to its first column first.
+            Dim leftmost = g.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Visible)
+            If g.HorizontalScrollingOffset > 0 AndAlso g.CurrentCell IsNot Nothing AndAlso leftmost IsNot Nothing Then g.CurrentCell = g.Rows(g.CurrentCell.RowIndex).Cells(leftmost.Index)
             g.Columns.Clear()
             AddLeadColumns(g)
             Dim props = ListBindingHelper.GetListItemProperties(GridControl.ListSource)

@@ -18,7 +18,7 @@ Public Module Ekran
     Public Sub BaglantiyiKes(ekran As Form)
         Dim Alan = ekran.GetType().GetField("Baglan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim Baglanti = CType(Alan.GetValue(ekran), SqlConnection)
-        Baglanti.ConnectionString = Text.RegularExpressions.Regex.Replace(Baglanti.ConnectionString, "127\.0\.0\.1,\d+", "127.0.0.1,1")
+        Baglanti.ConnectionString = Text.RegularExpressions.Regex.Replace(Baglanti.ConnectionString, "127\.0\.0\.1,\d+", "127.0.0.1,1") & ";Connect Timeout=1"
     End Sub
 
     ''' <summary>Lets the form's pending events run.</summary>

@@ -85,13 +85,17 @@ Public Class FaturaListesiTests
         Dim Liste = ListeAc()
         Liste.GridView1.FocusedRowHandle = 1
         Dim Gorulen As List(Of String) = Nothing
+        Dim Sonuc As DialogResult
         Detayda(Sub() Tus(Liste, Keys.F2),
                 Sub(d)
                     d.RadioGroup1.SelectedIndex = 2
                     Gorulen = DialogYanitla(DialogResult.OK)
                     d.SimpleButton1.PerformClick()
+                    Sonuc = d.DialogResult
                 End Sub)
         Assert.Contains("Lütfen Açıklama Giriniz ...", Gorulen)
+        ' The dialog stays open with what was entered, for the missing description.
+        Assert.Equal(DialogResult.None, Sonuc)
         Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM TFINFAT")))
     End Sub
 

@@ -142,6 +142,10 @@ Public Class TopluGirisTests
         Assert.False(f.BarButtonItem3.Enabled)
 
         Satir(f, 0, New Date(2026, 4, 10), 100D)
+        ' The lines scrolled to their last column, as a user scrolls sideways, before new.
+        Dim Izgara = Tablo(f.GridControl1)
+        Izgara.CurrentCell = Izgara.Rows(0).Cells(Izgara.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible).Index)
+        Bekle()
         Tus(f, Keys.F4)
         Assert.Equal(51, f.GridViewTopluFinans.DataRowCount)
         Assert.Equal("", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNTUTAR").ToString)
