@@ -8,7 +8,7 @@ Public Class FrmOdemeTamam
     Dim vadetarihi As Date
     Dim islemcinsi As String
     Dim kartkodu As String
-    Dim kartcinsi As String
+    Dim kartunvan As String
     Dim karttipi, aciklama As String
     Dim tutar As Decimal
     Dim parabirimi As String
@@ -33,7 +33,7 @@ Public Class FrmOdemeTamam
             If rd.Read = True Then
                 islemcinsi = rd("FINPLNISLEM").ToString.Trim
                 kartkodu = rd("FINPLNKARTKODU").ToString.Trim
-                kartcinsi = rd("FINPLNKARTUNVAN").ToString.Trim
+                kartunvan = rd("FINPLNKARTUNVAN").ToString.Trim
                 karttipi = rd("FINPLNKARTTIPI").ToString.Trim
                 aciklama = rd("FINPLNACIKLAMA").ToString.Trim
                 tutar = CDec(rd("FINPLNTUTAR").ToString.Trim)
@@ -49,7 +49,7 @@ Public Class FrmOdemeTamam
                 txtparabirimi.SelectedItem = parabirimi
                 txttutar.EditValue = tutar
                 txtkartkod.Text = kartkodu
-                txtkartunvan.Text = kartcinsi
+                txtkartunvan.Text = kartunvan
                 If islemcinsi.ToString.Trim = "Ödeme" Then
                     lbl2.Text = "* Eğer Ödeme Tutarının Tamamı Ödenmiş İse Alanı Boş Bırakabilirsiniz ..."
                     lbltarih.Text = "Ödeme Tari&hi"

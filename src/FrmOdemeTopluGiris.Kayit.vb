@@ -316,7 +316,7 @@ SET FINPLNTOPID='" & TopID & "' WHERE FINPLNID='" & TopID & "'"
         End Try
     End Sub
 
-    Private Sub GridView1_CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs) Handles GridViewTopluFinans.CustomColumnDisplayText
+    Private Sub GridViewTopluFinans_CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs) Handles GridViewTopluFinans.CustomColumnDisplayText
         Try
             If e.Column.FieldName = "FINPLNODEMETAR" Then
                 ' Payment dates in year 1900 and paid amounts of zero are shown blank, matching

@@ -30,12 +30,12 @@ Public Class frm_PlanButce
     Private Sub frm_PlanButce_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Set initial dates
-            Dim safeStart = New Date(Date.Now.Year, Date.Now.Month, 1)
+            Dim ayBasi = New Date(Date.Now.Year, Date.Now.Month, 1)
             ' Both date ranges default to the first day of the current month through now.
-            dtBaslangicRapor.EditValue = safeStart
+            dtBaslangicRapor.EditValue = ayBasi
             dtBitisRapor.EditValue = Date.Now
 
-            dtBaslangicGG.EditValue = safeStart
+            dtBaslangicGG.EditValue = ayBasi
             dtBitisGG.EditValue = Date.Now
             
             ' Load data

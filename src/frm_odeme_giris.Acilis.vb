@@ -15,12 +15,12 @@ Partial Public Class frm_odeme_giris
         Try
             If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             Baglanti.Open()
-            Dim dr As New SqlClient.SqlCommand
-            dr.Connection = Baglanti
+            Dim cmd As New SqlClient.SqlCommand
+            cmd.Connection = Baglanti
             ' The company name is wrapped in brackets with any "]" doubled, so it is read as one
             ' quoted database name in the three-part name.
-            dr.CommandText = "select * from [" & ObredexCommon.Islemler.SirketName.Replace("]", "]]") & "]..FINPLANKAT with(nolock) ORDER BY PLANKATID"
-            Dim da As New SqlClient.SqlDataAdapter(dr)
+            cmd.CommandText = "select * from [" & ObredexCommon.Islemler.SirketName.Replace("]", "]]") & "]..FINPLANKAT with(nolock) ORDER BY PLANKATID"
+            Dim da As New SqlClient.SqlDataAdapter(cmd)
             Dim dt As New DataTable
             da.Fill(dt)
             If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
@@ -80,14 +80,14 @@ Partial Public Class frm_odeme_giris
              ObredexCommon.Islemler.Command,
              ObredexCommon.Obredex.Enums.Moduller.FinansBanka)
 
-            Dim Titte As ObredexCommon.Obredex.Data.Eta.Titles.IResult = titles.Islem(
+            Dim Basliklar As ObredexCommon.Obredex.Data.Eta.Titles.IResult = titles.Islem(
              ObredexCommon.Obredex.Data.Eta.Titles.Type.Titles)
 
             ' A blank or whitespace-only title falls back to the default label; otherwise it is
             ' trimmed.
-            itemOzkod1.Text = If(String.IsNullOrWhiteSpace(Titte.Saha1), "Özel Kod 1", Titte.Saha1.Trim())
-            itemOzkod2.Text = If(String.IsNullOrWhiteSpace(Titte.Saha2), "Özel Kod 2", Titte.Saha2.Trim())
-            itemOzkod3.Text = If(String.IsNullOrWhiteSpace(Titte.Saha3), "Özel Kod 3", Titte.Saha3.Trim())
+            itemOzkod1.Text = If(String.IsNullOrWhiteSpace(Basliklar.Saha1), "Özel Kod 1", Basliklar.Saha1.Trim())
+            itemOzkod2.Text = If(String.IsNullOrWhiteSpace(Basliklar.Saha2), "Özel Kod 2", Basliklar.Saha2.Trim())
+            itemOzkod3.Text = If(String.IsNullOrWhiteSpace(Basliklar.Saha3), "Özel Kod 3", Basliklar.Saha3.Trim())
 
 
             For Each gw As DevExpress.XtraGrid.Views.Grid.GridView In

@@ -33,13 +33,13 @@ Partial Public Class frm_odeme_giris
         Try
             If Me.Baglanti.State = ConnectionState.Open Then Me.Baglanti.Close()
             Me.Baglanti.Open()
-            Dim KAYIT_SIL As New SqlClient.SqlCommand
-            KAYIT_SIL.Connection = Baglanti
+            Dim Komut As New SqlClient.SqlCommand
+            Komut.Connection = Baglanti
             ' Runs on the shared connection, so any connection left open by an earlier step is
             ' closed first and reopened here. Only rows with FINPLNFIRMA=0 are loaded, the same
             ' filter the delete uses.
-            KAYIT_SIL.CommandText = "select top 1 * from " & Islemler.SirketName & "..FINPLN WITH(NOLOCK) WHERE FINPLNID='" & id & "' AND FINPLNFIRMA=0"
-            Dim rd1 As SqlClient.SqlDataReader = KAYIT_SIL.ExecuteReader
+            Komut.CommandText = "select top 1 * from " & Islemler.SirketName & "..FINPLN WITH(NOLOCK) WHERE FINPLNID='" & id & "' AND FINPLNFIRMA=0"
+            Dim rd1 As SqlClient.SqlDataReader = Komut.ExecuteReader
             If rd1.Read = True Then
                 Me.txtid.Text = rd1("FINPLNID").ToString.Trim
                 Me.txttopluid.Text = rd1("FINPLNTOPID").ToString.Trim

@@ -422,7 +422,7 @@ Partial Public Class frm_odeme_giris
     End Sub
 
 
-    Private Sub txtid_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtid.TextChanged
+    Private Sub txtid_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtid.TextChanged
         Try
             ' An empty or "0" id means a new, unsaved plan. The paid date and paid amount are
             ' hidden, and delete and record info are off.
@@ -463,7 +463,7 @@ Partial Public Class frm_odeme_giris
 
     Sub yeni_plan()
         Try
-            ' Clearing the id raises txtid_EditValueChanged, which hides the paid fields and
+            ' Clearing the id raises txtid_TextChanged, which hides the paid fields and
             ' disables delete and record info.
             txtid.Text = ""
             txttar.EditValue = Now

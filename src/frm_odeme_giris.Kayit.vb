@@ -187,7 +187,7 @@ WHERE FINPLNID='" & vid & "'"
         End Try
     End Sub
     'Grid Edit kapatıyor
-    Sub aa(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Sub GridEditKapat(sender As Object, e As System.ComponentModel.CancelEventArgs)
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         Try
             If view.FocusedRowHandle = 0 Then

@@ -331,9 +331,8 @@ ORDER BY FINPLNTAR DESC"
             ' before anything is read.
             If Not GridView1.UpdateCurrentRow() Then Exit Sub
 
-            ' This holds FINPLNID values, not row handles. The set drops duplicates and updates
-            ' run in ascending id order.
-            Dim rowHandles As New SortedSet(Of Integer)()
+            ' The set drops duplicate ids, and the updates run in ascending id order.
+            Dim finPlnIdler As New SortedSet(Of Integer)()
             For Each rowHandle In GridView1.GetSelectedRows()
                 If rowHandle < 0 Then Continue For
                 If OdendiMi(rowHandle) Then
@@ -342,10 +341,10 @@ ORDER BY FINPLNTAR DESC"
                 End If
 
                 Dim finPlnId As Integer = CInt(GridView1.GetRowCellValue(rowHandle, "FINPLNID"))
-                rowHandles.Add(finPlnId)
+                finPlnIdler.Add(finPlnId)
             Next
 
-            If rowHandles.Count = 0 Then
+            If finPlnIdler.Count = 0 Then
                 Msg.Mesaj("Lütfen vade tarihi güncellenecek finans planlarını işaretleyiniz ...", False)
                 Exit Sub
             End If
@@ -355,7 +354,7 @@ ORDER BY FINPLNTAR DESC"
 
             Dim vade As String = vadeTarihi.ToString("dd.MM.yyyy")
 
-            If Msg.Sor(rowHandles.Count & " adet finans planının vade tarihini " & vade & " olarak güncellemek istediğinizden emin misiniz ...", False) <> DialogResult.OK Then Exit Sub
+            If Msg.Sor(finPlnIdler.Count & " adet finans planının vade tarihini " & vade & " olarak güncellemek istediğinizden emin misiniz ...", False) <> DialogResult.OK Then Exit Sub
 
             If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             Baglanti.Open()
@@ -375,7 +374,7 @@ ORDER BY FINPLNTAR DESC"
                     cmd.Parameters.Add("@SonTarih", SqlDbType.DateTime).Value = DateTime.Now
 
                     Dim finPlnId = cmd.Parameters.Add("@FinPlnId", SqlDbType.Int)
-                    For Each id In rowHandles
+                    For Each id In finPlnIdler
                         finPlnId.Value = id
                         ' A single mismatch rolls back every update already made in this batch and
                         ' reloads the list, so the change applies to all selected plans or to
@@ -393,7 +392,7 @@ ORDER BY FINPLNTAR DESC"
             End Using
 
             liste()
-            Msg.Mesaj(rowHandles.Count & " adet finans planının vade tarihi " & vade & " olarak güncellendi ...", False)
+            Msg.Mesaj(finPlnIdler.Count & " adet finans planının vade tarihi " & vade & " olarak güncellendi ...", False)
         Catch ex As Exception
             Msg.Hata(ex)
         Finally
@@ -455,14 +454,11 @@ ORDER BY FINPLNTAR DESC"
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Handles btnyeni, the new-plan button. Export is handled by BarButtonItem4_ItemClick_1.
-    ''' </summary>
-    Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnyeni.ItemClick
+    Private Sub btnyeni_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnyeni.ItemClick
         Try
-            Dim ugrid As New frm_odeme_giris()
-            ugrid.yeni_plan()
-            ugrid.Show()
+            Dim frm As New frm_odeme_giris()
+            frm.yeni_plan()
+            frm.Show()
         Catch ex As Exception
 
         End Try
@@ -486,8 +482,8 @@ ORDER BY FINPLNTAR DESC"
             If e.RowHandle >= 0 Then
                 ' A DBNull flag gives empty text, CBool throws, and the row keeps its normal
                 ' colour.
-                Dim iade = GridView1.GetRowCellValue(e.RowHandle, "FINPLNODENDIFLAG").ToString.Trim
-                If CBool(iade) Then
+                Dim odendi = GridView1.GetRowCellValue(e.RowHandle, "FINPLNODENDIFLAG").ToString.Trim
+                If CBool(odendi) Then
                     e.Appearance.BackColor = Color.Green
                     e.Appearance.ForeColor = Color.White
                 End If
@@ -497,10 +493,10 @@ ORDER BY FINPLNTAR DESC"
         End Try
     End Sub
 
-    Private Sub BarButtonItem4_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+    Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Try
-            Dim ugrid As New ObredexForms.FrmExport(GridView1, "Ödeme Listesi")
-            ugrid.Show()
+            Dim frm As New ObredexForms.FrmExport(GridView1, "Ödeme Listesi")
+            frm.Show()
         Catch ex As Exception
 
         End Try
