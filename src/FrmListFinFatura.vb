@@ -21,9 +21,8 @@ Public Class FrmListFinFatura
     Sub Liste() Handles BarButtonItem1.ItemClick
         Try
 
-            ' State 1 is ConnectionState.Open, so a connection left open by an earlier run is
-            ' closed first and Open does not throw.
-            If Baglan.State = 1 Then
+            ' A connection left open by an earlier run is closed first, so Open does not throw.
+            If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
             Baglan.Open()
@@ -38,11 +37,11 @@ Public Class FrmListFinFatura
             Adaptor.Fill(Table)
             ' Grid columns bind by FieldName, so they must match the returned column names.
             GridControl1.DataSource = Table
-            If Baglan.State = 1 Then
+            If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
         Catch ex As Exception
-            If Baglan.State = 1 Then
+            If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
             Msg.Hata(ex)

@@ -125,7 +125,7 @@ New DevExpress.XtraGrid.Views.Grid.GridView() {GridView1, GridView2, GridView3, 
                 "AND OZKODKODU IS NOT NULL AND LTRIM(RTRIM(OZKODKODU)) <> '' " &
                 "ORDER BY OZKODKONU, OZKODKODU", con)
 
-                    cmd.Parameters.Add("@Modul", SqlDbType.Int).Value = 127
+                    cmd.Parameters.Add("@Modul", SqlDbType.Int).Value = CInt(ObredexCommon.Obredex.Enums.Moduller.Planlanan_Odeme_Tahsilat)
                     cmd.Parameters.Add("@Konu1", SqlDbType.Int).Value = 1
                     cmd.Parameters.Add("@Konu2", SqlDbType.Int).Value = 2
                     cmd.Parameters.Add("@Konu3", SqlDbType.Int).Value = 3

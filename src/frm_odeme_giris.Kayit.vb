@@ -20,7 +20,7 @@ Partial Public Class frm_odeme_giris
                 Msg.Mesaj("Lütfen Döviz Kodunu Beliritniz ...", True) : txtdovtur.Focus() : Exit Sub
             End If
             'Girilen Değerler Kontrol Ediliyor....
-            If Baglanti.State = 1 Then Baglanti.Close()
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             Baglanti.Open()
             Dim cmd As New SqlCommand
             cmd.Connection = Baglanti
@@ -35,7 +35,7 @@ Partial Public Class frm_odeme_giris
                         rd.Close()
                     Else
                         rd.Close()
-                        If Baglanti.State = 1 Then Baglanti.Close()
+                        If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                         Msg.Mesaj("Belirtmiş Olduğunuz Cari Kart Tabloda Kayıtlı Değil ...", True)
                         txtkartkod.Focus()
                         Exit Sub
@@ -47,7 +47,7 @@ Partial Public Class frm_odeme_giris
                         rd.Close()
                     Else
                         rd.Close()
-                        If Baglanti.State = 1 Then Baglanti.Close()
+                        If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                         Msg.Mesaj("Belirtmiş Olduğunuz Banka Kartı Tabloda Kayıtlı Değil ...", True)
                         txtkartkod.Focus()
                         Exit Sub
@@ -59,7 +59,7 @@ Partial Public Class frm_odeme_giris
                         rd.Close()
                     Else
                         rd.Close()
-                        If Baglanti.State = 1 Then Baglanti.Close()
+                        If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                         Msg.Mesaj("Belirtmiş Olduğunuz Kasa Kartı Tabloda Kayıtlı Değil ...", True)
                         txtkartkod.Focus()
                         Exit Sub
@@ -70,12 +70,12 @@ Partial Public Class frm_odeme_giris
                 'kayıt tipi tekrarlı ise bu kontroller olmalı
                 If txttekrarsayisi.Text.Trim = "" Then
                     Msg.Mesaj("Lütfen Tekrar Sayisi Giriniz ...", True)
-                    If Baglanti.State = 1 Then Baglanti.Close()
+                    If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Exit Sub
                 End If
                 If CInt(txttekrarsayisi.Text.Trim) <= 0 Then
                     Msg.Mesaj("Geçersiz Tekrar Sayısı ...", True)
-                    If Baglanti.State = 1 Then Baglanti.Close()
+                    If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Exit Sub
                 End If
             End If
@@ -87,7 +87,7 @@ Partial Public Class frm_odeme_giris
             If Msg.Sor("Ekrandaki Bilgiyi Kayıt Etmek İstediğinizden Emin misiniz ...", False) = DialogResult.OK Then
 
             Else
-                If Baglanti.State = 1 Then Baglanti.Close()
+                If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                 Exit Sub
             End If
 
@@ -160,7 +160,7 @@ WHERE FINPLNID='" & vid & "'"
                     cmd.ExecuteNonQuery()
                 End If
                 tx.Commit()
-                If Baglanti.State = 1 Then Baglanti.Close()
+                If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                 Msg.Mesaj("Kayıt İşlemi Başarıyla Tamamlandı ...", False)
                 bekle = False
                 txtid.Text = vid.ToString.Trim
@@ -179,10 +179,10 @@ WHERE FINPLNID='" & vid & "'"
 
                 End Try
                 Msg.Hata(ex)
-                If Baglanti.State = 1 Then Baglanti.Close()
+                If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             End Try
         Catch ex As Exception
-            If Baglanti.State = 1 Then Baglanti.Close()
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
             Msg.Hata(ex)
         End Try
     End Sub
