@@ -209,7 +209,6 @@ INNER JOIN " & SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BANHARHESKO
             ' With no focused row the cell value is Nothing, ToString throws, and the Catch
             ' swallows it, so nothing opens.
             Dim Id As Integer = GridView1.GetFocusedRowCellValue("FINPLNID").ToString
-            Dim Firma As String = GridView1.GetFocusedRowCellValue("FINPLNFIRMA").ToString
             Dim frp As New FrmOdemeTamam(Id)
             frp.Show()
         Catch ex As Exception
@@ -220,7 +219,6 @@ INNER JOIN " & SirketName & "..BANKHESAP  with(nolock)  ON BANHESKOD=BANHARHESKO
     Private Sub RepositoryItemButtonEdit2_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit2.ButtonClick
         Try
             Dim Id As Integer = GridView2.GetFocusedRowCellValue("FINPLNID").ToString
-            Dim Firma As String = GridView2.GetFocusedRowCellValue("FINPLNFIRMA").ToString
             Dim frp As New FrmOdemeTamam(Id)
             frp.Show()
         Catch ex As Exception

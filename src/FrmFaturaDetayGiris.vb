@@ -102,14 +102,14 @@ VALUES(@FatRefNo,@EvrakNo,@IslemTipi,
             ' The record type is the selected radio index stored as text: 0 paid, 1 to be paid, 2
             ' note.
             Komut.Parameters.AddWithValue("@IslemTipi", CStr(n))
-            Komut.Parameters.AddWithValue("@VadeTar", If(CStr(Obredex.DateToSting(txtOdemeTar.EditValue)), ""))
+            Komut.Parameters.AddWithValue("@VadeTar", If(Obredex.DateToSting(txtOdemeTar.EditValue), ""))
             ' An empty day field is stored as 0.
             Komut.Parameters.AddWithValue("@VadeGun", CStr(If(txtOdemeGun.EditValue.ToString = "", 0, txtOdemeGun.EditValue)))
             Komut.Parameters.AddWithValue("@OdemeSekli", txtOdemeSekli.SelectedItem.ToString.Trim)
             Komut.Parameters.AddWithValue("@Aciklama", txtAciklama.Text.Trim)
             Komut.Parameters.AddWithValue("@IlkTar", Now.ToString("yyyyMMdd HH:mm:ss"))
-            Komut.Parameters.AddWithValue("@KulKod", If(CStr(KulKod), ""))
-            Komut.Parameters.AddWithValue("@PcName", My.Computer.Name.ToString.Replace("'", ""))
+            Komut.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
+            Komut.Parameters.AddWithValue("@PcName", My.Computer.Name.Replace("'", ""))
             Komut.ExecuteNonQuery()
             ' Note entries leave the invoice row unchanged. Paid and to-be-paid entries reset
             ' FATFISSEVNO to 0.

@@ -43,14 +43,14 @@ Public Class FrmOdemeTamam
                 txtkarttip.SelectedItem = karttipi
                 txtaciklama.Text = aciklama
                 txtislemcinsi.SelectedItem = islemcinsi
-                Me.Text = islemcinsi.ToString.Trim & " Bilgisi"
+                Me.Text = islemcinsi & " Bilgisi"
                 ' Runs after Me.Text is set, so the header shows the same "<işlem> Bilgisi" title.
-                lbl.Text = Text.ToString.Trim
+                lbl.Text = Text.Trim
                 txtparabirimi.SelectedItem = parabirimi
                 txttutar.EditValue = tutar
                 txtkartkod.Text = kartkodu
                 txtkartunvan.Text = kartunvan
-                If islemcinsi.ToString.Trim = "Ödeme" Then
+                If islemcinsi = "Ödeme" Then
                     lbl2.Text = "* Eğer Ödeme Tutarının Tamamı Ödenmiş İse Alanı Boş Bırakabilirsiniz ..."
                     lbltarih.Text = "Ödeme Tari&hi"
                     lbltutar.Text = "Ödeme Tuta&rı"
@@ -107,7 +107,7 @@ Public Class FrmOdemeTamam
                 "FINPLNSONKULKOD=@SONKULKOD," & vbCrLf &
                 "FINPLNSONTAR=@SONTAR" & vbCrLf &
                 "WHERE FINPLNID=@FINPLNID"
-            Cmd.Parameters.AddWithValue("@ODENENTUTAR", New Obredex.Convert().DecimalToSting(txtodenentutar.EditValue.ToString) & "")
+            Cmd.Parameters.AddWithValue("@ODENENTUTAR", New Obredex.Convert().DecimalToSting(txtodenentutar.EditValue.ToString))
             ' The payment date is written as a yyyyMMdd string, the same format as FINPLNSONTAR.
             Cmd.Parameters.AddWithValue("@ODEMETAR", CDate(txtodemetar.EditValue).ToString("yyyyMMdd"))
             Cmd.Parameters.AddWithValue("@SONKULKOD", Islemler.KulKod & "")

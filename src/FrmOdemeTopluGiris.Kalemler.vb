@@ -107,12 +107,10 @@ Partial Public Class FrmOdemeTopluGiris
 
     Sub indicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles GridViewTopluFinans.CustomDrawRowIndicator
         Try
-            Dim View As GridView = DirectCast(sender, GridView)
             If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
                 ' Row handle 0 is shown as 1. Negative handles, such as the new-item row, keep
                 ' their default indicator.
                 e.Info.DisplayText = (e.RowHandle + 1).ToString
-                Dim IsValueChanged As Boolean = False
                 e.Appearance.TextOptions.HAlignment = HorzAlignment.Near
             End If
         Catch ex As Exception

@@ -244,11 +244,11 @@ Partial Public Class FrmOdemeTopluGiris
                             comm.Parameters("@KartKodu").Value = If(KartKodu, "")
                             comm.Parameters("@KartUnvan").Value = If(KartUnvan, "")
                             comm.Parameters("@CariKod").Value = If(CariKod, "")
-                            comm.Parameters("@CariUnvan").Value = CariUnvan.ToString.Trim
-                            comm.Parameters("@Aciklama").Value = Aciklama.ToString.Trim
+                            comm.Parameters("@CariUnvan").Value = CariUnvan.Trim
+                            comm.Parameters("@Aciklama").Value = Aciklama.Trim
                             comm.Parameters("@ParaBirimi").Value = If(ParaBirimi, "")
                             comm.Parameters("@DovizTuru").Value = If(dovizturu, "")
-                            comm.Parameters("@KulKod").Value = If(Islemler.KulKod, "").ToString
+                            comm.Parameters("@KulKod").Value = If(Islemler.KulKod, "")
 
 
                             ' FINPLNODENDIFLAG is 1 only when the amount equals the paid amount.
@@ -267,9 +267,9 @@ VALUES('" & Tar & "'," & If(i > 0, TopID, 0) & ",
 @DovizTuru,
 '" & Odenme & "',
 '" & dVeri.DecimalToSting(Odenen) & "',
-'" & If(Tutar = Odenen, 1, 0) & "','" & False & "',
-'" & 0 & "',
-'" & False & "',@KulKod,'" & Now.ToString("yyyyMMdd HH:mm:ss") & "',0,@FinOzkod1,@FinOzkod2,@FinOzkod3) " & If(i = 0, "select SCOPE_IDENTITY()", "")
+'" & If(Tutar = Odenen, 1, 0) & "','False',
+'0',
+'False',@KulKod,'" & Now.ToString("yyyyMMdd HH:mm:ss") & "',0,@FinOzkod1,@FinOzkod2,@FinOzkod3) " & If(i = 0, "select SCOPE_IDENTITY()", "")
                             ' i counts inserted lines, not grid rows. The group is keyed to the
                             ' first line actually saved, even when earlier grid rows were skipped.
                             If i = 0 Then

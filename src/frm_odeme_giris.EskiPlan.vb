@@ -7,7 +7,7 @@ Partial Public Class frm_odeme_giris
         Try
             ' Buttons in group 1 open the statement for the card code. Every other button opens
             ' the activity window for the same code.
-            If CType(e.Button, DevExpress.XtraEditors.ButtonPanel.IBaseButton).Properties.GroupIndex = 1 Then
+            If e.Button.Properties.GroupIndex = 1 Then
                 Dim frm As New frm_detay_carekstre(Me.txtkartkod.Text.Trim)
                 frm.ShowDialog()
             Else
@@ -75,8 +75,7 @@ Partial Public Class frm_odeme_giris
                 Else
                     Dim OKD As String = rd1("FINPLNODEMETAR").ToString.Trim
                     ' A payment date in year 1900 is treated as having no date.
-                    Dim myDate As Date = If(CDate(OKD).Year = "1900", Nothing, CDate(OKD))
-                    Me.txtodemetarihi.EditValue = myDate
+                    Me.txtodemetarihi.EditValue = If(CDate(OKD).Year = 1900, Nothing, CDate(OKD))
                 End If
                 Me.txttekrartipi.SelectedItem = rd1("FINPLNTEKRARTIPI").ToString.Trim
                 Me.txttekrarsayisi.Text = rd1("FINPLNTEKRARSAYISI").ToString.Trim

@@ -481,7 +481,6 @@ Partial Public Class frm_odeme_giris
             txtOzkod1.Text = ""
             txtOzkod2.Text = ""
             txtOzkod3.Text = ""
-            txtdovtur.SelectedItem = ""
             txtodemetarihi.Text = ""
             txtodenentutar.Text = ""
             ' Set to True first so CheckedChanged fires with False even when the box was already

@@ -79,11 +79,6 @@ Partial Public Class frm_odeme_giris
                     Exit Sub
                 End If
             End If
-            Dim dt As New DataTable
-            If chktekrarla.Checked = True Then
-
-            End If
-
             If Msg.Sor("Ekrandaki Bilgiyi Kayıt Etmek İstediğinizden Emin misiniz ...", False) = DialogResult.OK Then
 
             Else
@@ -169,7 +164,7 @@ WHERE FINPLNID='" & vid & "'"
                 Else
                     txttopluid.Text = "0"
                 End If
-                If e.Item.Name.ToString() = "BarButtonItem2" Then yeni_plan()
+                If e.Item.Name = "BarButtonItem2" Then yeni_plan()
                 hareketler()
                 BugununPlanlariniYukle()
             Catch ex As Exception
