@@ -208,7 +208,6 @@ Namespace DevExpress.XtraBars.Docking2010
             Controls.Clear()
             Dim x = 0
             For Each item In Buttons
-                Dim button = item
                 Dim p = item.Properties
                 Dim image = If(p.UseImage, p.Image, Nothing)
                 Dim c As New Button With {
@@ -220,7 +219,7 @@ Namespace DevExpress.XtraBars.Docking2010
                 Dim textWidth = If(c.Text = "", 0, TextRenderer.MeasureText(c.Text, Font).Width + 8)
                 c.Size = New Size(If(p.Width > 0, p.Width, Math.Max(24, If(image Is Nothing, 0, image.Width + 8) + textWidth)), Math.Max(24, Height))
                 tips.SetToolTip(c, p.ToolTip)
-                AddHandler c.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonEventArgs(button))
+                AddHandler c.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonEventArgs(item))
                 Controls.Add(c)
                 If p.Visible Then x += c.Width + intervalValue
             Next

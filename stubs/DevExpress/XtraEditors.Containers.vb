@@ -2,7 +2,6 @@
 ' SplitContainerControl, SeparatorControl) and the header buttons of a GroupControl, built on System.Windows.Forms.
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.ButtonPanel
-Imports DevExpress.XtraEditors.ButtonsPanelControl
 
 Namespace DevExpress.XtraEditors.ButtonPanel
 
@@ -127,8 +126,7 @@ Namespace DevExpress.XtraEditors
                     .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Height = HeaderHeight - 4,
                     .FlatStyle = FlatStyle.Flat, .TextImageRelation = TextImageRelation.ImageBeforeText}
                 If p.UseImage AndAlso p.Image IsNot Nothing Then b.Image = New Bitmap(p.Image, 16, 16)
-                Dim button = item
-                AddHandler b.Click, Sub() RaiseEvent CustomButtonClick(Me, New DevExpress.XtraBars.Docking2010.BaseButtonEventArgs(button))
+                AddHandler b.Click, Sub() RaiseEvent CustomButtonClick(Me, New DevExpress.XtraBars.Docking2010.BaseButtonEventArgs(item))
                 headerButtons.Add(b)
                 Controls.Add(b)
             Next

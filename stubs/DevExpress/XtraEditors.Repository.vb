@@ -351,8 +351,7 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Function Rows() As List(Of Object)
             Dim result As New List(Of Object)
             If dataSourceValue Is Nothing OrElse TypeOf dataSourceValue Is String Then Return result
-            Dim list = ListBindingHelper.GetList(dataSourceValue)
-            Dim enumerable = TryCast(list, IEnumerable)
+            Dim enumerable = TryCast(ListBindingHelper.GetList(dataSourceValue), IEnumerable)
             If enumerable Is Nothing Then Return result
             For Each row In enumerable
                 result.Add(row)

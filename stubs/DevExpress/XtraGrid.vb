@@ -401,12 +401,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim field = SourceField(c.FieldName)
                 Dim p = If(field Is Nothing, Nothing, props.Find(field, False))
                 Dim col As DataGridViewColumn
-                Dim buttons = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+                Dim buttonEdit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                 If p IsNot Nothing AndAlso p.PropertyType Is GetType(Boolean) Then
                     col = New DataGridViewCheckBoxColumn
-                ElseIf buttons IsNot Nothing AndAlso buttons.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor Then
+                ElseIf buttonEdit IsNot Nothing AndAlso buttonEdit.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor Then
                     ' A cell that shows only the editor's button.
-                    Dim first = buttons.Buttons.FirstOrDefault(Function(b) b.Visible)
+                    Dim first = buttonEdit.Buttons.FirstOrDefault(Function(b) b.Visible)
                     col = New DataGridViewButtonColumn With {.UseColumnTextForButtonValue = True, .Text = If(first Is Nothing, "", first.DisplayText)}
                 Else
                     col = New DataGridViewTextBoxColumn
@@ -682,8 +682,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If item Is Nothing Then Return
             For Each r As DataGridViewRow In Grid.Rows
-                Dim bound = r.DataBoundItem
-                If bound Is item OrElse (TypeOf bound Is DataRowView AndAlso DirectCast(bound, DataRowView).Row Is item) Then
+                Dim boundItem = r.DataBoundItem
+                If boundItem Is item OrElse (TypeOf boundItem Is DataRowView AndAlso DirectCast(boundItem, DataRowView).Row Is item) Then
                     FocusedRowHandle = r.Index
                     Exit For
                 End If

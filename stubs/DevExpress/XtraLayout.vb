@@ -488,7 +488,7 @@ Namespace DevExpress.XtraLayout
             arranging = True
             Try
                 frames.Clear()
-                rootValue.Arrange(Me, ClientRectangle, rootValue.Visibility <> Utils.LayoutVisibility.Never, rootValue.Enabled)
+                rootValue.Arrange(Me, ClientRectangle, rootValue.Visibility <> LayoutVisibility.Never, rootValue.Enabled)
             Finally
                 arranging = False
             End Try

@@ -157,8 +157,7 @@ Namespace DevExpress.XtraPivotGrid
             Dim order = Function(keys As List(Of String), samples As Dictionary(Of String, Object), keyFields As List(Of PivotGridField))
                             Dim sorted = keys.AsEnumerable().OrderBy(Function(k) 0)
                             For Each f In keyFields
-                                Dim field = f
-                                sorted = sorted.ThenBy(Function(k) valueOf(samples(k), field), New ValueComparer)
+                                sorted = sorted.ThenBy(Function(k) valueOf(samples(k), f), New ValueComparer)
                             Next
                             Return sorted.ToList()
                         End Function
