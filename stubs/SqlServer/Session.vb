@@ -248,7 +248,7 @@ Namespace Global.ValneFen.SqlServer
                     End Using
                 End Using
             Next
-            Dim sb As New List(Of Tok)
+            Dim joined As New List(Of Tok)
             For bi = 0 To branches.Count - 1
                 Dim b = branches(bi)
                 Dim first, last As Integer
@@ -271,11 +271,11 @@ Namespace Global.ValneFen.SqlServer
                     End If
                 Next
                 out.AddRange(b.GetRange(last + 1, b.Count - last - 1))
-                If bi > 0 Then sb.AddRange(seps(bi - 1))
-                sb.AddRange(out)
+                If bi > 0 Then joined.AddRange(seps(bi - 1))
+                joined.AddRange(out)
             Next
-            sb.AddRange(orderBy)
-            Return TSql.Render(sb)
+            joined.AddRange(orderBy)
+            Return TSql.Render(joined)
         End Function
 
         ''' <summary>A PostgreSQL type name without its modifiers: numeric(18,2) is numeric.</summary>

@@ -529,7 +529,7 @@ Namespace Global.ValneFen.SqlServer
         End Function
 
         ''' <summary>The T-SQL base type of an operand: a schema column or a value of known type.</summary>
-        Private Function TypeOf_(t As Tok) As String
+        Private Function OperandType(t As Tok) As String
             If t.Kind = TokKind.Word AndAlso Not t.IsNull Then
                 Dim ty As String = Nothing
                 Schema.Columns.TryGetValue(t.Text, ty)
@@ -541,7 +541,7 @@ Namespace Global.ValneFen.SqlServer
 
         Private Function IsText(t As Tok) As Boolean
             If t.Kind = TokKind.Str Then Return t.Type Is Nothing OrElse t.Type = "nvarchar"
-            Return t.Kind = TokKind.Word AndAlso TypeOf_(t) = "nvarchar"
+            Return t.Kind = TokKind.Word AndAlso OperandType(t) = "nvarchar"
         End Function
 
         ''' <summary>SQL Server's implicit conversion of a literal to the type of what it meets.</summary>
@@ -580,7 +580,7 @@ Namespace Global.ValneFen.SqlServer
                         If r(i).IsSym(")") Then depth -= 1
                         If r(i).IsSym(",") AndAlso depth = 0 Then k += 1
                         If r(i).IsValue AndAlso depth = 0 AndAlso k < cols.Count AndAlso cols(k).Count = 1 AndAlso (r(i - 1).IsSym(",") OrElse r(i - 1).IsSym("(")) AndAlso (r(i + 1).IsSym(",") OrElse r(i + 1).IsSym(")")) Then
-                            r(i) = CoerceValue(r(i), TypeOf_(cols(k)(0)))
+                            r(i) = CoerceValue(r(i), OperandType(cols(k)(0)))
                         End If
                     Next
                 End If
@@ -589,11 +589,11 @@ Namespace Global.ValneFen.SqlServer
                 Dim t = r(i)
                 If Not t.IsValue Then Continue For
                 If i >= 2 AndAlso IsCmp(r(i - 1)) Then
-                    r(i) = CoerceValue(t, TypeOf_(r(i - 2)))
+                    r(i) = CoerceValue(t, OperandType(r(i - 2)))
                 ElseIf i + 2 < n AndAlso IsCmp(r(i + 1)) Then
-                    r(i) = CoerceValue(t, TypeOf_(Operand(r, i + 2)))
+                    r(i) = CoerceValue(t, OperandType(Operand(r, i + 2)))
                 ElseIf i >= 2 AndAlso r(i - 1).IsWord("BETWEEN") Then
-                    Dim ty = TypeOf_(r(i - 2))
+                    Dim ty = OperandType(r(i - 2))
                     r(i) = CoerceValue(t, ty)
                     Dim depth = 0
                     For j = i + 1 To n - 2
@@ -609,7 +609,7 @@ Namespace Global.ValneFen.SqlServer
             ' X IN (values)
             For i = 1 To n - 2
                 If r(i).IsWord("IN") AndAlso r(i + 1).IsSym("(") Then
-                    Dim ty = TypeOf_(r(i - 1))
+                    Dim ty = OperandType(r(i - 1))
                     If ty Is Nothing Then Continue For
                     Dim close = MatchParen(r, i + 1)
                     For j = i + 2 To close - 1
@@ -681,11 +681,9 @@ Namespace Global.ValneFen.SqlServer
                 If p.IsWord("AS") Then
                     [alias] = item(item.Count - 1)
                     expr = item.GetRange(0, item.Count - 2)
-                ElseIf p.IsValue OrElse p.IsSym(")") OrElse (p.Kind = TokKind.Word AndAlso Not {"AND", "OR", "NOT", "ELSE", "THEN", "WHEN", "IS"}.Contains(p.Text.ToUpperInvariant()) AndAlso Not item(item.Count - 2).IsSym(".")) Then
-                    If Not (item.Count >= 3 AndAlso item(item.Count - 2).IsSym(".")) Then
-                        [alias] = item(item.Count - 1)
-                        expr = item.GetRange(0, item.Count - 1)
-                    End If
+                ElseIf p.IsValue OrElse p.IsSym(")") OrElse (p.Kind = TokKind.Word AndAlso Not {"AND", "OR", "NOT", "ELSE", "THEN", "WHEN", "IS"}.Contains(p.Text.ToUpperInvariant())) Then
+                    [alias] = item(item.Count - 1)
+                    expr = item.GetRange(0, item.Count - 1)
                 End If
             ElseIf item.Count >= 1 AndAlso item(item.Count - 1).Kind = TokKind.Word Then
                 [alias] = item(item.Count - 1)

@@ -186,7 +186,7 @@ Namespace Global.ValneFen.SqlServer
                     If n = 0 Then Return DBNull.Value
                     If n = 4 Then Return I32() / 10000D
                     Dim hi As Long = I32()
-                    Dim lo As Long = CUInt(I32() And &HFFFFFFFFL)
+                    Dim lo As Long = I32() And &HFFFFFFFFL
                     Return ((hi << 32) Or lo) / 10000D
                 Case &H6F ' DATETIMN
                     U8()
