@@ -12,8 +12,8 @@ Public Class FinansPlaniTests
     ''' <summary>Fresh cards and a category of this class; opens the screen from the main window.</summary>
     Private Shared Function Ac(ByRef kategori As Integer) As frm_odeme_giris
         Baslat()
-        Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU LIKE 'I8%'; DELETE FROM CARKART WHERE CARKOD LIKE 'I8%'; DELETE FROM CARHAR WHERE CARHARCARKOD LIKE 'I8%'; DELETE FROM AKTIVITE WHERE AKTKARTKODU LIKE 'I8%'")
-        Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('I8-A1', 'Ege Gıda'), ('I8-A2', 'Ege Tekstil'), ('I8-A20', 'Ege Yapı'), ('I8-B1', 'Marmara Lojistik')")
+        Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU LIKE 'FP%'; DELETE FROM CARKART WHERE CARKOD LIKE 'FP%'; DELETE FROM CARHAR WHERE CARHARCARKOD LIKE 'FP%'; DELETE FROM AKTIVITE WHERE AKTKARTKODU LIKE 'FP%'")
+        Calistir("INSERT INTO CARKART (CARKOD, CARUNVAN) VALUES ('FP-A1', 'Ege Gıda'), ('FP-A2', 'Ege Tekstil'), ('FP-A20', 'Ege Yapı'), ('FP-B1', 'Marmara Lojistik')")
         kategori = CInt(Calistir("INSERT INTO FINPLANKAT (PLANKATADI) VALUES ('Kira'); SELECT SCOPE_IDENTITY()"))
         Return AnaMenudenAc(Of frm_odeme_giris)("Finans Planı")
     End Function
@@ -40,7 +40,7 @@ Public Class FinansPlaniTests
     Public Sub KaydetYeniPlaniYazarKartinGridiniDoldururKaydetYeniTemizler()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        Doldur(f, Kat, "I8-B1")
+        Doldur(f, Kat, "FP-B1")
         ' The due date picked from its calendar; the keys typed next go to the screen again, not to the calendar.
         TakvimdenSec(f.txtvadetar, New Date(2031, 3, 20))
         Assert.Null(GetType(Application).GetProperty("KeyboardCapture", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
@@ -62,11 +62,11 @@ Public Class FinansPlaniTests
         f.BarButtonItem3.PerformClick()
         Bekle(300)
         Assert.NotEqual(Id, CInt(f.txtid.Text))
-        Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='I8-B1'")))
+        Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='FP-B1'")))
         MesajlariYanitla(DialogResult.OK, DialogResult.OK)
         f.BarButtonItem2.PerformClick()
         Bekle(300)
-        Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='I8-B1'")))
+        Assert.Equal(2, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU='FP-B1'")))
         Assert.Equal("", f.txtid.Text)
         Assert.Equal("", f.txtkartkod.Text)
     End Sub
@@ -75,7 +75,7 @@ Public Class FinansPlaniTests
     Public Sub KaydetEksikBilgideUyarirVeYazmaz()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        Doldur(f, Kat, "I8-B1")
+        Doldur(f, Kat, "FP-B1")
         f.txtkategori.EditValue = Nothing
         Dim Mesaj = DialogYanitla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
@@ -96,15 +96,15 @@ Public Class FinansPlaniTests
         f.BarButtonItem1.PerformClick()
         Bekle(200)
         Assert.Contains(Mesaj, Function(m) m.Contains("Tekrar Sayisi"))
-        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU LIKE 'I8%'")))
+        Assert.Equal(0, CInt(Calistir("SELECT COUNT(*) FROM FINPLN WHERE FINPLNKARTKODU LIKE 'FP%'")))
     End Sub
 
     <Fact>
     Public Sub KartinGridindenAcilanPlanGuncellenirVeSilinir()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        Dim Id = PlanEkle("Ödeme", "I8-B1", New Date(2031, 5, 2))
-        f.txtkartkod.Text = "I8-B1"
+        Dim Id = PlanEkle("Ödeme", "FP-B1", New Date(2031, 5, 2))
+        f.txtkartkod.Text = "FP-B1"
         Olay(f.txtkartkod, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         f.GridView2.FocusedRowHandle = 0
         ' The typed card code counts as unsaved input, so opening the row asks first.
@@ -113,7 +113,7 @@ Public Class FinansPlaniTests
         Assert.Contains(Soru, Function(m) m.Contains("Kaydı Açmak"))
         Assert.Equal(Id.ToString, f.txtid.Text)
         Assert.Equal(New Date(2031, 5, 2), CDate(f.txtvadetar.EditValue))
-        Assert.Equal("I8-B1", f.txtkartkod.Text)
+        Assert.Equal("FP-B1", f.txtkartkod.Text)
 
         f.txttutar.EditValue = 750D
         MesajlariYanitla(DialogResult.OK, DialogResult.OK)
@@ -132,9 +132,9 @@ Public Class FinansPlaniTests
     Public Sub GrubunPlaniAlanlariKilitlerVeGrubuListeler()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        Dim Bas = PlanEkle("Ödeme", "I8-B1", New Date(2031, 1, 31))
+        Dim Bas = PlanEkle("Ödeme", "FP-B1", New Date(2031, 1, 31))
         Calistir("UPDATE FINPLN SET FINPLNTOPID=@p0 WHERE FINPLNID=@p0", Bas)
-        Dim Uye = PlanEkle("Ödeme", "I8-B1", New Date(2031, 2, 28), Bas)
+        Dim Uye = PlanEkle("Ödeme", "FP-B1", New Date(2031, 2, 28), Bas)
         f.eskiplan(Uye)
         Bekle()
         Assert.Equal(Bas.ToString, f.txttopluid.Text)
@@ -152,17 +152,17 @@ Public Class FinansPlaniTests
     Public Sub KartKoduTekEslesmedeDolarCokEslesmedeSeciciAcilir()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        PlanEkle("Ödeme", "I8-A2", New Date(2031, 4, 1))
-        PlanEkle("Tahsilat", "I8-A2", New Date(2031, 4, 2))
-        PlanEkle("Tahsilat", "I8-A2", New Date(2031, 4, 3))
+        PlanEkle("Ödeme", "FP-A2", New Date(2031, 4, 1))
+        PlanEkle("Tahsilat", "FP-A2", New Date(2031, 4, 2))
+        PlanEkle("Tahsilat", "FP-A2", New Date(2031, 4, 3))
 
         f.txtkartkod.Text = "marmara"
         Olay(f.txtkartkod, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-        Assert.Equal("I8-B1", f.txtkartkod.Text)
+        Assert.Equal("FP-B1", f.txtkartkod.Text)
         Assert.Equal("Marmara Lojistik", f.txtkartunvan.Text)
 
-        ' I8-A2, picked from the list, is also part of I8-A20: the pick is taken as it is.
-        f.txtkartkod.Text = "I8-A"
+        ' FP-A2, picked from the list, is also part of FP-A20: the pick is taken as it is.
+        f.txtkartkod.Text = "FP-A"
         Dim Arama As String = Nothing
         Dim YenidenAcildi = False
         Modalda(Of ObredexCariForms.FrmListCarKart)(
@@ -178,9 +178,9 @@ Public Class FinansPlaniTests
             End Sub)
         Olay(f.txtkartkod, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Bekle(200)
-        Assert.Equal("I8-A", Arama)
+        Assert.Equal("FP-A", Arama)
         Assert.False(YenidenAcildi)
-        Assert.Equal("I8-A2", f.txtkartkod.Text)
+        Assert.Equal("FP-A2", f.txtkartkod.Text)
         Assert.Equal("Ege Tekstil", f.txtkartunvan.Text)
         Assert.Equal(1, f.GridView2.DataRowCount)
         Assert.Equal(2, f.GridView1.DataRowCount)
@@ -188,17 +188,17 @@ Public Class FinansPlaniTests
 
         f.txtcarkod.Text = "gıda"
         Olay(f.txtcarkod, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-        Assert.Equal("I8-A1", f.txtcarkod.Text)
+        Assert.Equal("FP-A1", f.txtcarkod.Text)
         Assert.Equal("Ege Gıda", f.txtcarunvan.Text)
     End Sub
 
     <Fact>
     Public Sub BugununPlanlariAcilistaYuklenir()
         Baslat()
-        Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU='T8-1'")
-        Dim Odeme = PlanEkle("Ödeme", "T8-1", Date.Today)
-        Dim Tahsilat = PlanEkle("Tahsilat", "T8-1", Date.Today)
-        PlanEkle("Ödeme", "T8-1", Date.Today.AddDays(1))
+        Calistir("DELETE FROM FINPLN WHERE FINPLNKARTKODU='BUGUN-1'")
+        Dim Odeme = PlanEkle("Ödeme", "BUGUN-1", Date.Today)
+        Dim Tahsilat = PlanEkle("Tahsilat", "BUGUN-1", Date.Today)
+        PlanEkle("Ödeme", "BUGUN-1", Date.Today.AddDays(1))
         Dim Kat As Integer
         Dim f = Ac(Kat)
         Dim Idler = Function(v As DevExpress.XtraGrid.Views.Grid.GridView) Enumerable.Range(0, v.DataRowCount).Select(Function(i) CInt(v.GetRowCellValue(i, "FINPLNID"))).ToList
@@ -212,8 +212,8 @@ Public Class FinansPlaniTests
     Public Sub KartDugmeleriEkstreVeAktiviteAcar()
         Dim Kat As Integer
         Dim f = Ac(Kat)
-        Calistir("INSERT INTO CARHAR (CARHARCARKOD, CARHARTAR, CARHARBATIPI, CARHARTUTAR) VALUES ('I8-B1', @p0, 1, 1000), ('I8-B1', @p0, 0, 400)", New Date(2031, 1, 5))
-        f.txtkartkod.Text = "I8-B1"
+        Calistir("INSERT INTO CARHAR (CARHARCARKOD, CARHARTAR, CARHARBATIPI, CARHARTUTAR) VALUES ('FP-B1', @p0, 1, 1000), ('FP-B1', @p0, 0, 400)", New Date(2031, 1, 5))
+        f.txtkartkod.Text = "FP-B1"
         Dim Dugmeler = f.WindowsUIButtonPanel1.Controls.OfType(Of Button).ToList
 
         Dim Toplam As String = Nothing
@@ -237,7 +237,7 @@ Public Class FinansPlaniTests
         Dugmeler(1).PerformClick()
         Bekle(200)
         Assert.Equal(1, Satir)
-        Assert.Equal("Ödeme görüşmesi", Calistir("SELECT AKTKONU FROM AKTIVITE WHERE AKTKARTKODU='I8-B1' AND AKTTIPI=2"))
+        Assert.Equal("Ödeme görüşmesi", Calistir("SELECT AKTKONU FROM AKTIVITE WHERE AKTKARTKODU='FP-B1' AND AKTTIPI=2"))
     End Sub
 
     <Fact>

@@ -1,3 +1,5 @@
+Imports ObredexCommon.Obredex.Data.Eta
+Imports ObredexCommon.Obredex.Enums
 Imports ValneFen
 
 ''' <summary>Plan categories (frm_odeme_kategori) and the special-code titles and lists of the plan screens.</summary>
@@ -41,76 +43,76 @@ Public Class KategoriOzelKodTests
 
     <Fact>
     Public Sub KategoriKaydedilirCiftTiklamaylaYuklenipGuncellenir()
-        Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI LIKE 'J2 Kira%'")
+        Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI LIKE 'Deneme Kira%'")
         Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
-        Kaydet(Ekran, "Gider", "J2 Kira")
-        Dim Id = KategoriId("J2 Kira")
+        Kaydet(Ekran, "Gider", "Deneme Kira")
+        Dim Id = KategoriId("Deneme Kira")
         Assert.NotNull(Id)
 
-        SatiraCiftTikla(Ekran, "J2 Kira")
-        Assert.Equal("J2 Kira", Ekran.txtaciklama.Text)
+        SatiraCiftTikla(Ekran, "Deneme Kira")
+        Assert.Equal("Deneme Kira", Ekran.txtaciklama.Text)
         Assert.Equal("Gider", Ekran.txtbaslik.Text)
-        Kaydet(Ekran, "Sabit Gider", "J2 Kira Bedeli")
-        Assert.Equal(Id, KategoriId("J2 Kira Bedeli"))
-        Assert.Equal(1, CInt(Calistir("SELECT COUNT(*) FROM FINPLANKAT WHERE PLANKATADI LIKE 'J2 Kira%'")))
+        Kaydet(Ekran, "Sabit Gider", "Deneme Kira Bedeli")
+        Assert.Equal(Id, KategoriId("Deneme Kira Bedeli"))
+        Assert.Equal(1, CInt(Calistir("SELECT COUNT(*) FROM FINPLANKAT WHERE PLANKATADI LIKE 'Deneme Kira%'")))
         Assert.Equal("Sabit Gider", Calistir("SELECT PLANKATBASLIK FROM FINPLANKAT WHERE PLANKATID = @p0", Id))
-        Assert.Contains(Enumerable.Range(0, Ekran.GridView1.DataRowCount), Function(i) CStr(Ekran.GridView1.GetRowCellValue(i, "PLANKATADI")) = "J2 Kira Bedeli")
+        Assert.Contains(Enumerable.Range(0, Ekran.GridView1.DataRowCount), Function(i) CStr(Ekran.GridView1.GetRowCellValue(i, "PLANKATADI")) = "Deneme Kira Bedeli")
     End Sub
 
     <Fact>
     Public Sub KullanilmayanKategoriSorudanSonraSilinir()
-        KategoriEkle("J2 Silinecek")
+        KategoriEkle("Deneme Silinecek")
         Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
-        SatiraCiftTikla(Ekran, "J2 Silinecek")
+        SatiraCiftTikla(Ekran, "Deneme Silinecek")
         Dim Soru = DialogYanitla(DialogResult.OK)
         DialogYanitla(DialogResult.OK)
         Ekran.btnSil.PerformClick()
         Bekle()
         Assert.Contains(Soru, Function(s) s.Contains("Ekrandaki Kategoriyi Silmek"))
-        Assert.Null(KategoriId("J2 Silinecek"))
-        Assert.DoesNotContain(Enumerable.Range(0, Ekran.GridView1.DataRowCount), Function(i) CStr(Ekran.GridView1.GetRowCellValue(i, "PLANKATADI")) = "J2 Silinecek")
+        Assert.Null(KategoriId("Deneme Silinecek"))
+        Assert.DoesNotContain(Enumerable.Range(0, Ekran.GridView1.DataRowCount), Function(i) CStr(Ekran.GridView1.GetRowCellValue(i, "PLANKATADI")) = "Deneme Silinecek")
     End Sub
 
     <Fact>
     Public Sub PlanlardaKullanilanKategoriSilinmez()
-        Dim Id = KategoriEkle("J2 Kullanilan")
-        Calistir("INSERT INTO FINPLN (FINPLNFIRMA, FINPLNKATEGORI, FINPLNACIKLAMA) VALUES (1, @p0, 'J2 plan')", Id)
+        Dim Id = KategoriEkle("Deneme Kullanilan")
+        Calistir("INSERT INTO FINPLN (FINPLNFIRMA, FINPLNKATEGORI, FINPLNACIKLAMA) VALUES (1, @p0, 'Deneme plan')", Id)
         Try
             Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
-            SatiraCiftTikla(Ekran, "J2 Kullanilan")
+            SatiraCiftTikla(Ekran, "Deneme Kullanilan")
             Dim Mesaj = DialogYanitla(DialogResult.OK)
             Ekran.btnSil.PerformClick()
             Bekle()
             Assert.Contains(Mesaj, Function(s) s.Contains("Kategori Daha Önce Kullanılmış"))
-            Assert.Equal(Id, CInt(KategoriId("J2 Kullanilan")))
+            Assert.Equal(Id, CInt(KategoriId("Deneme Kullanilan")))
         Finally
-            Calistir("DELETE FROM FINPLN WHERE FINPLNACIKLAMA = 'J2 plan'")
+            Calistir("DELETE FROM FINPLN WHERE FINPLNACIKLAMA = 'Deneme plan'")
         End Try
     End Sub
 
     <Fact>
     Public Sub YuklenmisKategoriYokkenSilUyarir()
-        KategoriEkle("J2 Duran")
+        KategoriEkle("Deneme Duran")
         Dim Ekran = AnaMenudenAc(Of frm_odeme_kategori)("Ödeme Kategorileri", 200)
         Dim Mesaj = DialogYanitla(DialogResult.OK)
         Ekran.btnSil.PerformClick()
         Bekle()
         Assert.Contains(Mesaj, Function(s) s.Contains("Silinecek Kayıt Bulunamadı"))
-        Assert.NotNull(KategoriId("J2 Duran"))
+        Assert.NotNull(KategoriId("Deneme Duran"))
     End Sub
 
     <Fact>
     Public Sub PlanGirisindenAcilanKategorilerKapanincaYeniListeyiVerir()
-        Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI = 'J2 Yeni'")
+        Calistir("DELETE FROM FINPLANKAT WHERE PLANKATADI = 'Deneme Yeni'")
         Dim Giris = AnaMenudenAc(Of frm_odeme_giris)("Finans Planı", 200)
         Giris.BarButtonItem7.PerformClick()
         Bekle()
         Dim Ekran = AcikForm(Of frm_odeme_kategori)()
-        Kaydet(Ekran, "Gider", "J2 Yeni")
+        Kaydet(Ekran, "Gider", "Deneme Yeni")
         Ekran.btnKapat.PerformClick()
         Bekle()
         For Each Kaynak In {Giris.txtkategori.Properties.DataSource, Giris.seckategori.DataSource}
-            Assert.Contains(DirectCast(Kaynak, DataTable).Rows.Cast(Of DataRow), Function(r) CStr(r("PLANKATADI")) = "J2 Yeni")
+            Assert.Contains(DirectCast(Kaynak, DataTable).Rows.Cast(Of DataRow), Function(r) CStr(r("PLANKATADI")) = "Deneme Yeni")
         Next
     End Sub
 
@@ -136,9 +138,9 @@ Public Class KategoriOzelKodTests
     <Fact>
     Public Sub OzelKodBasliklariSirketinBasliklarindanGelir()
         ' Each screen reads its own module and title type.
-        BasliklariYaz(126, 1, "Proje", "Bölge", " ",
-                      127, 0, "Proje T", "Bölge T", Nothing,
-                      0, 2, "Proje L", "", "Şube L")
+        BasliklariYaz(Moduller.FinansBanka, Titles.Type.Titles, "Proje", "Bölge", " ",
+                      Moduller.Planlanan_Odeme_Tahsilat, Titles.Type.GetData, "Proje T", "Bölge T", Nothing,
+                      Moduller.Tumu, Titles.Type.H_Fin, "Proje L", "", "Şube L")
         Assert.Equal({"Proje", "Bölge", "Özel Kod 3", "Proje", "Özel Kod 3",
                       "Proje T", "Bölge T", "Özel Kod 3", "Bölge T",
                       "Proje L", "Özel Kod 2", "Şube L"}, Basliklar())

@@ -57,7 +57,7 @@ Public Class PlanButceTests
             Sub(d)
                 d.Controls.OfType(Of ComboBox).Single(Function(c) c.Text.EndsWith(".xlsx")).Text = dosya
                 MesajlariYanitla(DialogResult.OK)
-                DirectCast(d.AcceptButton, Button).PerformClick()
+                d.AcceptButton.PerformClick()
             End Sub)
     End Sub
 

@@ -251,8 +251,8 @@ Public Class TopluGirisTests
         Assert.Equal("Toplu Banka TL", f.GridViewTopluFinans.GetRowCellValue(0, "FINPLNKARTUNVAN"))
 
         f.txtcarkod.Text = "Toplu Cari"
-        Dim Enter = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Enter.Invoke(f.txtcarkod, {New KeyEventArgs(Keys.Enter)})
+        Dim Metot = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Metot.Invoke(f.txtcarkod, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal("T-C1", f.txtcarkod.Text)
         Assert.Equal("Toplu Cari Ltd", f.txtcarunvan.Text)
 
